@@ -1,0 +1,116 @@
+Imports System.Data.OleDb
+
+Imports SytaVan.CLDObject
+Imports SytaVan.CLDDatiCalcolati
+Imports SytaVan.CLDConst
+Imports SytaVan.CLDCalcoloDocumento
+
+Imports SytaVan.CLDGestioneDDT
+
+Partial Public Class FRMVEFDIN
+  Inherits FRM__CHIL
+
+#Region " Dichiarazioni "
+
+  Public Sub New()
+    ' MyBase.New must stay the first statement. The module settings below run after it, so they
+    ' replace any value the base constructor gave them.
+    MyBase.New()
+
+    ' Moduli del modulo.
+    Moduli_P = 36
+    ModuliExt_P = 4096 ' Modulo Ven.Fatt.Diff. (id_modext)
+    ModuliSup_P = 0
+    ModuliSupExt_P = 0
+    ModuliPtn_P = 0
+    ModuliPtnExt_P = 0
+
+    ' Both binding sources are created in the constructor, so they exist before any document is
+    ' loaded or bound.
+    dcFdin = New BindingSource
+    dcFdinDDT = New BindingSource
+    bInLoadDoc = False
+  End Sub
+
+  ''' <summary>
+  ''' Managed components are released only when disposing is True. On the finalizer path they are
+  ''' left alone, and the base class is always called so its own cleanup runs.
+  ''' </summary>
+  Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+    ' If user has called Dispose, dispose the components
+    If disposing Then
+      ' components stays Nothing when the designer added no component that needs disposing, so
+      ' this check avoids a null reference.
+      If Not (Me.components Is Nothing) Then
+        Me.components.Dispose()
+      End If
+    End If
+
+    ' Calls the base class Dispose
+    MyBase.Dispose(disposing)
+  End Sub ' Dispose
+
+#End Region ' Dichiarazioni
+
+#Region " Controls "
+
+  ''' <summary>
+  ''' WithEvents lets handlers attach to these controls through Handles clauses.
+  ''' </summary>
+  Public WithEvents pnTestataTop As SytaVan.NTSPanel
+  Public WithEvents cbTipoDoc As SytaVan.NTSComboBox
+  Public WithEvents lbXx_conto As SytaVan.NTSLabel
+  Public WithEvents edTm_datdoc As SytaVan.NTSTextBoxData
+  Public WithEvents lbTm_datdoc As SytaVan.NTSLabel
+  Public WithEvents edNumDoc As SytaVan.NTSTextBoxNum
+  Public WithEvents edSerieDoc As SytaVan.NTSTextBoxStr
+  Public WithEvents fmDocumento As SytaVan.NTSGroupBox
+  Public WithEvents edTm_conto As SytaVan.NTSTextBoxNum
+  Public WithEvents lbTm_conto As SytaVan.NTSLabel
+  Public WithEvents lbXx_coddest As SytaVan.NTSLabel
+  Public WithEvents lbTm_coddest As SytaVan.NTSLabel
+  Public WithEvents edTm_coddest As SytaVan.NTSTextBoxNum
+  Public WithEvents edAnnoDoc As SytaVan.NTSTextBoxNum
+  Public WithEvents pnTestataClforn As SytaVan.NTSPanel
+  Public WithEvents NtsBarManager1 As SytaVan.NTSBarManager
+  Public WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+  Public WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+  Public WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+  Public WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+  Public WithEvents tlbMain As SytaVan.NTSBar
+  Public WithEvents tlbNuovo As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbApri As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbSalva As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbCancella As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbRipristina As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbZoom As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbStampa As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbStampaVideo As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbStampaPdf As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbGuida As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbEsci As SytaVan.NTSBarButtonItem
+  Public WithEvents tlbStrumenti As SytaVan.NTSBarSubItem
+  Public WithEvents tlbImpostaStampante As SytaVan.NTSBarButtonItem
+  Public WithEvents DockManager1 As DevExpress.XtraBars.Docking.DockManager
+  Public WithEvents tlbZoomBanche As SytaVan.NTSBarMenuItem
+  Public WithEvents tlbImportaPVR As NTSBarMenuItem
+  Public WithEvents tsFdin As SytaVan.NTSTabControl
+  Public WithEvents TabPage1 As SytaVan.NTSTabPage
+  Public WithEvents pnTestataDx As SytaVan.NTSPanel
+  Public WithEvents lbXx_vettor As SytaVan.NTSLabel
+  Public WithEvents edTm_cambio As SytaVan.NTSTextBoxNum
+  Public WithEvents edTm_vettor As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_valuta As SytaVan.NTSLabel
+  Public WithEvents edTm_valuta As SytaVan.NTSTextBoxNum
+  Public WithEvents lbTm_valuta As SytaVan.NTSLabel
+  Public WithEvents lbXx_codpaga As SytaVan.NTSLabel
+  Public WithEvents edTm_scont2 As SytaVan.NTSTextBoxNum
+  Public WithEvents edTm_scont1 As SytaVan.NTSTextBoxNum
+  Public WithEvents edTm_datapag As SytaVan.NTSTextBoxData
+  Public WithEvents edTm_scopag As SytaVan.NTSTextBoxNum
+  Public WithEvents edTm_codpaga As SytaVan.NTSTextBoxNum
+
+
+#End Region ' Controls
+
+End Class
