@@ -13,101 +13,101 @@ Partial Class FRMVEDTS1
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Public WithEvents edTm_impsca_1 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents cmdAnnulla As SytaVan.SOLNONEXButton
-    Public WithEvents cmdOk As SytaVan.SOLNONEXButton
-    Public WithEvents lb1 As SytaVan.SOLNONEXLabel
-    Public WithEvents lb5 As SytaVan.SOLNONEXLabel
-    Public WithEvents lb4 As SytaVan.SOLNONEXLabel
-    Public WithEvents lb3 As SytaVan.SOLNONEXLabel
-    Public WithEvents lb2 As SytaVan.SOLNONEXLabel
-    Public WithEvents edTm_impsca_5 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impsca_4 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impsca_3 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impsca_2 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lb8 As SytaVan.SOLNONEXLabel
-    Public WithEvents edTm_impsca_8 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lb7 As SytaVan.SOLNONEXLabel
-    Public WithEvents edTm_impsca_7 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lb6 As SytaVan.SOLNONEXLabel
-    Public WithEvents edTm_impsca_6 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_datsca_8 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_7 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_6 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_5 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_4 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_3 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_2 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_datsca_1 As SytaVan.SOLNONEXTextBoxData
-    Public WithEvents edTm_impscav_8 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_7 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_6 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_5 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_4 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_3 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_2 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents edTm_impscav_1 As SytaVan.SOLNONEXTextBoxNum
-    Public WithEvents lbImportoValuta As SytaVan.SOLNONEXLabel
-    Public WithEvents lbImporto As SytaVan.SOLNONEXLabel
-    Public WithEvents lbScadenza As SytaVan.SOLNONEXLabel
-    Public WithEvents lbTipo As SytaVan.SOLNONEXLabel
-    Public WithEvents cbTm_tippaga_8 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_7 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_6 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_5 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_4 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_3 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_2 As SytaVan.SOLNONEXComboBox
-    Public WithEvents cbTm_tippaga_1 As SytaVan.SOLNONEXComboBox
-    Public WithEvents pnSpese As SytaVan.SOLNONEXPanel
+    Public WithEvents edTm_impsca_1 As SytaVan.NTSTextBoxNum
+    Public WithEvents cmdAnnulla As SytaVan.NTSButton
+    Public WithEvents cmdOk As SytaVan.NTSButton
+    Public WithEvents lb1 As SytaVan.NTSLabel
+    Public WithEvents lb5 As SytaVan.NTSLabel
+    Public WithEvents lb4 As SytaVan.NTSLabel
+    Public WithEvents lb3 As SytaVan.NTSLabel
+    Public WithEvents lb2 As SytaVan.NTSLabel
+    Public WithEvents edTm_impsca_5 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impsca_4 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impsca_3 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impsca_2 As SytaVan.NTSTextBoxNum
+    Public WithEvents lb8 As SytaVan.NTSLabel
+    Public WithEvents edTm_impsca_8 As SytaVan.NTSTextBoxNum
+    Public WithEvents lb7 As SytaVan.NTSLabel
+    Public WithEvents edTm_impsca_7 As SytaVan.NTSTextBoxNum
+    Public WithEvents lb6 As SytaVan.NTSLabel
+    Public WithEvents edTm_impsca_6 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_datsca_8 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_7 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_6 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_5 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_4 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_3 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_2 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_datsca_1 As SytaVan.NTSTextBoxData
+    Public WithEvents edTm_impscav_8 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_7 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_6 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_5 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_4 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_3 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_2 As SytaVan.NTSTextBoxNum
+    Public WithEvents edTm_impscav_1 As SytaVan.NTSTextBoxNum
+    Public WithEvents lbImportoValuta As SytaVan.NTSLabel
+    Public WithEvents lbImporto As SytaVan.NTSLabel
+    Public WithEvents lbScadenza As SytaVan.NTSLabel
+    Public WithEvents lbTipo As SytaVan.NTSLabel
+    Public WithEvents cbTm_tippaga_8 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_7 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_6 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_5 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_4 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_3 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_2 As SytaVan.NTSComboBox
+    Public WithEvents cbTm_tippaga_1 As SytaVan.NTSComboBox
+    Public WithEvents pnSpese As SytaVan.NTSPanel
     Public Overridable Sub InitializeComponent()
-        Me.edTm_impsca_1 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.cmdAnnulla = New SytaVan.SOLNONEXButton()
-        Me.cmdOk = New SytaVan.SOLNONEXButton()
-        Me.lb1 = New SytaVan.SOLNONEXLabel()
-        Me.pnSpese = New SytaVan.SOLNONEXPanel()
-        Me.cbTm_tippaga_8 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_7 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_6 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_5 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_4 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_3 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_2 = New SytaVan.SOLNONEXComboBox()
-        Me.cbTm_tippaga_1 = New SytaVan.SOLNONEXComboBox()
-        Me.edTm_datsca_8 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_7 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_6 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_5 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_4 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_3 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_2 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_datsca_1 = New SytaVan.SOLNONEXTextBoxData()
-        Me.edTm_impscav_8 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_7 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_6 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_5 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_4 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_3 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_2 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impscav_1 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.lbImportoValuta = New SytaVan.SOLNONEXLabel()
-        Me.lbImporto = New SytaVan.SOLNONEXLabel()
-        Me.lbScadenza = New SytaVan.SOLNONEXLabel()
-        Me.lbTipo = New SytaVan.SOLNONEXLabel()
-        Me.lb8 = New SytaVan.SOLNONEXLabel()
-        Me.edTm_impsca_8 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.lb7 = New SytaVan.SOLNONEXLabel()
-        Me.edTm_impsca_7 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.lb6 = New SytaVan.SOLNONEXLabel()
-        Me.edTm_impsca_6 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.lb5 = New SytaVan.SOLNONEXLabel()
-        Me.lb4 = New SytaVan.SOLNONEXLabel()
-        Me.lb3 = New SytaVan.SOLNONEXLabel()
-        Me.lb2 = New SytaVan.SOLNONEXLabel()
-        Me.edTm_impsca_5 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impsca_4 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impsca_3 = New SytaVan.SOLNONEXTextBoxNum()
-        Me.edTm_impsca_2 = New SytaVan.SOLNONEXTextBoxNum()
+        Me.edTm_impsca_1 = New SytaVan.NTSTextBoxNum()
+        Me.cmdAnnulla = New SytaVan.NTSButton()
+        Me.cmdOk = New SytaVan.NTSButton()
+        Me.lb1 = New SytaVan.NTSLabel()
+        Me.pnSpese = New SytaVan.NTSPanel()
+        Me.cbTm_tippaga_8 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_7 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_6 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_5 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_4 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_3 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_2 = New SytaVan.NTSComboBox()
+        Me.cbTm_tippaga_1 = New SytaVan.NTSComboBox()
+        Me.edTm_datsca_8 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_7 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_6 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_5 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_4 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_3 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_2 = New SytaVan.NTSTextBoxData()
+        Me.edTm_datsca_1 = New SytaVan.NTSTextBoxData()
+        Me.edTm_impscav_8 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_7 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_6 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_5 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_4 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_3 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_2 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impscav_1 = New SytaVan.NTSTextBoxNum()
+        Me.lbImportoValuta = New SytaVan.NTSLabel()
+        Me.lbImporto = New SytaVan.NTSLabel()
+        Me.lbScadenza = New SytaVan.NTSLabel()
+        Me.lbTipo = New SytaVan.NTSLabel()
+        Me.lb8 = New SytaVan.NTSLabel()
+        Me.edTm_impsca_8 = New SytaVan.NTSTextBoxNum()
+        Me.lb7 = New SytaVan.NTSLabel()
+        Me.edTm_impsca_7 = New SytaVan.NTSTextBoxNum()
+        Me.lb6 = New SytaVan.NTSLabel()
+        Me.edTm_impsca_6 = New SytaVan.NTSTextBoxNum()
+        Me.lb5 = New SytaVan.NTSLabel()
+        Me.lb4 = New SytaVan.NTSLabel()
+        Me.lb3 = New SytaVan.NTSLabel()
+        Me.lb2 = New SytaVan.NTSLabel()
+        Me.edTm_impsca_5 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impsca_4 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impsca_3 = New SytaVan.NTSTextBoxNum()
+        Me.edTm_impsca_2 = New SytaVan.NTSTextBoxNum()
         CType(Me.edTm_impsca_1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pnSpese, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnSpese.SuspendLayout()
@@ -157,10 +157,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_1.EditValue = "0"
         Me.edTm_impsca_1.Location = New System.Drawing.Point(255, 24)
         Me.edTm_impsca_1.Name = "edTm_impsca_1"
-        Me.edTm_impsca_1.SOLNONEXDbField = ""
-        Me.edTm_impsca_1.SOLNONEXFormat = "0"
-        Me.edTm_impsca_1.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_1.SOLNONEXOldValue = ""
+        Me.edTm_impsca_1.NTSDbField = ""
+        Me.edTm_impsca_1.NTSFormat = "0"
+        Me.edTm_impsca_1.NTSForzaVisZoom = False
+        Me.edTm_impsca_1.NTSOldValue = ""
         Me.edTm_impsca_1.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_1.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_1.Properties.Appearance.Options.UseTextOptions = True
@@ -193,7 +193,7 @@ Partial Class FRMVEDTS1
         Me.lb1.BackColor = System.Drawing.Color.Transparent
         Me.lb1.Location = New System.Drawing.Point(3, 28)
         Me.lb1.Name = "lb1"
-        Me.lb1.SOLNONEXDbField = ""
+        Me.lb1.NTSDbField = ""
         Me.lb1.Size = New System.Drawing.Size(17, 13)
         Me.lb1.TabIndex = 3
         Me.lb1.Text = "1:"
@@ -262,7 +262,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_8.DisplayMember = ""
         Me.cbTm_tippaga_8.Location = New System.Drawing.Point(26, 206)
         Me.cbTm_tippaga_8.Name = "cbTm_tippaga_8"
-        Me.cbTm_tippaga_8.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_8.NTSDbField = ""
         Me.cbTm_tippaga_8.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_8.Properties.DropDownRows = 30
         Me.cbTm_tippaga_8.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -278,7 +278,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_7.DisplayMember = ""
         Me.cbTm_tippaga_7.Location = New System.Drawing.Point(26, 180)
         Me.cbTm_tippaga_7.Name = "cbTm_tippaga_7"
-        Me.cbTm_tippaga_7.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_7.NTSDbField = ""
         Me.cbTm_tippaga_7.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_7.Properties.DropDownRows = 30
         Me.cbTm_tippaga_7.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -294,7 +294,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_6.DisplayMember = ""
         Me.cbTm_tippaga_6.Location = New System.Drawing.Point(26, 154)
         Me.cbTm_tippaga_6.Name = "cbTm_tippaga_6"
-        Me.cbTm_tippaga_6.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_6.NTSDbField = ""
         Me.cbTm_tippaga_6.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_6.Properties.DropDownRows = 30
         Me.cbTm_tippaga_6.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -310,7 +310,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_5.DisplayMember = ""
         Me.cbTm_tippaga_5.Location = New System.Drawing.Point(26, 128)
         Me.cbTm_tippaga_5.Name = "cbTm_tippaga_5"
-        Me.cbTm_tippaga_5.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_5.NTSDbField = ""
         Me.cbTm_tippaga_5.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_5.Properties.DropDownRows = 30
         Me.cbTm_tippaga_5.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -326,7 +326,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_4.DisplayMember = ""
         Me.cbTm_tippaga_4.Location = New System.Drawing.Point(26, 102)
         Me.cbTm_tippaga_4.Name = "cbTm_tippaga_4"
-        Me.cbTm_tippaga_4.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_4.NTSDbField = ""
         Me.cbTm_tippaga_4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_4.Properties.DropDownRows = 30
         Me.cbTm_tippaga_4.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -342,7 +342,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_3.DisplayMember = ""
         Me.cbTm_tippaga_3.Location = New System.Drawing.Point(26, 76)
         Me.cbTm_tippaga_3.Name = "cbTm_tippaga_3"
-        Me.cbTm_tippaga_3.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_3.NTSDbField = ""
         Me.cbTm_tippaga_3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_3.Properties.DropDownRows = 30
         Me.cbTm_tippaga_3.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -358,7 +358,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_2.DisplayMember = ""
         Me.cbTm_tippaga_2.Location = New System.Drawing.Point(26, 50)
         Me.cbTm_tippaga_2.Name = "cbTm_tippaga_2"
-        Me.cbTm_tippaga_2.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_2.NTSDbField = ""
         Me.cbTm_tippaga_2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_2.Properties.DropDownRows = 30
         Me.cbTm_tippaga_2.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -374,7 +374,7 @@ Partial Class FRMVEDTS1
         Me.cbTm_tippaga_1.DisplayMember = ""
         Me.cbTm_tippaga_1.Location = New System.Drawing.Point(26, 24)
         Me.cbTm_tippaga_1.Name = "cbTm_tippaga_1"
-        Me.cbTm_tippaga_1.SOLNONEXDbField = ""
+        Me.cbTm_tippaga_1.NTSDbField = ""
         Me.cbTm_tippaga_1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTm_tippaga_1.Properties.DropDownRows = 30
         Me.cbTm_tippaga_1.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -388,9 +388,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_8.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_8.Location = New System.Drawing.Point(149, 206)
         Me.edTm_datsca_8.Name = "edTm_datsca_8"
-        Me.edTm_datsca_8.SOLNONEXDbField = ""
-        Me.edTm_datsca_8.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_8.SOLNONEXOldValue = ""
+        Me.edTm_datsca_8.NTSDbField = ""
+        Me.edTm_datsca_8.NTSForzaVisZoom = False
+        Me.edTm_datsca_8.NTSOldValue = ""
         Me.edTm_datsca_8.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_8.Properties.MaxLength = 65536
         Me.edTm_datsca_8.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -402,9 +402,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_7.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_7.Location = New System.Drawing.Point(149, 180)
         Me.edTm_datsca_7.Name = "edTm_datsca_7"
-        Me.edTm_datsca_7.SOLNONEXDbField = ""
-        Me.edTm_datsca_7.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_7.SOLNONEXOldValue = ""
+        Me.edTm_datsca_7.NTSDbField = ""
+        Me.edTm_datsca_7.NTSForzaVisZoom = False
+        Me.edTm_datsca_7.NTSOldValue = ""
         Me.edTm_datsca_7.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_7.Properties.MaxLength = 65536
         Me.edTm_datsca_7.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -416,9 +416,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_6.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_6.Location = New System.Drawing.Point(149, 154)
         Me.edTm_datsca_6.Name = "edTm_datsca_6"
-        Me.edTm_datsca_6.SOLNONEXDbField = ""
-        Me.edTm_datsca_6.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_6.SOLNONEXOldValue = ""
+        Me.edTm_datsca_6.NTSDbField = ""
+        Me.edTm_datsca_6.NTSForzaVisZoom = False
+        Me.edTm_datsca_6.NTSOldValue = ""
         Me.edTm_datsca_6.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_6.Properties.MaxLength = 65536
         Me.edTm_datsca_6.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -430,9 +430,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_5.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_5.Location = New System.Drawing.Point(149, 128)
         Me.edTm_datsca_5.Name = "edTm_datsca_5"
-        Me.edTm_datsca_5.SOLNONEXDbField = ""
-        Me.edTm_datsca_5.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_5.SOLNONEXOldValue = ""
+        Me.edTm_datsca_5.NTSDbField = ""
+        Me.edTm_datsca_5.NTSForzaVisZoom = False
+        Me.edTm_datsca_5.NTSOldValue = ""
         Me.edTm_datsca_5.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_5.Properties.MaxLength = 65536
         Me.edTm_datsca_5.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -444,9 +444,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_4.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_4.Location = New System.Drawing.Point(149, 102)
         Me.edTm_datsca_4.Name = "edTm_datsca_4"
-        Me.edTm_datsca_4.SOLNONEXDbField = ""
-        Me.edTm_datsca_4.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_4.SOLNONEXOldValue = ""
+        Me.edTm_datsca_4.NTSDbField = ""
+        Me.edTm_datsca_4.NTSForzaVisZoom = False
+        Me.edTm_datsca_4.NTSOldValue = ""
         Me.edTm_datsca_4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_4.Properties.MaxLength = 65536
         Me.edTm_datsca_4.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -458,9 +458,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_3.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_3.Location = New System.Drawing.Point(149, 76)
         Me.edTm_datsca_3.Name = "edTm_datsca_3"
-        Me.edTm_datsca_3.SOLNONEXDbField = ""
-        Me.edTm_datsca_3.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_3.SOLNONEXOldValue = ""
+        Me.edTm_datsca_3.NTSDbField = ""
+        Me.edTm_datsca_3.NTSForzaVisZoom = False
+        Me.edTm_datsca_3.NTSOldValue = ""
         Me.edTm_datsca_3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_3.Properties.MaxLength = 65536
         Me.edTm_datsca_3.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -472,9 +472,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_2.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_2.Location = New System.Drawing.Point(149, 50)
         Me.edTm_datsca_2.Name = "edTm_datsca_2"
-        Me.edTm_datsca_2.SOLNONEXDbField = ""
-        Me.edTm_datsca_2.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_2.SOLNONEXOldValue = ""
+        Me.edTm_datsca_2.NTSDbField = ""
+        Me.edTm_datsca_2.NTSForzaVisZoom = False
+        Me.edTm_datsca_2.NTSOldValue = ""
         Me.edTm_datsca_2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_2.Properties.MaxLength = 65536
         Me.edTm_datsca_2.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -486,9 +486,9 @@ Partial Class FRMVEDTS1
         Me.edTm_datsca_1.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_datsca_1.Location = New System.Drawing.Point(149, 24)
         Me.edTm_datsca_1.Name = "edTm_datsca_1"
-        Me.edTm_datsca_1.SOLNONEXDbField = ""
-        Me.edTm_datsca_1.SOLNONEXForzaVisZoom = False
-        Me.edTm_datsca_1.SOLNONEXOldValue = ""
+        Me.edTm_datsca_1.NTSDbField = ""
+        Me.edTm_datsca_1.NTSForzaVisZoom = False
+        Me.edTm_datsca_1.NTSOldValue = ""
         Me.edTm_datsca_1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.edTm_datsca_1.Properties.MaxLength = 65536
         Me.edTm_datsca_1.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -501,10 +501,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_8.EditValue = "0"
         Me.edTm_impscav_8.Location = New System.Drawing.Point(358, 206)
         Me.edTm_impscav_8.Name = "edTm_impscav_8"
-        Me.edTm_impscav_8.SOLNONEXDbField = ""
-        Me.edTm_impscav_8.SOLNONEXFormat = "0"
-        Me.edTm_impscav_8.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_8.SOLNONEXOldValue = ""
+        Me.edTm_impscav_8.NTSDbField = ""
+        Me.edTm_impscav_8.NTSFormat = "0"
+        Me.edTm_impscav_8.NTSForzaVisZoom = False
+        Me.edTm_impscav_8.NTSOldValue = ""
         Me.edTm_impscav_8.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_8.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_8.Properties.Appearance.Options.UseTextOptions = True
@@ -521,10 +521,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_7.EditValue = "0"
         Me.edTm_impscav_7.Location = New System.Drawing.Point(358, 180)
         Me.edTm_impscav_7.Name = "edTm_impscav_7"
-        Me.edTm_impscav_7.SOLNONEXDbField = ""
-        Me.edTm_impscav_7.SOLNONEXFormat = "0"
-        Me.edTm_impscav_7.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_7.SOLNONEXOldValue = ""
+        Me.edTm_impscav_7.NTSDbField = ""
+        Me.edTm_impscav_7.NTSFormat = "0"
+        Me.edTm_impscav_7.NTSForzaVisZoom = False
+        Me.edTm_impscav_7.NTSOldValue = ""
         Me.edTm_impscav_7.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_7.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_7.Properties.Appearance.Options.UseTextOptions = True
@@ -541,10 +541,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_6.EditValue = "0"
         Me.edTm_impscav_6.Location = New System.Drawing.Point(358, 154)
         Me.edTm_impscav_6.Name = "edTm_impscav_6"
-        Me.edTm_impscav_6.SOLNONEXDbField = ""
-        Me.edTm_impscav_6.SOLNONEXFormat = "0"
-        Me.edTm_impscav_6.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_6.SOLNONEXOldValue = ""
+        Me.edTm_impscav_6.NTSDbField = ""
+        Me.edTm_impscav_6.NTSFormat = "0"
+        Me.edTm_impscav_6.NTSForzaVisZoom = False
+        Me.edTm_impscav_6.NTSOldValue = ""
         Me.edTm_impscav_6.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_6.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_6.Properties.Appearance.Options.UseTextOptions = True
@@ -561,10 +561,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_5.EditValue = "0"
         Me.edTm_impscav_5.Location = New System.Drawing.Point(358, 128)
         Me.edTm_impscav_5.Name = "edTm_impscav_5"
-        Me.edTm_impscav_5.SOLNONEXDbField = ""
-        Me.edTm_impscav_5.SOLNONEXFormat = "0"
-        Me.edTm_impscav_5.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_5.SOLNONEXOldValue = ""
+        Me.edTm_impscav_5.NTSDbField = ""
+        Me.edTm_impscav_5.NTSFormat = "0"
+        Me.edTm_impscav_5.NTSForzaVisZoom = False
+        Me.edTm_impscav_5.NTSOldValue = ""
         Me.edTm_impscav_5.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_5.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_5.Properties.Appearance.Options.UseTextOptions = True
@@ -581,10 +581,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_4.EditValue = "0"
         Me.edTm_impscav_4.Location = New System.Drawing.Point(358, 102)
         Me.edTm_impscav_4.Name = "edTm_impscav_4"
-        Me.edTm_impscav_4.SOLNONEXDbField = ""
-        Me.edTm_impscav_4.SOLNONEXFormat = "0"
-        Me.edTm_impscav_4.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_4.SOLNONEXOldValue = ""
+        Me.edTm_impscav_4.NTSDbField = ""
+        Me.edTm_impscav_4.NTSFormat = "0"
+        Me.edTm_impscav_4.NTSForzaVisZoom = False
+        Me.edTm_impscav_4.NTSOldValue = ""
         Me.edTm_impscav_4.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_4.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_4.Properties.Appearance.Options.UseTextOptions = True
@@ -601,10 +601,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_3.EditValue = "0"
         Me.edTm_impscav_3.Location = New System.Drawing.Point(358, 76)
         Me.edTm_impscav_3.Name = "edTm_impscav_3"
-        Me.edTm_impscav_3.SOLNONEXDbField = ""
-        Me.edTm_impscav_3.SOLNONEXFormat = "0"
-        Me.edTm_impscav_3.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_3.SOLNONEXOldValue = ""
+        Me.edTm_impscav_3.NTSDbField = ""
+        Me.edTm_impscav_3.NTSFormat = "0"
+        Me.edTm_impscav_3.NTSForzaVisZoom = False
+        Me.edTm_impscav_3.NTSOldValue = ""
         Me.edTm_impscav_3.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_3.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_3.Properties.Appearance.Options.UseTextOptions = True
@@ -621,10 +621,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_2.EditValue = "0"
         Me.edTm_impscav_2.Location = New System.Drawing.Point(358, 50)
         Me.edTm_impscav_2.Name = "edTm_impscav_2"
-        Me.edTm_impscav_2.SOLNONEXDbField = ""
-        Me.edTm_impscav_2.SOLNONEXFormat = "0"
-        Me.edTm_impscav_2.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_2.SOLNONEXOldValue = ""
+        Me.edTm_impscav_2.NTSDbField = ""
+        Me.edTm_impscav_2.NTSFormat = "0"
+        Me.edTm_impscav_2.NTSForzaVisZoom = False
+        Me.edTm_impscav_2.NTSOldValue = ""
         Me.edTm_impscav_2.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_2.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_2.Properties.Appearance.Options.UseTextOptions = True
@@ -641,10 +641,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impscav_1.EditValue = "0"
         Me.edTm_impscav_1.Location = New System.Drawing.Point(358, 24)
         Me.edTm_impscav_1.Name = "edTm_impscav_1"
-        Me.edTm_impscav_1.SOLNONEXDbField = ""
-        Me.edTm_impscav_1.SOLNONEXFormat = "0"
-        Me.edTm_impscav_1.SOLNONEXForzaVisZoom = False
-        Me.edTm_impscav_1.SOLNONEXOldValue = ""
+        Me.edTm_impscav_1.NTSDbField = ""
+        Me.edTm_impscav_1.NTSFormat = "0"
+        Me.edTm_impscav_1.NTSForzaVisZoom = False
+        Me.edTm_impscav_1.NTSOldValue = ""
         Me.edTm_impscav_1.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impscav_1.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impscav_1.Properties.Appearance.Options.UseTextOptions = True
@@ -661,7 +661,7 @@ Partial Class FRMVEDTS1
         Me.lbImportoValuta.BackColor = System.Drawing.Color.Transparent
         Me.lbImportoValuta.Location = New System.Drawing.Point(366, 8)
         Me.lbImportoValuta.Name = "lbImportoValuta"
-        Me.lbImportoValuta.SOLNONEXDbField = ""
+        Me.lbImportoValuta.NTSDbField = ""
         Me.lbImportoValuta.Size = New System.Drawing.Size(78, 13)
         Me.lbImportoValuta.TabIndex = 26
         Me.lbImportoValuta.Text = "Importo valuta"
@@ -672,7 +672,7 @@ Partial Class FRMVEDTS1
         Me.lbImporto.BackColor = System.Drawing.Color.Transparent
         Me.lbImporto.Location = New System.Drawing.Point(276, 8)
         Me.lbImporto.Name = "lbImporto"
-        Me.lbImporto.SOLNONEXDbField = ""
+        Me.lbImporto.NTSDbField = ""
         Me.lbImporto.Size = New System.Drawing.Size(45, 13)
         Me.lbImporto.TabIndex = 25
         Me.lbImporto.Text = "Importo"
@@ -683,7 +683,7 @@ Partial Class FRMVEDTS1
         Me.lbScadenza.BackColor = System.Drawing.Color.Transparent
         Me.lbScadenza.Location = New System.Drawing.Point(165, 8)
         Me.lbScadenza.Name = "lbScadenza"
-        Me.lbScadenza.SOLNONEXDbField = ""
+        Me.lbScadenza.NTSDbField = ""
         Me.lbScadenza.Size = New System.Drawing.Size(53, 13)
         Me.lbScadenza.TabIndex = 24
         Me.lbScadenza.Text = "Scadenza"
@@ -694,7 +694,7 @@ Partial Class FRMVEDTS1
         Me.lbTipo.BackColor = System.Drawing.Color.Transparent
         Me.lbTipo.Location = New System.Drawing.Point(65, 8)
         Me.lbTipo.Name = "lbTipo"
-        Me.lbTipo.SOLNONEXDbField = ""
+        Me.lbTipo.NTSDbField = ""
         Me.lbTipo.Size = New System.Drawing.Size(27, 13)
         Me.lbTipo.TabIndex = 23
         Me.lbTipo.Text = "Tipo"
@@ -705,7 +705,7 @@ Partial Class FRMVEDTS1
         Me.lb8.BackColor = System.Drawing.Color.Transparent
         Me.lb8.Location = New System.Drawing.Point(3, 209)
         Me.lb8.Name = "lb8"
-        Me.lb8.SOLNONEXDbField = ""
+        Me.lb8.NTSDbField = ""
         Me.lb8.Size = New System.Drawing.Size(17, 13)
         Me.lb8.TabIndex = 22
         Me.lb8.Text = "8:"
@@ -716,10 +716,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_8.EditValue = "0"
         Me.edTm_impsca_8.Location = New System.Drawing.Point(255, 206)
         Me.edTm_impsca_8.Name = "edTm_impsca_8"
-        Me.edTm_impsca_8.SOLNONEXDbField = ""
-        Me.edTm_impsca_8.SOLNONEXFormat = "0"
-        Me.edTm_impsca_8.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_8.SOLNONEXOldValue = ""
+        Me.edTm_impsca_8.NTSDbField = ""
+        Me.edTm_impsca_8.NTSFormat = "0"
+        Me.edTm_impsca_8.NTSForzaVisZoom = False
+        Me.edTm_impsca_8.NTSOldValue = ""
         Me.edTm_impsca_8.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_8.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_8.Properties.Appearance.Options.UseTextOptions = True
@@ -736,7 +736,7 @@ Partial Class FRMVEDTS1
         Me.lb7.BackColor = System.Drawing.Color.Transparent
         Me.lb7.Location = New System.Drawing.Point(3, 183)
         Me.lb7.Name = "lb7"
-        Me.lb7.SOLNONEXDbField = ""
+        Me.lb7.NTSDbField = ""
         Me.lb7.Size = New System.Drawing.Size(17, 13)
         Me.lb7.TabIndex = 20
         Me.lb7.Text = "7:"
@@ -747,10 +747,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_7.EditValue = "0"
         Me.edTm_impsca_7.Location = New System.Drawing.Point(255, 180)
         Me.edTm_impsca_7.Name = "edTm_impsca_7"
-        Me.edTm_impsca_7.SOLNONEXDbField = ""
-        Me.edTm_impsca_7.SOLNONEXFormat = "0"
-        Me.edTm_impsca_7.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_7.SOLNONEXOldValue = ""
+        Me.edTm_impsca_7.NTSDbField = ""
+        Me.edTm_impsca_7.NTSFormat = "0"
+        Me.edTm_impsca_7.NTSForzaVisZoom = False
+        Me.edTm_impsca_7.NTSOldValue = ""
         Me.edTm_impsca_7.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_7.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_7.Properties.Appearance.Options.UseTextOptions = True
@@ -767,7 +767,7 @@ Partial Class FRMVEDTS1
         Me.lb6.BackColor = System.Drawing.Color.Transparent
         Me.lb6.Location = New System.Drawing.Point(3, 157)
         Me.lb6.Name = "lb6"
-        Me.lb6.SOLNONEXDbField = ""
+        Me.lb6.NTSDbField = ""
         Me.lb6.Size = New System.Drawing.Size(17, 13)
         Me.lb6.TabIndex = 18
         Me.lb6.Text = "6:"
@@ -778,10 +778,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_6.EditValue = "0"
         Me.edTm_impsca_6.Location = New System.Drawing.Point(255, 154)
         Me.edTm_impsca_6.Name = "edTm_impsca_6"
-        Me.edTm_impsca_6.SOLNONEXDbField = ""
-        Me.edTm_impsca_6.SOLNONEXFormat = "0"
-        Me.edTm_impsca_6.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_6.SOLNONEXOldValue = ""
+        Me.edTm_impsca_6.NTSDbField = ""
+        Me.edTm_impsca_6.NTSFormat = "0"
+        Me.edTm_impsca_6.NTSForzaVisZoom = False
+        Me.edTm_impsca_6.NTSOldValue = ""
         Me.edTm_impsca_6.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_6.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_6.Properties.Appearance.Options.UseTextOptions = True
@@ -798,7 +798,7 @@ Partial Class FRMVEDTS1
         Me.lb5.BackColor = System.Drawing.Color.Transparent
         Me.lb5.Location = New System.Drawing.Point(3, 131)
         Me.lb5.Name = "lb5"
-        Me.lb5.SOLNONEXDbField = ""
+        Me.lb5.NTSDbField = ""
         Me.lb5.Size = New System.Drawing.Size(17, 13)
         Me.lb5.TabIndex = 16
         Me.lb5.Text = "5:"
@@ -809,7 +809,7 @@ Partial Class FRMVEDTS1
         Me.lb4.BackColor = System.Drawing.Color.Transparent
         Me.lb4.Location = New System.Drawing.Point(3, 105)
         Me.lb4.Name = "lb4"
-        Me.lb4.SOLNONEXDbField = ""
+        Me.lb4.NTSDbField = ""
         Me.lb4.Size = New System.Drawing.Size(17, 13)
         Me.lb4.TabIndex = 15
         Me.lb4.Text = "4:"
@@ -820,7 +820,7 @@ Partial Class FRMVEDTS1
         Me.lb3.BackColor = System.Drawing.Color.Transparent
         Me.lb3.Location = New System.Drawing.Point(3, 79)
         Me.lb3.Name = "lb3"
-        Me.lb3.SOLNONEXDbField = ""
+        Me.lb3.NTSDbField = ""
         Me.lb3.Size = New System.Drawing.Size(17, 13)
         Me.lb3.TabIndex = 14
         Me.lb3.Text = "3:"
@@ -831,7 +831,7 @@ Partial Class FRMVEDTS1
         Me.lb2.BackColor = System.Drawing.Color.Transparent
         Me.lb2.Location = New System.Drawing.Point(3, 53)
         Me.lb2.Name = "lb2"
-        Me.lb2.SOLNONEXDbField = ""
+        Me.lb2.NTSDbField = ""
         Me.lb2.Size = New System.Drawing.Size(17, 13)
         Me.lb2.TabIndex = 13
         Me.lb2.Text = "2:"
@@ -842,10 +842,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_5.EditValue = "0"
         Me.edTm_impsca_5.Location = New System.Drawing.Point(255, 128)
         Me.edTm_impsca_5.Name = "edTm_impsca_5"
-        Me.edTm_impsca_5.SOLNONEXDbField = ""
-        Me.edTm_impsca_5.SOLNONEXFormat = "0"
-        Me.edTm_impsca_5.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_5.SOLNONEXOldValue = ""
+        Me.edTm_impsca_5.NTSDbField = ""
+        Me.edTm_impsca_5.NTSFormat = "0"
+        Me.edTm_impsca_5.NTSForzaVisZoom = False
+        Me.edTm_impsca_5.NTSOldValue = ""
         Me.edTm_impsca_5.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_5.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_5.Properties.Appearance.Options.UseTextOptions = True
@@ -862,10 +862,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_4.EditValue = "0"
         Me.edTm_impsca_4.Location = New System.Drawing.Point(255, 102)
         Me.edTm_impsca_4.Name = "edTm_impsca_4"
-        Me.edTm_impsca_4.SOLNONEXDbField = ""
-        Me.edTm_impsca_4.SOLNONEXFormat = "0"
-        Me.edTm_impsca_4.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_4.SOLNONEXOldValue = ""
+        Me.edTm_impsca_4.NTSDbField = ""
+        Me.edTm_impsca_4.NTSFormat = "0"
+        Me.edTm_impsca_4.NTSForzaVisZoom = False
+        Me.edTm_impsca_4.NTSOldValue = ""
         Me.edTm_impsca_4.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_4.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_4.Properties.Appearance.Options.UseTextOptions = True
@@ -883,10 +883,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_3.EditValue = "0"
         Me.edTm_impsca_3.Location = New System.Drawing.Point(255, 76)
         Me.edTm_impsca_3.Name = "edTm_impsca_3"
-        Me.edTm_impsca_3.SOLNONEXDbField = ""
-        Me.edTm_impsca_3.SOLNONEXFormat = "0"
-        Me.edTm_impsca_3.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_3.SOLNONEXOldValue = ""
+        Me.edTm_impsca_3.NTSDbField = ""
+        Me.edTm_impsca_3.NTSFormat = "0"
+        Me.edTm_impsca_3.NTSForzaVisZoom = False
+        Me.edTm_impsca_3.NTSOldValue = ""
         Me.edTm_impsca_3.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_3.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_3.Properties.Appearance.Options.UseTextOptions = True
@@ -904,10 +904,10 @@ Partial Class FRMVEDTS1
         Me.edTm_impsca_2.EditValue = "0"
         Me.edTm_impsca_2.Location = New System.Drawing.Point(255, 50)
         Me.edTm_impsca_2.Name = "edTm_impsca_2"
-        Me.edTm_impsca_2.SOLNONEXDbField = ""
-        Me.edTm_impsca_2.SOLNONEXFormat = "0"
-        Me.edTm_impsca_2.SOLNONEXForzaVisZoom = False
-        Me.edTm_impsca_2.SOLNONEXOldValue = ""
+        Me.edTm_impsca_2.NTSDbField = ""
+        Me.edTm_impsca_2.NTSFormat = "0"
+        Me.edTm_impsca_2.NTSForzaVisZoom = False
+        Me.edTm_impsca_2.NTSOldValue = ""
         Me.edTm_impsca_2.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTm_impsca_2.Properties.Appearance.Options.UseBackColor = True
         Me.edTm_impsca_2.Properties.Appearance.Options.UseTextOptions = True

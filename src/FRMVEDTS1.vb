@@ -97,47 +97,47 @@ Partial Public Class FRMVEDTS1
          cbTm_tippaga_8.ValueMember = "cod"
          cbTm_tippaga_8.DisplayMember = "val"
 
-         cbTm_tippaga_8.SOLNONEXSetParam(oApp.Tr(Me, 128686243031712500, "Tipo scadenza 8"))
-         cbTm_tippaga_7.SOLNONEXSetParam(oApp.Tr(Me, 128686243031868750, "Tipo scadenza 7"))
-         cbTm_tippaga_6.SOLNONEXSetParam(oApp.Tr(Me, 128686243032025000, "Tipo scadenza 6"))
-         cbTm_tippaga_5.SOLNONEXSetParam(oApp.Tr(Me, 128686243032181250, "Tipo scadenza 5"))
-         cbTm_tippaga_4.SOLNONEXSetParam(oApp.Tr(Me, 128686243032337500, "Tipo scadenza 4"))
-         cbTm_tippaga_3.SOLNONEXSetParam(oApp.Tr(Me, 128686243032493750, "Tipo scadenza 3"))
-         cbTm_tippaga_2.SOLNONEXSetParam(oApp.Tr(Me, 128686243032650000, "Tipo scadenza 2"))
-         cbTm_tippaga_1.SOLNONEXSetParam(oApp.Tr(Me, 128686243032806250, "Tipo scadenza 1"))
+         cbTm_tippaga_8.NTSSetParam(oApp.Tr(Me, 128686243031712500, "Tipo scadenza 8"))
+         cbTm_tippaga_7.NTSSetParam(oApp.Tr(Me, 128686243031868750, "Tipo scadenza 7"))
+         cbTm_tippaga_6.NTSSetParam(oApp.Tr(Me, 128686243032025000, "Tipo scadenza 6"))
+         cbTm_tippaga_5.NTSSetParam(oApp.Tr(Me, 128686243032181250, "Tipo scadenza 5"))
+         cbTm_tippaga_4.NTSSetParam(oApp.Tr(Me, 128686243032337500, "Tipo scadenza 4"))
+         cbTm_tippaga_3.NTSSetParam(oApp.Tr(Me, 128686243032493750, "Tipo scadenza 3"))
+         cbTm_tippaga_2.NTSSetParam(oApp.Tr(Me, 128686243032650000, "Tipo scadenza 2"))
+         cbTm_tippaga_1.NTSSetParam(oApp.Tr(Me, 128686243032806250, "Tipo scadenza 1"))
 
-         edTm_datsca_8.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243032962500, "Data scadenza 8"), True)
-         edTm_datsca_7.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033118750, "Data scadenza 7"), True)
-         edTm_datsca_6.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033275000, "Data scadenza 6"), True)
-         edTm_datsca_5.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033431250, "Data scadenza 5"), True)
-         edTm_datsca_4.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033587500, "Data scadenza 4"), True)
-         edTm_datsca_3.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033743750, "Data scadenza 3"), True)
-         edTm_datsca_2.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243033900000, "Data scadenza 2"), True)
-         edTm_datsca_1.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034056250, "Data scadenza 1"), True)
-
-
-         edTm_impscav_8.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034212500, "Importo valuta 8"), oApp.FormatImpVal)
-         edTm_impscav_7.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034368750, "Importo valuta 7"), oApp.FormatImpVal)
-         edTm_impscav_6.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034525000, "Importo valuta 6"), oApp.FormatImpVal)
-         edTm_impscav_5.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034681250, "Importo valuta 5"), oApp.FormatImpVal)
-         edTm_impscav_4.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034837500, "Importo valuta 4"), oApp.FormatImpVal)
-         edTm_impscav_3.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243034993750, "Importo valuta 3"), oApp.FormatImpVal)
-         edTm_impscav_2.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243035150000, "Importo valuta 2"), oApp.FormatImpVal)
-         edTm_impscav_1.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243035306250, "Importo valuta 1"), oApp.FormatImpVal)
+         edTm_datsca_8.NTSSetParam(oMenu, oApp.Tr(Me, 128686243032962500, "Data scadenza 8"), True)
+         edTm_datsca_7.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033118750, "Data scadenza 7"), True)
+         edTm_datsca_6.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033275000, "Data scadenza 6"), True)
+         edTm_datsca_5.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033431250, "Data scadenza 5"), True)
+         edTm_datsca_4.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033587500, "Data scadenza 4"), True)
+         edTm_datsca_3.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033743750, "Data scadenza 3"), True)
+         edTm_datsca_2.NTSSetParam(oMenu, oApp.Tr(Me, 128686243033900000, "Data scadenza 2"), True)
+         edTm_datsca_1.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034056250, "Data scadenza 1"), True)
 
 
-         edTm_impsca_8.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243036243750, "Importo 8"), oApp.FormatImporti)
-         edTm_impsca_7.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243036556250, "Importo 7"), oApp.FormatImporti)
-         edTm_impsca_6.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243036868750, "Importo 6"), oApp.FormatImporti)
-         edTm_impsca_5.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243037650000, "Importo 5"), oApp.FormatImporti)
-         edTm_impsca_4.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243037806250, "Importo 4"), oApp.FormatImporti)
-         edTm_impsca_3.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243037962500, "Importo 3"), oApp.FormatImporti)
-         edTm_impsca_2.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243038118750, "Importo 2"), oApp.FormatImporti)
-         edTm_impsca_1.SOLNONEXSetParam(oMenu, oApp.Tr(Me, 128686243038431250, "Importo 1"), oApp.FormatImporti)
+         edTm_impscav_8.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034212500, "Importo valuta 8"), oApp.FormatImpVal)
+         edTm_impscav_7.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034368750, "Importo valuta 7"), oApp.FormatImpVal)
+         edTm_impscav_6.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034525000, "Importo valuta 6"), oApp.FormatImpVal)
+         edTm_impscav_5.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034681250, "Importo valuta 5"), oApp.FormatImpVal)
+         edTm_impscav_4.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034837500, "Importo valuta 4"), oApp.FormatImpVal)
+         edTm_impscav_3.NTSSetParam(oMenu, oApp.Tr(Me, 128686243034993750, "Importo valuta 3"), oApp.FormatImpVal)
+         edTm_impscav_2.NTSSetParam(oMenu, oApp.Tr(Me, 128686243035150000, "Importo valuta 2"), oApp.FormatImpVal)
+         edTm_impscav_1.NTSSetParam(oMenu, oApp.Tr(Me, 128686243035306250, "Importo valuta 1"), oApp.FormatImpVal)
+
+
+         edTm_impsca_8.NTSSetParam(oMenu, oApp.Tr(Me, 128686243036243750, "Importo 8"), oApp.FormatImporti)
+         edTm_impsca_7.NTSSetParam(oMenu, oApp.Tr(Me, 128686243036556250, "Importo 7"), oApp.FormatImporti)
+         edTm_impsca_6.NTSSetParam(oMenu, oApp.Tr(Me, 128686243036868750, "Importo 6"), oApp.FormatImporti)
+         edTm_impsca_5.NTSSetParam(oMenu, oApp.Tr(Me, 128686243037650000, "Importo 5"), oApp.FormatImporti)
+         edTm_impsca_4.NTSSetParam(oMenu, oApp.Tr(Me, 128686243037806250, "Importo 4"), oApp.FormatImporti)
+         edTm_impsca_3.NTSSetParam(oMenu, oApp.Tr(Me, 128686243037962500, "Importo 3"), oApp.FormatImporti)
+         edTm_impsca_2.NTSSetParam(oMenu, oApp.Tr(Me, 128686243038118750, "Importo 2"), oApp.FormatImporti)
+         edTm_impsca_1.NTSSetParam(oMenu, oApp.Tr(Me, 128686243038431250, "Importo 1"), oApp.FormatImporti)
 
 
          ' This runs last, after bindings and parameters are set.
-         SOLNONEXScriptExec("InitControls", Me, Nothing)
+         NTSScriptExec("InitControls", Me, Nothing)
       Catch ex As System.Exception
          Dim strNomeType As String = ""
          strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
@@ -170,19 +170,19 @@ Partial Public Class FRMVEDTS1
          For k = 1 To 8
             ' The type is set before the date and amounts. If this raises SelectedValueChanged,
             ' setStato's defaults are then overwritten by the stored values below.
-            CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), SOLNONEXComboBox).SelectedValue = CLN__STD.NTSCInt(oCleFdin.dttET.Rows(0)("tm_tippaga_" + k.ToString)).ToString
+            CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue = CLN__STD.NTSCInt(oCleFdin.dttET.Rows(0)("tm_tippaga_" + k.ToString)).ToString
 
             ' A null date shows as empty text. setStato may later replace it with Tm_datdoc if the
             ' row has a type.
             If oCleFdin.dttET.Rows(0)("tm_datsca_" + k.ToString).Equals(DBNull.Value) = True Then
-               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = ""
+               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = ""
             Else
-               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = CLN__STD.NTSCDate(oCleFdin.dttET.Rows(0)("tm_datsca_" + k.ToString)).ToShortDateString
+               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = CLN__STD.NTSCDate(oCleFdin.dttET.Rows(0)("tm_datsca_" + k.ToString)).ToShortDateString
             End If
 
-            CType(pnSpese.Controls("edTm_impsca_" + k.ToString), SOLNONEXTextBoxNum).Text = CLN__STD.NTSCDec(oCleFdin.dttET.Rows(0)("tm_impsca_" + k.ToString)).ToString
+            CType(pnSpese.Controls("edTm_impsca_" + k.ToString), NTSTextBoxNum).Text = CLN__STD.NTSCDec(oCleFdin.dttET.Rows(0)("tm_impsca_" + k.ToString)).ToString
 
-            CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Text = CLN__STD.NTSCDec(oCleFdin.dttET.Rows(0)("tm_impscav_" + k.ToString)).ToString
+            CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Text = CLN__STD.NTSCDec(oCleFdin.dttET.Rows(0)("tm_impscav_" + k.ToString)).ToString
 
 
             ' The sums come from the stored columns, not from the text boxes, so they reflect the
@@ -219,14 +219,14 @@ Partial Public Class FRMVEDTS1
             ' The check runs before bstato is updated for row k, so the first row with type 0
             ' passes and only a later row with a type set is rejected. Example: types 3,4,0,0
             ' pass; 3,0,4,0 fail at row 3.
-            If bstato = True And CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), SOLNONEXComboBox).SelectedValue) > 0 Then
+            If bstato = True And CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) > 0 Then
                oApp.MsgBoxErr(oApp.Tr(Me, 128686266267337500, "L'inserimento delle rate deve essere consecutivo."))
                Exit Sub
             End If
 
             ' Code 0 is the "(Nessuno)" entry in InitControls. Any value that NTSCInt turns into 0
             ' counts as no instalment.
-            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), SOLNONEXComboBox).SelectedValue) = 0 Then
+            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) = 0 Then
                bstato = True
             End If
 
@@ -240,10 +240,10 @@ Partial Public Class FRMVEDTS1
          Next
 
          For k = 1 To 8
-            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), SOLNONEXComboBox).SelectedValue) > 0 Then
+            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) > 0 Then
                ' setStato fills an empty date with Tm_datdoc whenever a type is chosen, so this
                ' only triggers if the date was cleared afterwards.
-               If CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = "" Then
+               If CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = "" Then
                   oApp.MsgBoxErr(oApp.Tr(Me, 128686267085306250, "Se il tipo pagamento è diverso da (Nessuno) la data scadenza deve essere indicata"))
                   Exit Sub
                End If
@@ -254,7 +254,7 @@ Partial Public Class FRMVEDTS1
          ' Rows with type 0 have already been forced to "0" by setStato, so they add nothing to
          ' the sum.
          For k = 1 To 8
-            dtotalein = dtotalein + CLN__STD.NTSCDec(CType(pnSpese.Controls("edTm_impsca_" + k.ToString), SOLNONEXTextBoxNum).Text)
+            dtotalein = dtotalein + CLN__STD.NTSCDec(CType(pnSpese.Controls("edTm_impsca_" + k.ToString), NTSTextBoxNum).Text)
          Next
 
          ' The reference total is the sum read at load, so instalments can be redistributed but
@@ -270,7 +270,7 @@ Partial Public Class FRMVEDTS1
          If CLN__STD.NTSCInt(oCleFdin.dttET.Rows(0)("Tm_valuta")) <> 0 Then
             dtotalein = 0
             For k = 1 To 8
-               dtotalein = dtotalein + CLN__STD.NTSCDec(CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Text)
+               dtotalein = dtotalein + CLN__STD.NTSCDec(CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Text)
             Next
 
             ' This uses the same TrovaNdec(0) argument as the domestic check, and the message
@@ -314,36 +314,36 @@ Partial Public Class FRMVEDTS1
       Try
          For k = 1 To 8
             ' Enablement, defaults and clearing of a row depend only on its own payment type.
-            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), SOLNONEXComboBox).SelectedValue) <> 0 Then
-               Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData), False)
+            If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) <> 0 Then
+               Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData), False)
 
-               If CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = "" Then
+               If CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = "" Then
                   ' A new instalment gets the document date as its default due date.
-                  CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = CLN__STD.NTSCDate(oCleFdin.dttET.Rows(0)("Tm_datdoc")).ToShortDateString
+                  CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = CLN__STD.NTSCDate(oCleFdin.dttET.Rows(0)("Tm_datdoc")).ToShortDateString
                End If
 
-               Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_impsca_" + k.ToString), SOLNONEXTextBoxNum), False)
+               Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_impsca_" + k.ToString), NTSTextBoxNum), False)
 
                If CLN__STD.NTSCInt(oCleFdin.dttET.Rows(0)("Tm_valuta")) <> 0 Then
-                  Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum), False)
+                  Me.GctlSetVisEnab(CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum), False)
                Else
                   ' Without a document currency, the foreign amount is locked at zero so it cannot
                   ' leave a stray value.
-                  CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Enabled = False
-                  CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Text = "0"
+                  CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Enabled = False
+                  CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Text = "0"
                End If
 
             Else
                ' A row without a type is emptied and locked, so its stale amounts cannot reach the
                ' totals in cmdOk_Click.
-               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Enabled = False
-               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), SOLNONEXTextBoxData).Text = ""
+               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Enabled = False
+               CType(pnSpese.Controls("edTm_datsca_" + k.ToString), NTSTextBoxData).Text = ""
 
-               CType(pnSpese.Controls("edTm_impsca_" + k.ToString), SOLNONEXTextBoxNum).Enabled = False
-               CType(pnSpese.Controls("edTm_impsca_" + k.ToString), SOLNONEXTextBoxNum).Text = "0"
+               CType(pnSpese.Controls("edTm_impsca_" + k.ToString), NTSTextBoxNum).Enabled = False
+               CType(pnSpese.Controls("edTm_impsca_" + k.ToString), NTSTextBoxNum).Text = "0"
 
-               CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Enabled = False
-               CType(pnSpese.Controls("edTm_impscav_" + k.ToString), SOLNONEXTextBoxNum).Text = "0"
+               CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Enabled = False
+               CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Text = "0"
             End If
 
          Next
@@ -452,7 +452,7 @@ Partial Public Class FRMVEDTS1
 
          ' Until the form has first been activated, changes (including the Text writes in the Load
          ' handler) do not overwrite the stored domestic amount.
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          ' The domestic amount is recalculated from the foreign one and replaces whatever was
          ' typed in edTm_impsca_1.
@@ -468,7 +468,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_2_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_2.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_2.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_2.Text)).ToString
 
@@ -482,7 +482,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_3_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_3.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_3.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_3.Text)).ToString
 
@@ -496,7 +496,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_4_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_4.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_4.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_4.Text)).ToString
 
@@ -510,7 +510,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_5_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_5.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_5.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_5.Text)).ToString
 
@@ -524,7 +524,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_6_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_6.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_6.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_6.Text)).ToString
 
@@ -537,7 +537,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_7_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_7.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_7.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_7.Text)).ToString
 
@@ -551,7 +551,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub edTm_impscav_8_ValidatedAndChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_impscav_8.ValidatedAndChanged
       Try
 
-         If Not SOLNONEXActiveFirstOccured Then Exit Sub
+         If Not NTSActiveFirstOccured Then Exit Sub
 
          edTm_impsca_8.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_8.Text)).ToString
 
