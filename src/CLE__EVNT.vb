@@ -1,0 +1,3 @@
+' Controls shared between windows (Init's SharedControls): nothing is shared in this program.
+Public Class CLE__EVNT
+End Class

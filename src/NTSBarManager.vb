@@ -1,0 +1,5 @@
+' NTSBarManager: the framework's toolbar manager.
+Public Class NTSBarManager
+    Inherits DevExpress.XtraBars.BarManager
+
+End Class

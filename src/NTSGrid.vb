@@ -1,0 +1,5 @@
+' NTSGrid: the framework's grid.
+Public Class NTSGrid
+    Inherits DevExpress.XtraGrid.GridControl
+
+End Class
