@@ -7,14 +7,14 @@
 Public Class CLEVEFDIN
   Inherits CLE__BASN
 
-  Public oApp As CLE__APP
-  Public strDittaCorrente As String = ""
+  Private oApp As CLE__APP
+  Private strDittaCorrente As String = ""
   ' The company database and the window's data set.
-  Public dsDB As DataSet
-  Public dsShared As DataSet
-  ' Header of the open document (dsShared TESTMAG); ELENCODDT the DDTs linked to it.
+  Private dsDB As DataSet
+  Private dsShared As DataSet
+  ' Header of the open document (TESTMAG of the window's data set); dttDDT its ELENCODDT.
   Public dttET As DataTable
-  Public dttDDT As DataTable
+  Private dttDDT As DataTable
   ' The VAT registers (LeggiRegistro): ri_tipo (V sales, A purchases), ri_numreg, ri_descr, ri_anno, ri_ultprot.
   Public dttRegistri As DataTable
 
@@ -35,8 +35,8 @@ Public Class CLEVEFDIN
   Public bModDII As Boolean
   Public bCollega_MG_DI As Boolean
   Public Overridable Property ChiamaPnfa As Boolean
-  ' VAT code of the expenses.
-  Public nCodivaSpese As Integer
+  ' VAT code of the expenses (OPZIONI).
+  Private nCodivaSpese As Integer
 
   ' Coded header fields: column, its description column, its table (CLN_DATA.NomeTabella names).
   Private Shared ReadOnly arrCodificati(,) As String = { _

@@ -1,4 +1,5 @@
-' NTSComboBox: the framework's combo box; NTSDbField names the column its SelectedValue is bound to.
+' NTSComboBox: the framework's combo box; NTSDbField names the column its SelectedValue is bound to,
+' and a choice of the user goes into the bound row.
 ' SelectedValue also takes a value of another type than the list's (the String "2" for an Int32 "cod"):
 ' it selects the row whose value reads the same.
 Public Class NTSComboBox
@@ -30,7 +31,14 @@ Public Class NTSComboBox
     Public Overridable Sub NTSAddBinding(ByVal oSource As BindingSource)
         DataBindings.Clear()
         If NTSDbField = "" Then Return
-        DataBindings.Add(New Binding("SelectedValue", oSource, NTSDbField.Substring(NTSDbField.IndexOf("."c) + 1), True))
+        DataBindings.Add(New Binding("SelectedValue", oSource, NTSDbField.Substring(NTSDbField.IndexOf("."c) + 1), True, DataSourceUpdateMode.Never))
+    End Sub
+
+    Protected Overrides Sub OnSelectionChangeCommitted(ByVal e As EventArgs)
+        MyBase.OnSelectionChangeCommitted(e)
+        For Each oBind As Binding In DataBindings
+            oBind.WriteValue()
+        Next
     End Sub
 
     Public Overridable Sub NTSClearBinding()

@@ -1,4 +1,5 @@
-' NTSMemoBox: the framework's multi-line text box; NTSDbField names the column it shows.
+' NTSMemoBox: the framework's multi-line text box; NTSDbField names the column it shows, and a text
+' changed goes into the bound row when the box is left.
 Public Class NTSMemoBox
     Inherits DevExpress.XtraEditors.MemoEdit
 
@@ -6,6 +7,7 @@ Public Class NTSMemoBox
     Public Overridable Property strNomeCampo As String = ""
 
     Protected oMenu As CLE__MENU
+    Private strOldValue As String = ""
 
     ' nMaxLen 0: nessun limite
     Public Overridable Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strNomeCampo As String, ByVal nMaxLen As Integer)
@@ -17,13 +19,28 @@ Public Class NTSMemoBox
     Public Overridable Sub NTSAddBinding(ByVal oSource As BindingSource)
         DataBindings.Clear()
         If NTSDbField = "" Then Return
-        Dim oBind As New Binding("Text", oSource, NTSDbField.Substring(NTSDbField.IndexOf("."c) + 1), True)
+        Dim oBind As New Binding("Text", oSource, NTSDbField.Substring(NTSDbField.IndexOf("."c) + 1), True, DataSourceUpdateMode.Never)
         oBind.NullValue = ""
         DataBindings.Add(oBind)
     End Sub
 
     Public Overridable Sub NTSClearBinding()
         DataBindings.Clear()
+    End Sub
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        strOldValue = Text
+        MyBase.OnEnter(e)
+    End Sub
+
+    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+        If Text <> strOldValue Then
+            For Each oBind As Binding In DataBindings
+                oBind.WriteValue()
+            Next
+            strOldValue = Text
+        End If
+        MyBase.OnValidating(e)
     End Sub
 
 End Class

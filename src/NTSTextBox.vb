@@ -111,6 +111,8 @@ Public Class NTSTextBox
         If Text <> NTSOldValue Then
             For Each oBind As Binding In DataBindings
                 oBind.WriteValue()
+                ' la riga può aver cambiato anche altre colonne (decodifiche): i controlli le mostrano
+                If TypeOf oBind.DataSource Is BindingSource Then CType(oBind.DataSource, BindingSource).ResetCurrentItem()
             Next
         End If
     End Sub
