@@ -38,4 +38,8 @@ Public Class CLE__APP
     Return MessageBox.Show(strMsg, "SytaVan", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
   End Function
 
+  Public Overridable Function MsgBoxInfoYesNoCancel_DefYes(ByVal strMsg As String) As DialogResult
+    Return MessageBox.Show(strMsg, "SytaVan", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+  End Function
+
 End Class

@@ -38,7 +38,8 @@ Public Module CLN__STD
     Return CDate(oValore)
   End Function
 
-  ' Writes the error to the log and, unless bMostra is False, shows it. Returns the message text.
+  ' Writes the error to the log and, unless bMostra is False, shows it (through the window's
+  ' application when there is one). Returns the message text.
   Public Function GestError(ByVal ex As Exception, ByVal oForm As Object, ByVal strX As String, ByVal strInfo As String, _
                             ByVal strLog As String, Optional ByVal bMostra As Boolean = True) As String
     Dim strMsg As String = ex.Message
@@ -48,7 +49,13 @@ Public Module CLN__STD
     If strLog <> "" Then
       System.IO.File.AppendAllText(strLog, Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & strInfo & " " & strForm & " " & strX & vbCrLf & ex.ToString & vbCrLf)
     End If
-    If bMostra Then MessageBox.Show(strMsg, "SytaVan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    If bMostra Then
+      If TypeOf oForm Is FRM__CHIL AndAlso CType(oForm, FRM__CHIL).oApp IsNot Nothing Then
+        CType(oForm, FRM__CHIL).oApp.MsgBoxErr(strMsg)
+      Else
+        MessageBox.Show(strMsg, "SytaVan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      End If
+    End If
     Return strMsg
   End Function
 

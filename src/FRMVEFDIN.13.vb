@@ -579,6 +579,94 @@ Partial Public Class FRMVEFDIN
         oMenu.ReportImposta(Me)
     End Sub
 
+    Public Overridable Sub tlbFlussoDoc_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbFlussoDoc.ItemClick
+        Dim strParam As String = ""
+        Try
+
+            strParam = "APRI;" & _
+                NTSCStr(cbTipoDoc.SelectedValue).PadLeft(1, " "c) & ";" & _
+                NTSCStr(edAnnoDoc.Text).PadLeft(4, "0"c) & ";" & _
+                NTSCStr(edSerieDoc.Text).PadLeft(1, " "c) & ";" & _
+                NTSCStr(edNumDoc.Text).PadLeft(9, "0"c) & ";" & _
+                NTSCStr(edTm_conto.Text).PadLeft(9, "0"c) & ";" & _
+                NTSCStr(edTm_datdoc.Text).PadLeft(10, " "c) & _
+                ";000000000;0000;0000; ;000000000;0000;4"
+
+            oMenu.RunChild("BS__FLDO", "CLS__FLDO", oApp.Tr(Me, 129451786176573691, "Navigazione Documentale"), DittaCorrente, "", "", Nothing, strParam, True, True)
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+
+    End Sub
+
+    Public Overridable Sub tlbZoomBanche_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbZoomBanche.ItemClick
+        Dim myZoomPar As New CLE__PATB
+        Try
+            ' Prima la banca (ABI), poi la sua filiale (CAB): la testata prende codici e descrizioni
+            NTSZOOM.strIn = edTm_abi.Text
+            NTSZOOM.ZoomStrIn(CLN_DATA.NomeTabella(edTm_abi.NTSTabe), DittaCorrente, myZoomPar)
+            If NTSZOOM.strIn <> edTm_abi.Text Then edTm_abi.NTSTextDB = NTSZOOM.strIn
+            If NTSCInt(edTm_abi.Text) = 0 Then Exit Sub
+            myZoomPar.strDescr = edTm_abi.Text
+            NTSZOOM.strIn = edTm_cab.Text
+            NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, myZoomPar)
+            If NTSZOOM.strIn <> edTm_cab.Text Then edTm_cab.NTSTextDB = NTSZOOM.strIn
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub tlbImportaPVR_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbImportaPVR.ItemClick
+        Dim FrmMsg As FRM__MSG2 = Nothing
+        Dim strPVR As String = ""
+        Try
+            FrmMsg = NTSNewFormModal("FRM__MSG2")
+            FrmMsg.Init(oMenu, Nothing, DittaCorrente, Nothing)
+            FrmMsg.cmdZoom.Visible = False
+            FrmMsg.edMess.ReadOnly = False
+            FrmMsg.Text = oApp.Tr(Me, 130415988402832309, "Riferimento PVR del fornitore")
+            If FrmMsg.ShowDialog() <> DialogResult.OK Then Exit Sub
+            strPVR = FrmMsg.edMess.Text.Replace(" ", "").Trim
+            If strPVR = "" Then Exit Sub
+
+            ' L'ultima cifra e' il controllo (modulo 10 ricorsivo) delle precedenti
+            If Not IsNumeric(strPVR) OrElse strPVR.Length < 2 OrElse calcolaPVRCheck(strPVR.Substring(0, strPVR.Length - 1)) <> strPVR.Substring(strPVR.Length - 1) Then
+                oApp.MsgBoxErr(oApp.Tr(Me, 130415988402832310, "Riferimento PVR |" & strPVR & "| non valido: cifra di controllo errata"))
+                Exit Sub
+            End If
+            edTm_riferim.NTSTextDB = strPVR
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            If Not FrmMsg Is Nothing Then FrmMsg.Dispose()
+        End Try
+    End Sub
+
+    Public Overridable Sub tlbEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEmail.ItemClick
+        Try
+            oMenu.RunChild("SytaVan", "FRMEMAIL", oApp.Tr(Me, 130415988402832311, "Archivio e-mail"), DittaCorrente, "", "", Nothing, ChiaveDocumento(), True, True)
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub tlbOggettiAssociati_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbOggettiAssociati.ItemClick
+        Try
+            oMenu.RunChild("SytaVan", "FRMOGGAS", oApp.Tr(Me, 130415988402832312, "Oggetti associati"), DittaCorrente, "", "", Nothing, ChiaveDocumento(), True, True)
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' La chiave del documento aperto: tipo;anno;serie;numero
+    Public Overridable Function ChiaveDocumento() As String
+        Return NTSCStr(cbTipoDoc.SelectedValue) & ";" & edAnnoDoc.Text & ";" & edSerieDoc.Text & ";" & edNumDoc.Text
+    End Function
+
+
 #End Region
 
 

@@ -262,4 +262,273 @@ LblErr:
         End Try
     End Sub
 
+    '---------------------------------------------------------------------------------------------
+    'Stato della form: 0 nessun documento (si sceglie la chiave), 1 documento aperto
+    '---------------------------------------------------------------------------------------------
+    Public Overridable Sub SetStato(ByVal nStato As Integer, ByVal bForza As Boolean)
+        Try
+            nStatoForm = nStato
+
+            cbTipoDoc.Enabled = (nStato = 0)
+            edAnnoDoc.Enabled = (nStato = 0)
+            edSerieDoc.Enabled = (nStato = 0)
+            edNumDoc.Enabled = (nStato = 0)
+            tsFdin.Visible = (nStato <> 0)
+
+            If nStato = 0 Then
+                ' Nessun documento: la testata non mostra piu' niente
+                NTSFormClearDataBinding(Me)
+                For Each ctrl As Control In pnTestataClforn.Controls
+                    If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                Next
+                pnTestataClforn.Enabled = False
+                SetUnboundFiled(0)
+                For Each tlbItem As NTSBarButtonItem In New NTSBarButtonItem() {tlbSalva, tlbCancella, tlbRipristina, tlbStampa, tlbStampaVideo, tlbStampaPdf, tlbFlussoDoc, tlbEmail, tlbOggettiAssociati}
+                    tlbItem.Enabled = False
+                Next
+                tlbImportaPVR.Enabled = False
+                tlbZoomBanche.Enabled = False
+                GctlSetVisEnab(tlbNuovo, False)
+                GctlSetVisEnab(tlbApri, False)
+                GctlSetVisEnab(tlbZoom, False)
+            Else
+                pnTestataClforn.Enabled = True
+                For Each tlbItem As NTSBarButtonItem In New NTSBarButtonItem() {tlbSalva, tlbCancella, tlbRipristina, tlbStampa, tlbStampaVideo, tlbStampaPdf, tlbFlussoDoc, tlbEmail, tlbOggettiAssociati}
+                    GctlSetVisEnab(tlbItem, False)
+                Next
+                edTm_conto_ValidatedAndChanged(edTm_conto, Nothing)
+            End If
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    '---------------------------------------------------------------------------------------------
+    'Salvataggio: nChiedi diverso da 0 (-1) chiede conferma, bChiusura quando la form si chiude.
+    'Falso se l'utente annulla o il salvataggio non riesce.
+    '---------------------------------------------------------------------------------------------
+    Public Overridable Function Salva(ByVal nChiedi As Integer, ByVal bChiusura As Boolean) As Boolean
+        Dim dlgRes As DialogResult = DialogResult.Yes
+        Try
+            If nStatoForm = 0 Then Return True
+            ValidaLastControl()
+            If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
+
+            If nChiedi <> 0 Then
+                dlgRes = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
+            End If
+            Select Case dlgRes
+                Case DialogResult.Cancel
+                    Return False
+                Case DialogResult.No
+                    ' Le modifiche vengono abbandonate
+                    oCleFdin.bHasChanges = False
+                    oCleFdin.bNew = False
+                    If Not bChiusura Then SetStato(0, False)
+                    Return True
+            End Select
+
+            Me.Cursor = Cursors.WaitCursor
+            ' In chiusura il documento salvato non viene riaperto
+            bInLoadDoc = bChiusura
+            If Not oCleFdin.SalvaDocumento("S") Then Return False
+            Return True
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            Return False
+        Finally
+            bInLoadDoc = False
+            Me.Cursor = Cursors.Default
+        End Try
+    End Function
+
+    '---------------------------------------------------------------------------------------------
+    'Abbandona le modifiche (dopo conferma, se ce ne sono) e torna a nessun documento
+    '---------------------------------------------------------------------------------------------
+    Public Overridable Function RipristinaDocumento() As Boolean
+        Try
+            If nStatoForm = 0 Then Return True
+            ValidaLastControl()
+            If oCleFdin.bHasChanges Or oCleFdin.bNew Then
+                If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832303, "Abbandonare le modifiche al documento?")) = DialogResult.No Then Return False
+            End If
+            oCleFdin.bHasChanges = False
+            oCleFdin.bNew = False
+            SetStato(0, False)
+            Return True
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            Return False
+        End Try
+    End Function
+
+    ' Azzera i campi non legati a colonne: i totali e il totale quantita'
+    Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
+        For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
+            edTot.Text = nValore.ToString
+        Next
+    End Sub
+
+    ' Importi in valuta e cambio modificabili solo per un documento in valuta estera
+    Public Overridable Sub SettaCampiValuta()
+        Try
+            For Each edVal As NTSTextBoxNum In New NTSTextBoxNum() {edTm_cambio, edTm_speaccv, edTm_speimbv, edTm_pagatov, edTm_abbuonov}
+                If NTSCInt(edTm_valuta.Text) <> 0 Then
+                    GctlSetVisEnab(edVal, False)
+                Else
+                    edVal.Enabled = False
+                End If
+            Next
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' Fattura ricevuta nuova: registro IVA acquisti dell'anno e protocollo successivo
+    Public Overridable Sub InizProtocollo()
+        Try
+            If cbTipoDoc.SelectedValue <> "K" And cbTipoDoc.SelectedValue <> "(" Then Exit Sub
+            For Each dtrReg As DataRow In oCleFdin.dttRegistri.Rows
+                If NTSCStr(dtrReg("ri_tipo")) = "A" And NTSCInt(dtrReg("ri_anno")) = NTSCInt(edAnnoDoc.Text) Then
+                    edTm_nregiva.NTSTextDB = NTSCStr(dtrReg("ri_numreg"))
+                    edTm_numprot.NTSTextDB = (NTSCInt(dtrReg("ri_ultprot")) + 1).ToString
+                    Exit For
+                End If
+            Next
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' Apre nella form il documento indicato
+    Public Overridable Sub ApriDoc(ByVal strTipork As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumdoc As Integer)
+        SetStato(0, False)
+        cbTipoDoc.SelectedValue = strTipork
+        edAnnoDoc.Text = nAnno.ToString
+        edSerieDoc.Text = strSerie
+        edNumDoc.Text = lNumdoc.ToString
+        tlbApri_ItemClick(tlbApri, Nothing)
+    End Sub
+
+
+    '---------------------------------------------------------------------------------------------
+    'Pulsanti della scheda
+    '---------------------------------------------------------------------------------------------
+    Public Overridable Sub cmdModifScad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdModifScad.Click
+        Dim frmScad As FRMVEDTS1 = Nothing
+        Try
+            ValidaLastControl()
+            frmScad = NTSNewFormModal("FRMVEDTS1")
+            If Not frmScad.Init(oMenu, Nothing, DittaCorrente) Then Exit Sub
+            frmScad.oCleFdin = oCleFdin
+            frmScad.ShowDialog()
+            If Not frmScad.bOk Then Exit Sub
+
+            ' Le rate tornano in testata e vengono salvate con il documento
+            For k As Integer = 1 To 8
+                With oCleFdin.dttET.Rows(0)
+                    .Item("tm_tippaga_" & k) = NTSCInt(CType(frmScad.pnSpese.Controls("cbTm_tippaga_" & k), NTSComboBox).SelectedValue)
+                    If CType(frmScad.pnSpese.Controls("edTm_datsca_" & k), NTSTextBoxData).Text = "" Then
+                        .Item("tm_datsca_" & k) = DBNull.Value
+                    Else
+                        .Item("tm_datsca_" & k) = NTSCDate(CType(frmScad.pnSpese.Controls("edTm_datsca_" & k), NTSTextBoxData).Text)
+                    End If
+                    .Item("tm_impsca_" & k) = NTSCDec(CType(frmScad.pnSpese.Controls("edTm_impsca_" & k), NTSTextBoxNum).Text)
+                    .Item("tm_impscav_" & k) = NTSCDec(CType(frmScad.pnSpese.Controls("edTm_impscav_" & k), NTSTextBoxNum).Text)
+                End With
+            Next
+            oCleFdin.bHasChanges = True
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            If Not frmScad Is Nothing Then frmScad.Dispose()
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdCastelletti_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCastelletti.Click
+        Dim FrmMsg As FRM__MSG2 = Nothing
+        Dim strMess As String = ""
+        Try
+            ValidaLastControl()
+            For Each dtrIva As DataRow In oCleFdin.CalcolaCastelletti.Rows
+                strMess = strMess & NTSCStr(dtrIva("codiva")).PadLeft(3) & " " & NTSCStr(dtrIva("descr")).PadRight(25) & _
+                          oApp.Tr(Me, 130415988402832304, " Imponibile ") & Format(dtrIva("imponibile"), oApp.FormatImporti).PadLeft(13) & _
+                          oApp.Tr(Me, 130415988402832305, "  Imposta ") & Format(dtrIva("imposta"), oApp.FormatImporti).PadLeft(13) & vbCrLf
+            Next
+            FrmMsg = NTSNewFormModal("FRM__MSG2")
+            FrmMsg.Init(oMenu, Nothing, DittaCorrente, Nothing)
+            FrmMsg.cmdZoom.Visible = False
+            FrmMsg.cmdAnnulla.Visible = False
+            FrmMsg.edMess.Text = strMess
+            FrmMsg.Text = oApp.Tr(Me, 130415988402832306, "Castelletti IVA")
+            FrmMsg.ShowDialog()
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            If Not FrmMsg Is Nothing Then FrmMsg.Dispose()
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTAdd.Click
+        Dim myZoomPar As New CLE__PATB
+        Try
+            ValidaLastControl()
+            ' Elenco dei DDT del conto non ancora fatturati
+            myZoomPar.lContoCF = oCleFdin.lContoCF
+            myZoomPar.strTipo = IIf(oCleFdin.IsDocumentoEmesso(cbTipoDoc.SelectedValue), "B", "M")
+            NTSZOOM.strIn = ""
+            NTSZOOM.ZoomStrIn("ZOOMDDT", DittaCorrente, myZoomPar)
+            If NTSZOOM.strIn = "" Then Exit Sub
+            If Not oCleFdin.CollegaDDT(myZoomPar.strTipo, myZoomPar.nAnno, myZoomPar.strAlfpar, myZoomPar.lNumpar) Then Exit Sub
+            Me.edTotQuant.Text = "0"
+            BloccaSbloccaControlli()
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTDel.Click
+        Dim dtrDDT As DataRow
+        Try
+            dtrDDT = grvDDT.GetFocusedDataRow
+            If dtrDDT Is Nothing Then Exit Sub
+            If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832307, "Togliere dalla fattura il DDT |" & NTSCStr(dtrDDT("tm_numdoc")) & "|?")) = DialogResult.No Then Exit Sub
+            If Not oCleFdin.ScollegaDDT(NTSCStr(dtrDDT("tm_tipork")), NTSCInt(dtrDDT("tm_anno")), NTSCStr(dtrDDT("tm_serie")), NTSCInt(dtrDDT("tm_numdoc"))) Then Exit Sub
+            Me.edTotQuant.Text = "0"
+            BloccaSbloccaControlli()
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTMod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTMod.Click
+        Dim dtrDDT As DataRow
+        Try
+            dtrDDT = grvDDT.GetFocusedDataRow
+            If dtrDDT Is Nothing Then Exit Sub
+            oMenu.RunChild("SytaVan", "FRMVEDDT", oApp.Tr(Me, 130415988402832308, "Documenti di trasporto"), DittaCorrente, "", "", Nothing, _
+                           "APRI;" & NTSCStr(dtrDDT("tm_tipork")) & ";" & NTSCStr(dtrDDT("tm_anno")) & ";" & NTSCStr(dtrDDT("tm_serie")) & ";" & NTSCStr(dtrDDT("tm_numdoc")), True, True)
+
+        Catch ex As Exception
+            Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' Nelle note Invio va a capo invece di passare al campo successivo
+    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
+        Me.KeyPreview = False
+    End Sub
+
+    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
+        Me.KeyPreview = True
+    End Sub
+
+
 End Class

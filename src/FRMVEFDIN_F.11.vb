@@ -634,4 +634,160 @@ Partial Public Class FRMVEFDIN_F
 
     End Sub
 
+    '---------------------------------------------------------------------------------------------
+    'Pulsanti della scheda
+    '---------------------------------------------------------------------------------------------
+    Public Overridable Sub cmdModifScad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdModifScad.Click
+        Dim frmScad As FRMVEDTS1 = Nothing
+        Try
+            ValidaLastControl()
+            frmScad = NTSNewFormModal("FRMVEDTS1")
+            If Not frmScad.Init(oMenu, Nothing, DittaCorrente) Then Exit Sub
+            frmScad.oCleFdin = oCleFdin
+            frmScad.ShowDialog()
+            If Not frmScad.bOk Then Exit Sub
+
+            ' Le rate tornano in testata e vengono salvate con il documento
+            For k As Integer = 1 To 8
+                With oCleFdin.dttET.Rows(0)
+                    .Item("tm_tippaga_" & k) = NTSCInt(CType(frmScad.pnSpese.Controls("cbTm_tippaga_" & k), NTSComboBox).SelectedValue)
+                    If CType(frmScad.pnSpese.Controls("edTm_datsca_" & k), NTSTextBoxData).Text = "" Then
+                        .Item("tm_datsca_" & k) = DBNull.Value
+                    Else
+                        .Item("tm_datsca_" & k) = NTSCDate(CType(frmScad.pnSpese.Controls("edTm_datsca_" & k), NTSTextBoxData).Text)
+                    End If
+                    .Item("tm_impsca_" & k) = NTSCDec(CType(frmScad.pnSpese.Controls("edTm_impsca_" & k), NTSTextBoxNum).Text)
+                    .Item("tm_impscav_" & k) = NTSCDec(CType(frmScad.pnSpese.Controls("edTm_impscav_" & k), NTSTextBoxNum).Text)
+                End With
+            Next
+            oCleFdin.bHasChanges = True
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            If Not frmScad Is Nothing Then frmScad.Dispose()
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdCastelletti_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCastelletti.Click
+        Dim FrmMsg As FRM__MSG2 = Nothing
+        Dim strMess As String = ""
+        Try
+            ValidaLastControl()
+            For Each dtrIva As DataRow In oCleFdin.CalcolaCastelletti.Rows
+                strMess = strMess & NTSCStr(dtrIva("codiva")).PadLeft(3) & " " & NTSCStr(dtrIva("descr")).PadRight(25) & _
+                          oApp.Tr(Me, 130415988402832304, " Imponibile ") & Format(dtrIva("imponibile"), oApp.FormatImporti).PadLeft(13) & _
+                          oApp.Tr(Me, 130415988402832305, "  Imposta ") & Format(dtrIva("imposta"), oApp.FormatImporti).PadLeft(13) & vbCrLf
+            Next
+            FrmMsg = NTSNewFormModal("FRM__MSG2")
+            FrmMsg.Init(oMenu, Nothing, DittaCorrente, Nothing)
+            FrmMsg.cmdZoom.Visible = False
+            FrmMsg.cmdAnnulla.Visible = False
+            FrmMsg.edMess.Text = strMess
+            FrmMsg.Text = oApp.Tr(Me, 130415988402832306, "Castelletti IVA")
+            FrmMsg.ShowDialog()
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            If Not FrmMsg Is Nothing Then FrmMsg.Dispose()
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTAdd.Click
+        Dim myZoomPar As New CLE__PATB
+        Try
+            ValidaLastControl()
+            ' Elenco dei DDT del conto non ancora fatturati
+            myZoomPar.lContoCF = oCleFdin.lContoCF
+            myZoomPar.strTipo = IIf(oCleFdin.IsDocumentoEmesso(cbTipoDoc.SelectedValue), "B", "M")
+            NTSZOOM.strIn = ""
+            NTSZOOM.ZoomStrIn("ZOOMDDT", DittaCorrente, myZoomPar)
+            If NTSZOOM.strIn = "" Then Exit Sub
+            If Not oCleFdin.CollegaDDT(myZoomPar.strTipo, myZoomPar.nAnno, myZoomPar.strAlfpar, myZoomPar.lNumpar) Then Exit Sub
+            Me.edTotQuant.Text = "0"
+            BloccaSbloccaControlli()
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTDel.Click
+        Dim dtrDDT As DataRow
+        Try
+            dtrDDT = grvDDT.GetFocusedDataRow
+            If dtrDDT Is Nothing Then Exit Sub
+            If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832307, "Togliere dalla fattura il DDT |" & NTSCStr(dtrDDT("tm_numdoc")) & "|?")) = DialogResult.No Then Exit Sub
+            If Not oCleFdin.ScollegaDDT(NTSCStr(dtrDDT("tm_tipork")), NTSCInt(dtrDDT("tm_anno")), NTSCStr(dtrDDT("tm_serie")), NTSCInt(dtrDDT("tm_numdoc"))) Then Exit Sub
+            Me.edTotQuant.Text = "0"
+            BloccaSbloccaControlli()
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub cmdDDTMod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDDTMod.Click
+        Dim dtrDDT As DataRow
+        Try
+            dtrDDT = grvDDT.GetFocusedDataRow
+            If dtrDDT Is Nothing Then Exit Sub
+            oMenu.RunChild("SytaVan", "FRMVEDDT", oApp.Tr(Me, 130415988402832308, "Documenti di trasporto"), DittaCorrente, "", "", Nothing, _
+                           "APRI;" & NTSCStr(dtrDDT("tm_tipork")) & ";" & NTSCStr(dtrDDT("tm_anno")) & ";" & NTSCStr(dtrDDT("tm_serie")) & ";" & NTSCStr(dtrDDT("tm_numdoc")), True, True)
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' Nelle note Invio va a capo invece di passare al campo successivo
+    Public Overridable Sub edTm_alfpar_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_alfpar.Validated
+
+        Dim cValue As String
+        cValue = ""
+        Try
+
+            ' The series code is shortened to its maximum length. Text is reassigned only when the
+            ' value changed.
+            cValue = TestSerieMaxLen(edTm_alfpar.Text, False)
+            If cValue <> edTm_alfpar.Text Then
+                edTm_alfpar.Text = cValue
+            End If
+
+            Exit Sub
+        Catch exc As Exception
+            CLN__STD.GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub edTm_alfpro_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_alfpro.Validated
+
+        Dim cValue As String
+        cValue = ""
+        Try
+
+            ' This is the same length limit as for edTm_alfpar.
+            cValue = TestSerieMaxLen(edTm_alfpro.Text, False)
+            If cValue <> edTm_alfpro.Text Then
+                edTm_alfpro.Text = cValue
+            End If
+
+            Exit Sub
+        Catch exc As Exception
+            CLN__STD.GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Nelle note Invio va a capo invece di passare al campo successivo
+    ''' </summary>
+    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
+        Me.KeyPreview = False
+    End Sub
+
+    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
+        Me.KeyPreview = True
+    End Sub
+
 End Class

@@ -620,4 +620,332 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
 
+    ''' <summary>
+    ''' Stato della form: NonEditabile nessun documento (si sceglie la chiave), Editabile documento aperto
+    ''' </summary>
+    Public Overridable Sub SetStato(ByVal nStato As STATO_DATA, Optional ByVal bForza As Boolean = False)
+        Try
+            Me.cbTipoDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            Me.edAnnoDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            Me.edSerieDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            Me.edNumDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            Me.tsFdin.Visible = (nStato = STATO_DATA.Editabile)
+
+            If nStato = STATO_DATA.NonEditabile Then
+                ' Nessun documento: la testata non mostra piu' niente
+                NTSFormClearDataBinding(Me)
+                For Each ctrl As Control In Me.pnTestataClforn.Controls
+                    If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                Next
+                Me.pnTestataClforn.Enabled = False
+                SetUnboundFiled(0)
+                For Each tlbItem As NTSBarButtonItem In New NTSBarButtonItem() {tlbSalva, tlbCancella, tlbRipristina, tlbStampa, tlbStampaVideo, tlbStampaPdf, tlbFlussoDoc}
+                    tlbItem.Enabled = False
+                Next
+                GctlSetVisEnab(Me.tlbNuovo, False)
+                GctlSetVisEnab(Me.tlbApri, False)
+                GctlSetVisEnab(Me.tlbZoom, False)
+            Else
+                Me.pnTestataClforn.Enabled = True
+                For Each tlbItem As NTSBarButtonItem In New NTSBarButtonItem() {tlbSalva, tlbCancella, tlbRipristina, tlbStampa, tlbStampaVideo, tlbStampaPdf, tlbFlussoDoc}
+                    GctlSetVisEnab(tlbItem, False)
+                Next
+                edTm_conto_ValidatedAndChanged(Me.edTm_conto, Nothing)
+            End If
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Salvataggio del documento: nChiedi diverso da 0 chiede conferma, bChiusura quando la form si chiude.
+    ''' Restituisce False se l'utente annulla o il salvataggio non riesce.
+    ''' </summary>
+    Public Overridable Function Salva(Optional ByVal nChiedi As Integer = -1, Optional ByVal bChiusura As Boolean = False) As Boolean
+        Dim Risposta As DialogResult = DialogResult.Yes
+        Try
+            If Not Me.tsFdin.Visible Then Return True
+            ValidaLastControl()
+            If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
+
+            If nChiedi <> 0 Then
+                Risposta = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
+            End If
+            Select Case Risposta
+                Case DialogResult.Cancel
+                    Return False
+                Case DialogResult.No
+                    ' Le modifiche vengono abbandonate
+                    oCleFdin.bHasChanges = False
+                    oCleFdin.bNew = False
+                    If Not bChiusura Then SetStato(STATO_DATA.NonEditabile)
+                    Return True
+            End Select
+
+            Cursor = Cursors.WaitCursor
+            ' In chiusura il documento salvato non viene riaperto
+            Me.bInLoadDoc = bChiusura
+            Return oCleFdin.SalvaDocumento("S")
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            Return False
+        Finally
+            Me.bInLoadDoc = False
+            Cursor = Cursors.Default
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Abbandona le modifiche (dopo conferma, se ce ne sono) e torna a nessun documento
+    ''' </summary>
+    Public Overridable Function RipristinaDocumento() As Boolean
+        Try
+            If Not Me.tsFdin.Visible Then Return True
+            ValidaLastControl()
+            If oCleFdin.bHasChanges Or oCleFdin.bNew Then
+                If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832303, "Abbandonare le modifiche al documento?")) = DialogResult.No Then Return False
+            End If
+            oCleFdin.bHasChanges = False
+            oCleFdin.bNew = False
+            SetStato(STATO_DATA.NonEditabile)
+            Return True
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Il documento puo' essere modificato o cancellato: e' aperto e l'entity non lo blocca
+    ''' </summary>
+    Public Overridable Function OperazioneConsentita() As Boolean
+        Return Me.tsFdin.Visible And Not oCleFdin.bDocNonModificabile
+    End Function
+
+    ''' <summary>
+    ''' Azzera i campi non legati a colonne: i totali e il totale quantita'
+    ''' </summary>
+    Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
+        For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
+            edTot.Text = nValore.ToString
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Importi in valuta e cambio modificabili solo per un documento in valuta estera
+    ''' </summary>
+    Public Overridable Sub SettaCampiValuta()
+        Try
+            For Each edVal As NTSTextBoxNum In New NTSTextBoxNum() {edTm_cambio, edTm_speaccv, edTm_speimbv, edTm_pagatov, edTm_abbuonov}
+                If NTSCInt(Me.edTm_valuta.Text) <> 0 Then
+                    GctlSetVisEnab(edVal, False)
+                Else
+                    edVal.Enabled = False
+                End If
+            Next
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fattura ricevuta nuova: registro IVA acquisti dell'anno e protocollo successivo
+    ''' </summary>
+    Public Overridable Sub InizProtocollo()
+        Try
+            If cbTipoDoc.SelectedValue <> "K" And cbTipoDoc.SelectedValue <> "(" Then Exit Sub
+            For Each dtrReg As DataRow In oCleFdin.dttRegistri.Rows
+                If NTSCStr(dtrReg("ri_tipo")) = "A" And NTSCInt(dtrReg("ri_anno")) = NTSCInt(Me.edAnnoDoc.Text) Then
+                    Me.edTm_nregiva.NTSTextDB = NTSCStr(dtrReg("ri_numreg"))
+                    Me.edTm_numprot.NTSTextDB = (NTSCInt(dtrReg("ri_ultprot")) + 1).ToString
+                    Exit For
+                End If
+            Next
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Apre nella form il documento indicato
+    ''' </summary>
+    Public Overridable Sub ApriDoc(ByVal strTipork As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumdoc As Integer)
+        SetStato(STATO_DATA.NonEditabile)
+        Me.cbTipoDoc.SelectedValue = strTipork
+        Me.edAnnoDoc.Text = nAnno.ToString
+        Me.edSerieDoc.Text = strSerie
+        Me.edNumDoc.Text = lNumdoc.ToString
+        tlbApri_ItemClick(Me.tlbApri, Nothing)
+    End Sub
+
+
+    ''' <summary>
+    ''' Stampa del documento
+    ''' </summary>
+    Overridable Sub Stampa(ByVal nDestin As Integer)
+        Dim rc As Integer = 0
+        Dim nRetPE As Object
+        Dim nNumTab As Integer
+        Dim cFuncPE As String = ""
+        Dim cCaption As String = "Reports1"
+        Dim cProgrammaRpt As String = "BSVEFATD.rpt"
+        Dim cSelezioneRp As String = ""
+
+        Try
+
+            ' A non-zero tm_valuta takes precedence over tm_scorpo for both the caption and the
+            ' report file.
+            If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) <> 0 Then
+                cCaption = "Reports3"
+            ElseIf dsFdin.Tables("TESTMAG").Rows(0).Item("tm_scorpo").ToString = "S" Then
+                cCaption = "Reports2"
+            Else
+                cCaption = "Reports1"
+            End If
+
+            ' Only these document types can be printed. Any other type shows a message and returns
+            ' without printing.
+            Select Case dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString
+                Case "D", "K", "£", "("
+                    If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) <> 0 Then
+                        cProgrammaRpt = "BSVEFADV.RPT"
+                    ElseIf dsFdin.Tables("TESTMAG").Rows(0).Item("tm_scorpo").ToString = "S" Then
+                        cProgrammaRpt = "BSVEFADC.RPT"
+                    Else
+                        cProgrammaRpt = "BSVEFATD.RPT"
+                    End If
+                Case "P"
+                    If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) <> 0 Then
+                        cProgrammaRpt = "BSVEFRDV.RPT"
+                    ElseIf dsFdin.Tables("TESTMAG").Rows(0).Item("tm_scorpo").ToString = "S" Then
+                        cProgrammaRpt = "BSVEFRDC.RPT"
+                    Else
+                        cProgrammaRpt = "BSVEFRFD.RPT"
+                    End If
+                Case Else
+                    oApp.MsgBoxErr(oApp.Tr(Me, 128727080808437500, "Tipo documento |" & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString & "| non consentito."))
+                    Return
+            End Select
+
+            Dim cValNumDoc As String
+            cValNumDoc = ""
+
+            ' Only type "D" gets a payment-slip reference, and only when PVR handling is on. The
+            ' number is the 6-digit customer number, led by a 2-digit currency code and followed
+            ' by a check digit.
+            If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
+                If oCleFdin.bGestPVR Then
+
+                    cValNumDoc = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
+
+                    ' Left-pads with zeros to 6 digits, e.g. "1234" becomes "001234". Longer
+                    ' values are left as they are, because the loop does not run.
+                    For i As Integer = 1 To 6 - Len(cValNumDoc)
+                        cValNumDoc = "0" & cValNumDoc
+                    Next
+
+                    ' A zero tm_valuta gives "03" when the program currency is EUR and "01"
+                    ' otherwise. A non-zero tm_valuta swaps them. For example, "001234" with zero
+                    ' tm_valuta under EUR becomes "03001234".
+                    If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) = 0 Then
+                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "03", "01").ToString & cValNumDoc
+                    Else
+                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "01", "03").ToString & cValNumDoc
+                    End If
+
+                    ' The check digit is computed over the full 8-character prefix, so it must be
+                    ' appended after the currency code.
+                    cValNumDoc = cValNumDoc & calcolaPVRCheck(cValNumDoc)
+
+                End If
+            End If
+
+            ' The selection formula takes every key from row 0 of TESTMAG. Lines whose mm_stasino
+            ' is 'N' or 'B' are left off the print.
+            cSelezioneRp = "{testmag.codditt} = '" & oApp.Ditta & "' And " & _
+                           "{testmag.tm_anno} = " & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_anno").ToString & " AND " & _
+                           "{testmag.tm_numdoc} = " & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_numdoc").ToString & " AND " & _
+                           "{testmag.tm_serie} = '" & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_serie").ToString & "' AND " & _
+                           "{testmag.tm_tipork} = '" & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString & "' AND " & _
+                           "{movmag.mm_stasino} <> 'N' AND {movmag.mm_stasino} <> 'B'"
+
+            ' This adds the magazine match between KEYMAG and MOVMAG only when bUsaKeyMag is set.
+            If oCleFdin.bUsaKeyMag Then cSelezioneRp = cSelezioneRp & " AND {KEYMAG.km_magaz} = {MOVMAG.mm_magaz}"
+
+            nRetPE = oMenu.ReportPEInit(oApp.Ditta, Me, "BSVEFDIN", cCaption, dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString, 0, nDestin, cProgrammaRpt, False, "Stampa Fattura differita", False)
+
+            ' When the print setup returns Nothing, nothing is printed.
+            If nRetPE Is Nothing Then Exit Sub
+
+            ' Each column from index 1 describes one report. Row 0 holds the print-engine handle,
+            ' row 2 the selection template, rows 3-12 formula names, and rows 13-22 the matching
+            ' formula texts.
+            For i As Integer = 1 To UBound(nRetPE, 2)
+
+                If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
+                    ' For "D" the formula is always set, and it holds an empty string when PVR
+                    ' handling is off.
+                    rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), "NUMCLIPVR", "'" & cValNumDoc & "'")
+                End If
+
+                rc = oMenu.PESetSelectionFormula(NTSCInt(nRetPE(0, i)), CrpeResolveFormula(Me, nRetPE(2, i), cSelezioneRp))
+                For nNumTab = 3 To 12
+                    If Trim(nRetPE(nNumTab, i)) <> "" Then
+                        rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), nRetPE(nNumTab, i), CrpeResolveFormula(Me, nRetPE(nNumTab + 10, i), ""))
+                    End If
+                Next
+                rc = oMenu.ReportPEVai(NTSCInt(nRetPE(0, i)))
+            Next
+
+            Exit Sub
+
+        Catch ex As Exception
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+
+
+    End Sub
+
+    Public Overridable Function BloccaSbloccaControlli() As Boolean
+        Try
+            '---------------------------------------------------------------------------------------
+            'Se richiesta nuova rg non effetto nessun controllo
+            '---------------------------------------------------------------------------------------
+            If Not Me.tsFdin.Visible Then
+                Return True
+            End If
+
+            '---------------------------------------------------------------------------------------
+            ' Blocco / sblocco i controlli in funzione dei dati caricati dalla query principale
+            '---------------------------------------------------------------------------------------
+            If dsFdin.Tables("ELENCODDT").Rows.Count = 0 Then
+                TabPage1.Enable = False
+                TabPage3.Enable = False
+                TabPage4.Enable = False
+                edTm_coddest.Enabled = False
+                cmdDDTMod.Enabled = False
+                cmdDDTDel.Enabled = False
+                GctlSetVisEnab(edTm_conto, False)
+                ckTm_flscdb.Checked = False
+            Else
+                TabPage1.Enable = True
+                TabPage3.Enable = True
+                TabPage4.Enable = True
+                GctlSetVisEnab(edTm_coddest, False)
+                GctlSetVisEnab(cmdDDTMod, False)
+                GctlSetVisEnab(cmdDDTDel, False)
+                edTm_conto.Enabled = False
+                tsFdin.Enabled = True
+            End If
+
+            Return True
+        Catch exc As Exception
+            ' On error the function returns False.
+            CLN__STD.GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Function
+
 End Class

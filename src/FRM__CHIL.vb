@@ -55,7 +55,7 @@ Public Class FRM__CHIL
       oApp.MsgBoxInfo(oApp.Tr(Me, 0, "Guida: |" & Me.Text & "|"))
     ElseIf e.KeyCode = Keys.Enter AndAlso e.Modifiers = Keys.None Then
       Dim ctl As Control = NTSControlloAttivo()
-      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase OrElse (TypeOf ctl Is TextBoxBase AndAlso CType(ctl, TextBoxBase).Multiline))
+      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase)
     End If
   End Sub
 

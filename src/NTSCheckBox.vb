@@ -39,9 +39,8 @@ Public Class NTSCheckBox
     End Sub
 
     Public Overridable Sub NTSAddBinding(ByVal oSource As BindingSource)
-        ' il testo nascosto non sta in nessun contenitore: prende il contesto del check box e un handle
+        ' il testo nascosto non sta in nessun contenitore: prende il contesto del check box
         oText.BindingContext = BindingContext
-        oText.CreateControl()
         oText.NTSAddBinding(oSource)
     End Sub
 

@@ -38,6 +38,8 @@ Public Class NTSComboBox
         MyBase.OnSelectionChangeCommitted(e)
         For Each oBind As Binding In DataBindings
             oBind.WriteValue()
+            ' la riga può aver cambiato anche altre colonne: tutti i controlli legati le mostrano
+            If TypeOf oBind.BindingManagerBase Is CurrencyManager Then CType(oBind.BindingManagerBase, CurrencyManager).Refresh()
         Next
     End Sub
 

@@ -44,6 +44,9 @@ Public Class NTSTextBox
     Public Overridable Sub NTSAddBinding(ByVal oSource As BindingSource)
         DataBindings.Clear()
         If NTSDbField = "" Then Return
+        ' Mono attiva un binding solo su un controllo con handle: così NTSTextDB arriva alla riga anche
+        ' prima che la pagina del controllo sia mostrata
+        If Not IsHandleCreated Then CreateHandle()
         Dim oBind As New Binding("Text", oSource, NTSDbField.Substring(NTSDbField.IndexOf("."c) + 1), True, DataSourceUpdateMode.Never)
         AddHandler oBind.Format, AddressOf BindingFormat
         AddHandler oBind.Parse, AddressOf BindingParse
@@ -111,8 +114,8 @@ Public Class NTSTextBox
         If Text <> NTSOldValue Then
             For Each oBind As Binding In DataBindings
                 oBind.WriteValue()
-                ' la riga può aver cambiato anche altre colonne (decodifiche): i controlli le mostrano
-                If TypeOf oBind.DataSource Is BindingSource Then CType(oBind.DataSource, BindingSource).ResetCurrentItem()
+                ' la riga può aver cambiato anche altre colonne (decodifiche): tutti i controlli legati le mostrano
+                If TypeOf oBind.BindingManagerBase Is CurrencyManager Then CType(oBind.BindingManagerBase, CurrencyManager).Refresh()
             Next
         End If
     End Sub

@@ -9,7 +9,7 @@ Public Class NTSZOOM
   Public WithEvents lbLista As ListBox
   Public WithEvents cmdOk As Button
   Public WithEvents cmdAnnulla As Button
-  ' The rows listed (cod, descr, serie, numero), in the order of lbLista.
+  ' The rows listed (cod, descr, serie, numero, anno), in the order of lbLista.
   Public dttZoom As DataTable
 
   Public Sub New()
@@ -56,7 +56,8 @@ Public Class NTSZOOM
 
   ' Shows the list of the zoom strZoom: ZOOMANAGRA (customers or suppliers by oPar.strTipo),
   ' ZOOMDESTDIV (destinations of oPar.lContoCF), ZOOMDOCUMENTI (documents of type oPar.strTipo, year
-  ' oPar.nAnno, series oPar.strAlfpar: fills strAlfpar and lNumpar), ZOOMSERIE (series of the type
+  ' oPar.nAnno, series oPar.strAlfpar: fills strAlfpar and lNumpar), ZOOMDDT (DDTs of type oPar.strTipo
+  ' of the account oPar.lContoCF not yet invoiced: fills nAnno, strAlfpar and lNumpar), ZOOMSERIE (series of the type
   ' oPar.strDescr in the year oPar.lContoCF: fills strOut), ZOOMABICAB (branches of the bank ABI
   ' oPar.strDescr), else the table strZoom of CLN_DATA.ElencoCodici (the standard zoom).
   Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByRef oPar As CLE__PATB)
@@ -69,6 +70,7 @@ Public Class NTSZOOM
     dtt.Columns.Add("descr", GetType(String))
     dtt.Columns.Add("serie", GetType(String))
     dtt.Columns.Add("numero", GetType(Integer))
+    dtt.Columns.Add("anno", GetType(Integer))
 
     Select Case strZoom.ToUpper
       Case "ZOOMANAGRA"
@@ -87,7 +89,15 @@ Public Class NTSZOOM
           If NTSCStr(dtrT("tm_tipork")) = oPar.strTipo AndAlso NTSCInt(dtrT("tm_anno")) = oPar.nAnno AndAlso _
              NTSCStr(dtrT("tm_serie")).Trim = NTSCStr(oPar.strAlfpar).Trim Then
             dtt.Rows.Add(NTSCStr(dtrT("tm_numdoc")), NTSCDate(dtrT("tm_datdoc")).ToShortDateString & "  " & DescrConto(ds, NTSCInt(dtrT("tm_conto"))), _
-                         NTSCStr(dtrT("tm_serie")), NTSCInt(dtrT("tm_numdoc")))
+                         NTSCStr(dtrT("tm_serie")), NTSCInt(dtrT("tm_numdoc")), NTSCInt(dtrT("tm_anno")))
+          End If
+        Next
+      Case "ZOOMDDT"
+        strTitolo = "DDT da fatturare del conto " & oPar.lContoCF.ToString
+        For Each dtrT As DataRow In ds.Tables("TESTMAG").Rows
+          If NTSCStr(dtrT("tm_tipork")) = oPar.strTipo AndAlso NTSCInt(dtrT("tm_conto")) = oPar.lContoCF AndAlso NTSCInt(dtrT("tm_numfat")) = 0 Then
+            dtt.Rows.Add(NTSCStr(dtrT("tm_numdoc")), NTSCStr(dtrT("tm_anno")) & "  " & NTSCDate(dtrT("tm_datdoc")).ToShortDateString, _
+                         NTSCStr(dtrT("tm_serie")), NTSCInt(dtrT("tm_numdoc")), NTSCInt(dtrT("tm_anno")))
           End If
         Next
       Case "ZOOMSERIE"
@@ -121,9 +131,10 @@ Public Class NTSZOOM
       Dim dtrScelta As DataRow = dtt.Rows(frm.lbLista.SelectedIndex)
       strIn = NTSCStr(dtrScelta("cod"))
       Select Case strZoom.ToUpper
-        Case "ZOOMDOCUMENTI"
+        Case "ZOOMDOCUMENTI", "ZOOMDDT"
           oPar.strAlfpar = NTSCStr(dtrScelta("serie"))
           oPar.lNumpar = NTSCInt(dtrScelta("numero"))
+          oPar.nAnno = NTSCInt(dtrScelta("anno"))
         Case "ZOOMSERIE"
           oPar.strOut = strIn
       End Select

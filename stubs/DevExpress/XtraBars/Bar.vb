@@ -12,13 +12,18 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property LinksPersistInfo As New List(Of LinkPersistInfo)
         Public ReadOnly Property OptionsBar As New BarOptions
 
-        Friend Function CreateToolStrip() As ToolStrip
+        Friend Function CreateToolStrip(ByVal oFont As Font) As ToolStrip
             Dim oStrip As New ToolStrip
             oStrip.GripStyle = ToolStripGripStyle.Hidden
             oStrip.Text = Text
+            oStrip.Font = oFont
+            oStrip.AutoSize = False
+            oStrip.Height = 33
             For Each oLink As LinkPersistInfo In LinksPersistInfo
                 If oLink.BeginGroup AndAlso oStrip.Items.Count > 0 Then oStrip.Items.Add(New ToolStripSeparator)
-                oStrip.Items.Add(oLink.Item.CreateToolItem(False))
+                Dim oItem As ToolStripItem = oLink.Item.CreateToolItem(False)
+                oStrip.Items.Add(oItem)
+                BarItem.SetToolItemWidth(oItem)
             Next
             Return oStrip
         End Function

@@ -83,9 +83,19 @@ Namespace DevExpress.XtraBars
         End Function
 
         Protected Sub AddToolItem(ByVal oItem As ToolStripItem, ByVal bInMenu As Boolean)
-            If Not bInMenu Then oItem.TextImageRelation = TextImageRelation.ImageAboveText
+            If Not bInMenu Then
+                ' glyph above the caption: the size is set here (Mono doesn't size such items by itself)
+                oItem.TextImageRelation = TextImageRelation.ImageAboveText
+                oItem.AutoSize = False
+                oItem.Height = 31
+            End If
             lToolItems.Add(oItem)
             UpdateToolItems()
+        End Sub
+
+        ' the width of a bar button for its caption in its font
+        Friend Shared Sub SetToolItemWidth(ByVal oItem As ToolStripItem)
+            If Not oItem.AutoSize AndAlso oItem.Owner IsNot Nothing Then oItem.Width = TextRenderer.MeasureText(oItem.Text, oItem.Owner.Font).Width + 8
         End Sub
 
         Private Sub ToolItemClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -95,6 +105,7 @@ Namespace DevExpress.XtraBars
         Private Sub UpdateToolItems()
             For Each oItem As ToolStripItem In lToolItems
                 oItem.Text = _Caption
+                SetToolItemWidth(oItem)
                 oItem.Image = _Glyph
                 oItem.Enabled = _Enabled
                 oItem.Visible = _Visible

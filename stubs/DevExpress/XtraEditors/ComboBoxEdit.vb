@@ -11,6 +11,8 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Properties As New RepositoryItemComboBox
 
         Public Sub New()
+            ' its own binding context: combos showing the same table don't move together
+            BindingContext = New BindingContext
             AddHandler Properties.PropertiesChanged, AddressOf ApplyProperties
         End Sub
 

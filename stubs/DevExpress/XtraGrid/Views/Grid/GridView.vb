@@ -37,9 +37,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ' the data row shown in the focused row, Nothing when none
         Public Function GetFocusedDataRow() As DataRow
             If GridControl Is Nothing OrElse GridControl.CurrentRow Is Nothing Then Return Nothing
-            Dim oRiga As DataRowView = TryCast(GridControl.CurrentRow.DataBoundItem, DataRowView)
-            If oRiga Is Nothing Then Return Nothing
-            Return oRiga.Row
+            Dim oRowView As DataRowView = TryCast(GridControl.CurrentRow.DataBoundItem, DataRowView)
+            If oRowView Is Nothing Then Return Nothing
+            Return oRowView.Row
         End Function
 
     End Class
