@@ -16,7 +16,8 @@ Namespace DevExpress.XtraBars
             Dim oStrip As New ToolStrip
             oStrip.GripStyle = ToolStripGripStyle.Hidden
             oStrip.Text = Text
-            oStrip.Font = oFont
+            ' a smaller font, so that every button of the window's bar fits its width
+            oStrip.Font = New Font(oFont.FontFamily, 7)
             oStrip.AutoSize = False
             oStrip.Height = 33
             For Each oLink As LinkPersistInfo In LinksPersistInfo

@@ -69,7 +69,9 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
+        ' a click: nothing happens on an item disabled or hidden
         Public Sub PerformClick()
+            If Not _Enabled OrElse Not _Visible Then Return
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
@@ -95,7 +97,7 @@ Namespace DevExpress.XtraBars
 
         ' the width of a bar button for its caption in its font
         Friend Shared Sub SetToolItemWidth(ByVal oItem As ToolStripItem)
-            If Not oItem.AutoSize AndAlso oItem.Owner IsNot Nothing Then oItem.Width = TextRenderer.MeasureText(oItem.Text, oItem.Owner.Font).Width + 8
+            If Not oItem.AutoSize AndAlso oItem.Owner IsNot Nothing Then oItem.Width = TextRenderer.MeasureText(oItem.Text, oItem.Owner.Font).Width + 4
         End Sub
 
         Private Sub ToolItemClick(ByVal sender As Object, ByVal e As EventArgs)
