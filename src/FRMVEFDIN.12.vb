@@ -338,6 +338,10 @@ Partial Public Class FRMVEFDIN
                 End If
             End If
 
+            ' A window closed before its first display (its Load failed) never showed the user's last
+            ' document: it leaves the saved one as it is
+            If Not NTSActiveFirstOccured Then Exit Sub
+
             ' Salva memoria ultimo documento
             If edAnnoDoc.Text <> "1900" Then
                 oMenu.SaveSettingBus("BNVEFDIN", "Recent", ".", "LastTipoDoc", cbTipoDoc.SelectedValue.ToString, " ", "NS.", "...", "...")

@@ -51,9 +51,12 @@ Partial Public Class FRMVEFDIN
         Dim strTipoRegistro As String = ""
 
         Try
+            ' The number of the document being left was not typed for the new one.
+            Dim bDocAperto As Boolean = (nStatoForm <> 0)
             ' Pending changes are saved first; if saving is refused or fails, the new document is
             ' not created.
             If Not Salva(-1, False) Then Exit Sub
+            If bDocAperto Then edNumDoc.Text = "0"
 
             SetStato(0, False)
             edSerieDoc.Text = edSerieDoc.Text.ToUpper

@@ -337,6 +337,10 @@ Partial Public Class FRMVEFDIN_F
                 End If
             End If
 
+            ' A window closed before its first display (its Load failed) never showed the user's last
+            ' document: it leaves the saved one as it is
+            If Not Me.NTSActiveFirstOccured Then Exit Sub
+
             ' Choices are remembered only when the year is not "1900". ActivatedFirst reads these
             ' three keys back the next time the form opens.
             If Me.edAnnoDoc.Text <> "1900" Then

@@ -127,11 +127,19 @@ Public Class FRM__CHIL
            TypeOf ctl Is NTSMemoBox OrElse TypeOf ctl Is NTSCheckBox
   End Function
 
-  ' Validates the focused field, so that its value reaches the bound row.
+  ' Validates the focused field, so that its value reaches the bound row (not one disabled, e.g. in a
+  ' panel disabled while it had the focus: Mono leaves the focus there, .NET moves it on).
   Public Overridable Sub ValidaLastControl()
     Dim ctl As NTSTextBox = NTSTextBoxAttivo()
-    If ctl IsNot Nothing Then ctl.NTSTextDB = ctl.Text
+    If ctl IsNot Nothing AndAlso ctl.Enabled Then ctl.NTSTextDB = ctl.Text
   End Sub
+
+  ' Closing a window validates the focused field only, as Windows does: Mono validates every field,
+  ' and a field never entered would confirm the text the code gave it as if typed.
+  Public Overrides Function ValidateChildren() As Boolean
+    ValidaLastControl()
+    Return True
+  End Function
 
 #End Region
 

@@ -119,6 +119,13 @@ Public Class NTSZOOM
         Next
     End Select
 
+    ' The field the zoom is opened from gets the focus back after it (Mono without a window manager
+    ' gives it back to nobody, and the windows read which field has it)
+    Dim ctlFocus As Control = Nothing
+    For Each frmAperta As Form In Application.OpenForms
+      If frmAperta.ContainsFocus Then ctlFocus = frmAperta.ActiveControl
+    Next
+
     Using frm As New NTSZOOM
       frm.Text = strTitolo
       frm.dttZoom = dtt
@@ -126,7 +133,9 @@ Public Class NTSZOOM
         frm.lbLista.Items.Add(NTSCStr(dtrT("cod")).PadRight(10) & " " & NTSCStr(dtrT("descr")))
         If NTSCStr(dtrT("cod")).Trim <> "" AndAlso NTSCStr(dtrT("cod")).Trim = NTSCStr(strIn).Trim Then frm.lbLista.SelectedIndex = frm.lbLista.Items.Count - 1
       Next
-      If frm.ShowDialog() <> DialogResult.OK OrElse frm.lbLista.SelectedIndex < 0 Then Return
+      Dim dlgRes As DialogResult = frm.ShowDialog()
+      If ctlFocus IsNot Nothing Then ctlFocus.Focus()
+      If dlgRes <> DialogResult.OK OrElse frm.lbLista.SelectedIndex < 0 Then Return
 
       Dim dtrScelta As DataRow = dtt.Rows(frm.lbLista.SelectedIndex)
       strIn = NTSCStr(dtrScelta("cod"))
