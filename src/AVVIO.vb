@@ -10,7 +10,8 @@ Public Module AVVIO
 
     oMenu.RunChild("SytaVan", If(args.Length > 0, args(0), "FRMVEFDIN"), "", oMenu.App.Ditta, "", "", Nothing, _
                    If(args.Length > 1, args(1), ""), False, True)
-    If Application.OpenForms.Count > 0 Then Application.Run(Application.OpenForms(0))
+    ' A window that could not open (its Load closed it) leaves nothing to run
+    If Application.OpenForms.Count > 0 AndAlso Not Application.OpenForms(0).IsDisposed Then Application.Run(Application.OpenForms(0))
   End Sub
 
 End Module

@@ -22,8 +22,11 @@ Partial Public Class FRMVEFDIN_F
         Dim strTipork As String = ""
         Try
 
+            ' The number of the document being left was not typed for the new one.
+            Dim bDocAperto As Boolean = Me.tsFdin.Visible
             ' Any pending changes are saved first. If Salva returns False, nothing else happens.
             If Not Salva() Then Exit Sub
+            If bDocAperto Then edNumDoc.Text = "0"
             SetStato(STATO_DATA.NonEditabile)
             'Imposto a maiuscolo la serire
             edSerieDoc.Text = edSerieDoc.Text.ToUpper

@@ -34,6 +34,8 @@ Public Class FRMVEFDIN_FTest
       Assert.True(frm.tsFdin.Visible And frm.tlbCancella.Enabled And Not frm.oCleFdin.bNew)
       Assert.Equal("Bianchi Forniture S.p.A.", frm.lbXx_conto.Text)
       Assert.Equal({"D:Salvare le modifiche al documento?"}, CType(oMenu.App, APPTEST).lMessaggi)
+      frm.tlbNuovo.PerformClick()
+      Assert.Equal("3", frm.edNumDoc.Text)
     Finally
       frm.Dispose()
     End Try
