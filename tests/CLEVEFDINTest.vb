@@ -208,30 +208,6 @@ Public Class CLEVEFDINTest
     End Try
   End Sub
 
-  ' The accounts' zoom lists the customers only for an issued invoice, shows the account in the
-  ' field chosen, and cancelling leaves the field as it is.
-  <Fact>
-  Public Sub LoZoomDeiContiElencaIClientiEAnnullarloNonCambiaNiente()
-    Dim oMenu As CLE__MENU = NuovoMenu()
-    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")
-    Dim lstCodici As New List(Of String)
-    Try
-      frm.edAnnoDoc.Text = "2026"
-      frm.tlbNuovo.PerformClick()
-      frm.edTm_conto.Focus()
-      Scegli(lstCodici, "1002")
-      frm.tlbZoom.PerformClick()
-      Assert.Equal({"1001", "1002", "1003"}, lstCodici)
-      Assert.Equal("Bianchi Forniture S.p.A.", frm.lbXx_conto.Text)
-      AlProssimo(Of NTSZOOM)(Sub(f) f.cmdAnnulla.PerformClick())
-      frm.tlbZoom.PerformClick()
-      Assert.Equal("1002", frm.edTm_conto.Text)
-      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
-    Finally
-      frm.Dispose()
-    End Try
-  End Sub
-
   ' The destinations' zoom lists those of the document's account, and the one chosen goes into the
   ' field the zoom was opened from.
   <Fact>

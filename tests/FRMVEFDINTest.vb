@@ -250,7 +250,8 @@ Public Class FRMVEFDINTest
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
     Try
       frm.tlbFlussoDoc.PerformClick()
-      Assert.Contains("Chiave: APRI;D;2026; ;000000001;000001001;", UltimoOutput("CLS__FLDO"))
+      Assert.Contains("Chiave: APRI;D;2026; ;000000001;000001001;" & New Date(2026, 3, 31).ToShortDateString.PadLeft(10) & _
+                      ";000000000;0000;0000; ;000000000;0000;4" & vbCrLf, UltimoOutput("CLS__FLDO"))
       frm.tsFdin.SelectedTabPageIndex = 1
       frm.grDDT.CurrentCell = frm.grDDT.Rows(1).Cells(0)
       frm.cmdDDTMod.PerformClick()

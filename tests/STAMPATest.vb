@@ -70,21 +70,6 @@ Public Class STAMPATest
     End Try
   End Sub
 
-  ' The document flow gets the APRI parameter string of the document open.
-  <Fact>
-  Public Sub IlFlussoDocumentaleRiceveLaStringaAPRI()
-    Dim oMenu As CLE__MENU = NuovoMenu()
-    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
-    Try
-      frm.tlbFlussoDoc.PerformClick()
-      Assert.Contains("Chiave: APRI;D;2026; ;000000001;000001001;" & New Date(2026, 3, 31).ToShortDateString.PadLeft(10) & _
-                      ";000000000;0000;0000; ;000000000;0000;4" & vbCrLf, UltimoOutput("CLS__FLDO"))
-      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
-    Finally
-      frm.Dispose()
-    End Try
-  End Sub
-
   ' The printer setup opens the printer choice.
   <Fact>
   Public Sub ImpostaStampanteApreLaSceltaDellaStampante()
