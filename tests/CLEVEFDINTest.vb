@@ -197,7 +197,7 @@ Public Class CLEVEFDINTest
     Try
       frm.edAnnoDoc.Text = "2026"
       frm.edNumDoc.Focus()
-      Scegli(lstCodici, "1")
+      Scegli("1", lstCodici)
       frm.tlbZoom.PerformClick()
       Assert.Equal({"1"}, lstCodici)
       Assert.True(frm.tsFdin.Visible)
@@ -217,7 +217,7 @@ Public Class CLEVEFDINTest
     Dim lstCodici As New List(Of String)
     Try
       frm.edTm_coddest.Focus()
-      Scegli(lstCodici, "2")
+      Scegli("2", lstCodici)
       frm.tlbZoom.PerformClick()
       Assert.Equal({"1", "2"}, lstCodici)
       Assert.Equal("Rossi Arredamenti - Showroom", frm.lbXx_coddest.Text)
@@ -232,16 +232,5 @@ Public Class CLEVEFDINTest
   Private Function Importi(ByVal ParamArray arrCampi() As NTSTextBoxNum) As Decimal()
     Return Array.ConvertAll(arrCampi, Function(ed) CLN__STD.NTSCDec(ed.Text))
   End Function
-
-  ' On the next zoom: keeps the codes listed in lstCodici and picks strCod.
-  Private Sub Scegli(ByVal lstCodici As List(Of String), ByVal strCod As String)
-    AlProssimo(Of NTSZOOM)(Sub(f)
-                             For Each dtr As DataRow In f.dttZoom.Rows
-                               lstCodici.Add(dtr("cod").ToString)
-                             Next
-                             f.lbLista.SelectedIndex = lstCodici.IndexOf(strCod)
-                             f.cmdOk.PerformClick()
-                           End Sub)
-  End Sub
 
 End Class

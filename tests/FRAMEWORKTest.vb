@@ -70,7 +70,7 @@ Public Class FRAMEWORKTest
       frm.tlbZoom.PerformClick()
       Assert.Equal({" "}, lSerie)                 ' the one series of the invoices of 2026
 
-      FRMVEFDINTest.Scegli("1")
+      Scegli("1")
       frm.edNumDoc.Focus()
       frm.tlbZoom.PerformClick()
       Assert.True(frm.tsFdin.Visible)

@@ -288,7 +288,7 @@ Public Class FRMVEFDINTest
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
     Try
-      Scegli("5034", Sub() Scegli("1600"))
+      Scegli("5034", dopo:=Sub() Scegli("1600"))
       frm.tlbZoomBanche.PerformClick()
       Dim dtr As DataRow = frm.dsFdin.Tables("TESTMAG").Rows(0)
       Assert.Equal("5034", frm.edTm_abi.Text)
@@ -327,17 +327,6 @@ Public Class FRMVEFDINTest
   End Sub
 
   Private Const RIFERIM_SEED As String = "Ordine cliente n. 58 del 02/03/2026"
-
-  ' Picks the row of code strCod in the next zoom list, then runs dopo (the next dialog's driver).
-  Friend Shared Sub Scegli(ByVal strCod As String, Optional ByVal dopo As Action = Nothing)
-    AlProssimo(Of NTSZOOM)(Sub(f)
-                             For i As Integer = 0 To f.dttZoom.Rows.Count - 1
-                               If f.dttZoom.Rows(i)("cod").ToString = strCod Then f.lbLista.SelectedIndex = i
-                             Next
-                             If dopo IsNot Nothing Then dopo()
-                             f.cmdOk.PerformClick()
-                           End Sub)
-  End Sub
 
   Private Function Documento(ByVal ds As DataSet, ByVal strTipork As String, ByVal nNumdoc As Integer) As DataRow
     For Each dtr As DataRow In ds.Tables("TESTMAG").Rows

@@ -77,6 +77,19 @@ Public Module SUPPORTO
     tmr.Start()
   End Sub
 
+  ' On the next zoom list: keeps its codes in lstCodici, picks the row of strCod, then runs dopo (the
+  ' next dialog's driver) and confirms.
+  Public Sub Scegli(ByVal strCod As String, Optional ByVal lstCodici As List(Of String) = Nothing, Optional ByVal dopo As Action = Nothing)
+    AlProssimo(Of NTSZOOM)(Sub(f)
+                             For i As Integer = 0 To f.dttZoom.Rows.Count - 1
+                               If lstCodici IsNot Nothing Then lstCodici.Add(f.dttZoom.Rows(i)("cod").ToString)
+                               If f.dttZoom.Rows(i)("cod").ToString = strCod Then f.lbLista.SelectedIndex = i
+                             Next
+                             If dopo IsNot Nothing Then dopo()
+                             f.cmdOk.PerformClick()
+                           End Sub)
+  End Sub
+
   ' The newest file that the stand-in strProgramma wrote into the output folder.
   Public Function UltimoOutput(ByVal strProgramma As String) As String
     Dim strDir As String = IO.Path.Combine(CLN_DATA.DirDati(), "Output")
