@@ -1,5 +1,5 @@
-' The framework's message window: a multi-line text (edMess), OK closes it; cmdZoom enlarges it,
-' cmdAnnulla closes it answering Cancel.
+' The framework's message window: a multi-line text (edMess), OK closes it; cmdAnnulla closes it
+' answering Cancel; every caller hides cmdZoom.
 Public Class FRM__MSG2
   Inherits FRM__CHIL
 
@@ -65,9 +65,5 @@ Public Class FRM__MSG2
     End If
     Return True
   End Function
-
-  Public Overridable Sub cmdZoom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdZoom.Click
-    Me.WindowState = FormWindowState.Maximized
-  End Sub
 
 End Class

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraTab
 
         Public Event SelectedPageChanged(ByVal sender As Object, ByVal e As TabPageChangedEventArgs)
 
-        Private oPrevPage As XtraTabPage
         Private oPendingPage As XtraTabPage
         Private bInit As Boolean
 
@@ -33,10 +32,8 @@ Namespace DevExpress.XtraTab
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            Dim oPrev As XtraTabPage = oPrevPage
-            oPrevPage = SelectedTabPage
             ' no event while the designer builds the control (the form's handlers are not ready)
-            If Not bInit Then RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(oPrev, oPrevPage))
+            If Not bInit Then RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -26,14 +26,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Columns = New GridColumnCollection(Me)
         End Sub
 
-        ' index of the focused row in the grid, -1 when none
-        Public ReadOnly Property FocusedRowHandle As Integer
-            Get
-                If GridControl Is Nothing OrElse GridControl.CurrentRow Is Nothing Then Return -1
-                Return GridControl.CurrentRow.Index
-            End Get
-        End Property
-
         ' the data row shown in the focused row, Nothing when none
         Public Function GetFocusedDataRow() As DataRow
             If GridControl Is Nothing OrElse GridControl.CurrentRow Is Nothing Then Return Nothing
