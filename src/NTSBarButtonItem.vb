@@ -3,18 +3,17 @@
 Public Class NTSBarButtonItem
     Inherits DevExpress.XtraBars.BarButtonItem
 
-    Private strGlyphPath As String = ""
-
-    Public Overridable Property GlyphPath As String
-        Get
-            Return strGlyphPath
-        End Get
+    Public Overridable WriteOnly Property GlyphPath As String
         Set(ByVal value As String)
-            strGlyphPath = value
-            ' i percorsi del programma usano "\": qui diventano il separatore del sistema
-            Dim strFile As String = value.Replace("\"c, IO.Path.DirectorySeparatorChar)
-            If IO.File.Exists(strFile) Then Glyph = Image.FromFile(strFile)
+            CaricaGlyph(Me, value)
         End Set
     End Property
+
+    ' the image of a bar item (this one or an NTSBarSubItem) from the file strPath
+    Friend Shared Sub CaricaGlyph(ByVal oItem As DevExpress.XtraBars.BarItem, ByVal strPath As String)
+        ' i percorsi del programma usano "\": qui diventano il separatore del sistema
+        Dim strFile As String = strPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        If IO.File.Exists(strFile) Then oItem.Glyph = Image.FromFile(strFile)
+    End Sub
 
 End Class

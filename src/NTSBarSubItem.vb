@@ -1,19 +1,10 @@
-' NTSBarSubItem: a toolbar item opening a menu; GlyphPath loads its image from that file (a missing
-' file leaves the image as it is).
+' NTSBarSubItem: a toolbar item opening a menu; GlyphPath loads its image as NTSBarButtonItem's does.
 Public Class NTSBarSubItem
     Inherits DevExpress.XtraBars.BarSubItem
 
-    Private strGlyphPath As String = ""
-
-    Public Overridable Property GlyphPath As String
-        Get
-            Return strGlyphPath
-        End Get
+    Public Overridable WriteOnly Property GlyphPath As String
         Set(ByVal value As String)
-            strGlyphPath = value
-            ' i percorsi del programma usano "\": qui diventano il separatore del sistema
-            Dim strFile As String = value.Replace("\"c, IO.Path.DirectorySeparatorChar)
-            If IO.File.Exists(strFile) Then Glyph = Image.FromFile(strFile)
+            NTSBarButtonItem.CaricaGlyph(Me, value)
         End Set
     End Property
 
