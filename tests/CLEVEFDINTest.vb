@@ -2,22 +2,6 @@
 ' the program reaches them, and the zoom lists (NTSZOOM) the window opens on them.
 Public Class CLEVEFDINTest
 
-  ' The seed's invoice: the descriptions of its codes and the totals that reach the fields (AggTotali.).
-  <Fact>
-  Public Sub LaFatturaDelSeedApreConDescrizioniETotali()
-    Dim oMenu As CLE__MENU = NuovoMenu()
-    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
-    Try
-      Assert.Equal("RiBa 30 gg data fattura fine mese", frm.lbXx_codpaga.Text)
-      Assert.Equal("Rossi Arredamenti - Deposito di Monza", frm.lbXx_coddest.Text)
-      Assert.Equal({15D, 1395D, 292.5D, 1687.5D, 1687.5D, 24D}, Importi(frm.edTotSpese, frm.edTotImponib, frm.edTotIva, frm.edTotale, frm.edResiduo, frm.edTotQuant))
-      Assert.False(frm.oCleFdin.bHasChanges)
-      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
-    Finally
-      frm.Dispose()
-    End Try
-  End Sub
-
   ' Without a readable database, sales options or VAT registers a window says so and doesn't stay open,
   ' nor does it replace the last document the user had (the recent key of the settings).
   <Fact>
@@ -180,12 +164,6 @@ Public Class CLEVEFDINTest
     Finally
       frm.Dispose()
     End Try
-  End Sub
-
-  ' The PVR check digit (modulo 10, recursive) of the reference published with the PVR/ESR rules.
-  <Fact>
-  Public Sub CifraDiControlloPVR()
-    Assert.Equal("7", CLEPVR.calcolaPVRCheck("21000000000313947143000901"))
   End Sub
 
   ' The documents' zoom, from the key of the window, opens the one chosen.

@@ -10,7 +10,9 @@ Public Class FRMVEFDINTest
       Assert.Equal("1001", frm.edTm_conto.Text)
       Assert.Equal("Rossi Arredamenti S.r.l.", frm.lbXx_conto.Text)
       Assert.Equal(2, frm.dsFdin.Tables("ELENCODDT").Rows.Count)
-      Assert.Equal(1687.5D, CLN__STD.NTSCDec(frm.dsFdin.Tables("TESTMAG").Rows(0)("tm_totdoc")))
+      Assert.Equal({15D, 1395D, 292.5D, 1687.5D, 1687.5D, 24D}, Array.ConvertAll({frm.edTotSpese, frm.edTotImponib, frm.edTotIva, frm.edTotale, _
+                   frm.edResiduo, frm.edTotQuant}, Function(ed) CLN__STD.NTSCDec(ed.Text)))
+      Assert.False(frm.oCleFdin.bHasChanges)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()

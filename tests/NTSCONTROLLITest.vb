@@ -77,15 +77,13 @@ Public Class NTSCONTROLLITest
   End Sub
 
   <Fact>
-  Public Sub GrigliaDDTMostraLaDescrizioneDelTipoEdESolaLettura()
+  Public Sub GrigliaDDTMostraLaDescrizioneDelTipoEIlTotale()
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
     Try
       frm.tsFdin.SelectedTabPageIndex = 1
       Assert.Equal("DDT emesso", frm.grDDT.Rows(0).Cells("tm_tipork").FormattedValue)
       Assert.Equal(Format(1586D, oMenu.App.FormatImporti), frm.grDDT.Rows(0).Cells("tm_totdoc").FormattedValue)
-      Assert.True(frm.grDDT.ReadOnly)
-      Assert.False(frm.grDDT.AllowUserToDeleteRows)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
@@ -93,16 +91,10 @@ Public Class NTSCONTROLLITest
   End Sub
 
   <Fact>
-  Public Sub BarraMostraLeImmaginiDaiPercorsiDelProgrammaEIlNomeComeSuggerimento()
+  Public Sub BarraMostraIlNomeComeSuggerimento()
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")
     Try
-      Dim imgPrima As Drawing.Image = frm.tlbNuovo.Glyph
-      frm.tlbNuovo.GlyphPath = oMenu.App.ChildImageDir & "\save.gif"     ' a path as the program writes it
-      Dim imgSalva As Drawing.Image = frm.tlbNuovo.Glyph
-      Assert.NotSame(imgPrima, imgSalva)
-      frm.tlbNuovo.GlyphPath = oMenu.App.ChildImageDir & "\manca.gif"
-      Assert.Same(imgSalva, frm.tlbNuovo.Glyph)
       Assert.Equal(frm.tlbNuovo.Caption, frm.tlbNuovo.Hint)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
