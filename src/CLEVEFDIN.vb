@@ -269,18 +269,33 @@ Public Class CLEVEFDIN
     Return NTSCInt(dtrNum("nu_numero")) + 1
   End Function
 
-  ' The query the PDF program reads the document with (key as |tipork|, |anno|, |serie|, |numero|).
+  ' The query the PDF program reads the open document with, and its keys (the columns tipork, anno,
+  ' serie, numero fill the formula's |tipork|, |anno|, |serie|, |numero|); the company and the keys
+  ' are its parameters (ParametriStampaPdf).
   Public Overridable Function GetQueryStampaPdf() As String
     If dttET Is Nothing OrElse dttET.Rows.Count = 0 Then Return ""
-    Return "SELECT testmag.*, movmag.* FROM testmag" & _
-           " INNER JOIN testmag AS ddt ON ddt.tm_tiporkfat = testmag.tm_tipork AND ddt.tm_annofat = testmag.tm_anno" & _
+    Return "SELECT testmag.tm_tipork AS tipork, testmag.tm_anno AS anno, testmag.tm_serie AS serie, testmag.tm_numdoc AS numero," & _
+           " testmag.*, movmag.* FROM testmag" & _
+           " INNER JOIN testmag AS ddt ON ddt.codditt = testmag.codditt AND ddt.tm_tiporkfat = testmag.tm_tipork AND ddt.tm_annofat = testmag.tm_anno" & _
            " AND ddt.tm_seriefat = testmag.tm_serie AND ddt.tm_numfat = testmag.tm_numdoc" & _
-           " INNER JOIN movmag ON movmag.mm_tipork = ddt.tm_tipork AND movmag.mm_anno = ddt.tm_anno" & _
+           " INNER JOIN movmag ON movmag.codditt = ddt.codditt AND movmag.mm_tipork = ddt.tm_tipork AND movmag.mm_anno = ddt.tm_anno" & _
            " AND movmag.mm_serie = ddt.tm_serie AND movmag.mm_numdoc = ddt.tm_numdoc" & _
-           " WHERE testmag.tm_tipork = |tipork| AND testmag.tm_anno = |anno| AND testmag.tm_serie = |serie| AND testmag.tm_numdoc = |numero|" & _
+           " WHERE testmag.codditt = @codditt AND testmag.tm_tipork = @tipork AND testmag.tm_anno = @anno AND testmag.tm_serie = @serie" & _
+           " AND testmag.tm_numdoc = @numdoc" & _
            " AND movmag.mm_stasino <> 'N' AND movmag.mm_stasino <> 'B'" & _
            " ORDER BY ddt.tm_anno, ddt.tm_serie, ddt.tm_numdoc, movmag.mm_riga"
   End Function
+
+  ' Adds the values of the parameters of GetQueryStampaPdf to the PDF program's parameters table
+  ' (name, num, str, data).
+  Public Overridable Sub ParametriStampaPdf(ByVal dttParam As DataTable)
+    Dim dtr As DataRow = dttET.Rows(0)
+    dttParam.Rows.Add("@codditt", Nothing, strDittaCorrente, Nothing)
+    dttParam.Rows.Add("@tipork", Nothing, NTSCStr(dtr("tm_tipork")), Nothing)
+    dttParam.Rows.Add("@anno", NTSCInt(dtr("tm_anno")), Nothing, Nothing)
+    dttParam.Rows.Add("@serie", Nothing, NTSCStr(dtr("tm_serie")), Nothing)
+    dttParam.Rows.Add("@numdoc", NTSCInt(dtr("tm_numdoc")), Nothing, Nothing)
+  End Sub
 
 #End Region
 

@@ -515,6 +515,7 @@ Partial Public Class FRMVEFDIN
                 End If
                 dttRek.Rows.Add("NUMCLIPVR", Nothing, strNumCliPvr, Nothing)
             End If
+            oCleFdin.ParametriStampaPdf(dttRek)
 
 
             ' |anno|, |numero|, |serie| and |tipork| are left as placeholders in the formula and

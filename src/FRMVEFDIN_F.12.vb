@@ -528,6 +528,7 @@ Partial Public Class FRMVEFDIN_F
                 ' its value is empty.
                 dtbRit.Rows.Add("NUMCLIPVR", Nothing, strPVR, Nothing)
             End If
+            oCleFdin.ParametriStampaPdf(dtbRit)
 
             ' Movement rows with mm_stasino 'N' or 'B' are excluded. The |anno|, |numero|, |serie|
             ' and |tipork| markers stay literal here and are not filled in by this method.

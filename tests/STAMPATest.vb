@@ -30,22 +30,27 @@ Public Class STAMPATest
     End Try
   End Sub
 
-  ' The PDF program gets the formula with its placeholders, the query and the NUMCLIPVR parameter.
+  ' The PDF program gets the formula with its placeholders, the query of the open document (the
+  ' company and keys as parameters, the keys as columns) and the parameters, in both windows.
   <Fact>
-  Public Sub IlPdfRiceveFormulaQueryEParametroPVR()
-    Dim oMenu As CLE__MENU = NuovoMenu()
-    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
-    Try
-      frm.tlbStampaPdf.PerformClick()
-      Dim strPdf As String = UltimoOutput("FRMPDGENP")
-      Assert.Contains("Formula: {testmag.codditt} = '" & oMenu.App.Ditta & "' AND {MOVMAG.mm_stasino}<> 'N' AND {movmag.mm_stasino} <> 'B' AND " & _
-                      "{testmag.tm_anno} = |anno| AND {testmag.tm_numdoc} = |numero| AND {testmag.tm_serie} = |serie| AND {testmag.tm_tipork} = |tipork|" & vbCrLf, strPdf)
-      Assert.Contains(" WHERE testmag.tm_tipork = |tipork| AND testmag.tm_anno = |anno| AND testmag.tm_serie = |serie| AND testmag.tm_numdoc = |numero| ", strPdf)
-      Assert.Contains("  NUMCLIPVR = 030000006" & vbCrLf, strPdf)
-      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
-    Finally
-      frm.Dispose()
-    End Try
+  Public Sub IlPdfRiceveFormulaQueryEParametriDelDocumento()
+    For Each strNome As String In {"FRMVEFDIN", "FRMVEFDIN_F"}
+      Dim oMenu As CLE__MENU = NuovoMenu()
+      Dim frm As Object = ApriFinestra(Of Form)(oMenu, strNome, "APRI;D;2026; ;1")
+      Try
+        frm.tlbStampaPdf.PerformClick()
+        Dim strPdf As String = UltimoOutput("FRMPDGENP")
+        Assert.Contains("Formula: {testmag.codditt} = '" & oMenu.App.Ditta & "' AND {MOVMAG.mm_stasino}<> 'N' AND {movmag.mm_stasino} <> 'B' AND " & _
+                        "{testmag.tm_anno} = |anno| AND {testmag.tm_numdoc} = |numero| AND {testmag.tm_serie} = |serie| AND {testmag.tm_tipork} = |tipork|" & vbCrLf, strPdf)
+        Assert.Contains("Query: SELECT testmag.tm_tipork AS tipork, testmag.tm_anno AS anno, testmag.tm_serie AS serie, testmag.tm_numdoc AS numero,", strPdf)
+        Assert.Contains(" WHERE testmag.codditt = @codditt AND testmag.tm_tipork = @tipork AND testmag.tm_anno = @anno AND testmag.tm_serie = @serie AND testmag.tm_numdoc = @numdoc ", strPdf)
+        Assert.Contains("  NUMCLIPVR = 030000006" & vbCrLf & "  @codditt = " & oMenu.App.Ditta & vbCrLf & "  @tipork = D" & vbCrLf & _
+                        "  @anno = 2026" & vbCrLf & "  @serie =  " & vbCrLf & "  @numdoc = 1" & vbCrLf, strPdf)
+        Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+      Finally
+        frm.Dispose()
+      End Try
+    Next
   End Sub
 
   ' Without the right to save, a new document is printed in no way.
