@@ -127,8 +127,8 @@ Public Class CLE__MENU
 #Region "Report engine"
 
   ' The table Stampa reads: one column (1) per report; row 0 the job, row 2 the selection
-  ' template, rows 3-12 the formula names and 13-22 their texts (none here).
-  ' Nothing when there is no report to print.
+  ' template, rows 3-12 the formula names and 13-22 their texts, from the company's settings of
+  ' the program and report (IMPREPORT). Nothing when there is no report to print.
   Public Function ReportPEInit(ByVal strDitta As String, ByVal oForm As Object, ByVal strProg As String, ByVal strCaption As String, _
                                ByVal strTipo As String, ByVal nX As Integer, ByVal nDestin As Integer, ByVal strReport As String, _
                                ByVal bX1 As Boolean, ByVal strTitolo As String, ByVal bX2 As Boolean) As Object
@@ -140,6 +140,15 @@ Public Class CLE__MENU
       arrRet(i, 1) = ""
     Next
     arrRet(0, 1) = oMotore.ApriJob(strDitta, strProg, strCaption, strReport, strTitolo, nDestin, strStampante)
+    For Each dtrT As DataRow In CLN_DATA.ApriDatabase(strDitta).Tables("IMPREPORT").Rows
+      If NTSCStr(dtrT("ir_prog")).ToUpper = strProg.ToUpper AndAlso NTSCStr(dtrT("ir_report")).ToUpper = strReport.ToUpper Then
+        arrRet(2, 1) = NTSCStr(dtrT("ir_selezione"))
+        For i As Integer = 1 To 10
+          arrRet(i + 2, 1) = NTSCStr(dtrT("ir_nome" & i))
+          arrRet(i + 12, 1) = NTSCStr(dtrT("ir_formula" & i))
+        Next
+      End If
+    Next
     Return arrRet
   End Function
 

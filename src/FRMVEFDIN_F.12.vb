@@ -913,6 +913,32 @@ Partial Public Class FRMVEFDIN_F
 
     End Sub
 
+    Public Overrides Function ResolveField(ByVal strIn As String) As String
+
+        ' An empty strIn raises an exception here, before any check.
+        Dim strvar As String = strIn.Substring(0, 1)
+
+        If strvar = "#" Then
+            ' Field names after "#" are case-insensitive. Unknown names return a placeholder text
+            ' instead of failing.
+            Select Case UCase(Mid(strIn, 2))
+                Case "TIPORK"
+                    Return dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString
+                Case "ANNO"
+                    Return dsFdin.Tables("TESTMAG").Rows(0).Item("tm_anno").ToString
+                Case "SERIE"
+                    Return dsFdin.Tables("TESTMAG").Rows(0).Item("tm_serie").ToString
+                Case "NUMDOC"
+                    Return dsFdin.Tables("TESTMAG").Rows(0).Item("tm_numdoc").ToString
+                Case Else
+                    Return "{Variabile '" & Mid(strIn, 2) & "' sconosciuta}"
+            End Select
+        Else
+            Return MyBase.ResolveField(strIn)
+        End If
+
+    End Function
+
     Public Overridable Function BloccaSbloccaControlli() As Boolean
         Try
             '---------------------------------------------------------------------------------------

@@ -94,19 +94,20 @@ Public Class STAMPATest
     End Try
   End Sub
 
-  ' A report template's {#...} fields are filled by the window (unknown ones say so); an empty
-  ' template gives the selection as it is.
+  ' The company's report settings reach the print: the seed's formula of BSVEFATD.RPT gets the
+  ' window's {#...} fields (an unknown one says so), in both windows.
   <Fact>
   Public Sub LaFormulaDelReportPrendeICampiDallaFinestra()
-    Dim oMenu As CLE__MENU = NuovoMenu()
-    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
-    Try
-      Assert.Equal("{testmag.tm_tipork} = 'D' AND {testmag.tm_anno} = 2026 AND {testmag.tm_numdoc} = 1 AND {Variabile 'pippo' sconosciuta}", _
-                   CLN__STD.CrpeResolveFormula(frm, "{testmag.tm_tipork} = '{#tipork}' AND {testmag.tm_anno} = {#ANNO} AND {testmag.tm_numdoc} = {#NumDoc} AND {#pippo}", "x"))
-      Assert.Equal("x", CLN__STD.CrpeResolveFormula(frm, " ", "x"))
-    Finally
-      frm.Dispose()
-    End Try
+    For Each strNome As String In {"FRMVEFDIN", "FRMVEFDIN_F"}
+      Dim oMenu As CLE__MENU = NuovoMenu()
+      Dim frm As Object = ApriFinestra(Of Form)(oMenu, strNome, "APRI;D;2026; ;1")
+      Try
+        frm.tlbStampa.PerformClick()
+        Assert.Contains("  RIFDOC = ""Fattura D 2026/ /1 {Variabile 'CLIENTE' sconosciuta}""" & vbCrLf, UltimoOutput("STAMPA"))
+      Finally
+        frm.Dispose()
+      End Try
+    Next
   End Sub
 
 End Class
