@@ -305,7 +305,7 @@ LblErr:
     End Sub
 
     '---------------------------------------------------------------------------------------------
-    'Salvataggio: nChiedi diverso da 0 (-1) chiede conferma, bChiusura quando la form si chiude.
+    'Salvataggio: nChiedi -1 salva senza domanda, 0 chiede conferma; bChiusura quando la form si chiude.
     'Falso se l'utente annulla o il salvataggio non riesce.
     '---------------------------------------------------------------------------------------------
     Public Overridable Function Salva(ByVal nChiedi As Integer, ByVal bChiusura As Boolean) As Boolean
@@ -315,7 +315,7 @@ LblErr:
             ValidaLastControl()
             If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
 
-            If nChiedi <> 0 Then
+            If nChiedi = 0 Then
                 dlgRes = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
             End If
             Select Case dlgRes

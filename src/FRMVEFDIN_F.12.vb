@@ -662,7 +662,7 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
     ''' <summary>
-    ''' Salvataggio del documento: nChiedi diverso da 0 chiede conferma, bChiusura quando la form si chiude.
+    ''' Salvataggio del documento: nChiedi -1 salva senza domanda, 0 chiede conferma; bChiusura quando la form si chiude.
     ''' Restituisce False se l'utente annulla o il salvataggio non riesce.
     ''' </summary>
     Public Overridable Function Salva(Optional ByVal nChiedi As Integer = -1, Optional ByVal bChiusura As Boolean = False) As Boolean
@@ -672,7 +672,7 @@ Partial Public Class FRMVEFDIN_F
             ValidaLastControl()
             If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
 
-            If nChiedi <> 0 Then
+            If nChiedi = 0 Then
                 Risposta = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
             End If
             Select Case Risposta

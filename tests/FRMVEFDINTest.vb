@@ -65,28 +65,32 @@ Public Class FRMVEFDINTest
   End Sub
 
   <Fact>
-  Public Sub ApriNuovoEdEsciChiedonoDiSalvareLeModificheETengonoLaRisposta()
+  Public Sub StampaSalvaENuovoSalvanoSenzaDomandaLaXChiedeETieneLaRisposta()
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim oApp As APPTEST = oMenu.App
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
     Try
-      frm.edTm_riferim.NTSTextDB = "Ordine 77"
-      oApp.qRisposte.Enqueue(DialogResult.Cancel)
-      frm.tlbApri.PerformClick()                   ' Cancel: the window stays on the changed document
+      frm.tlbStampa.PerformClick()                 ' saved as it is, then printed
+      Assert.Contains("Destinazione: stampante", UltimoOutput("STAMPA"))
       Assert.True(frm.tsFdin.Visible)
-      Assert.Equal("Ordine 77", frm.edTm_riferim.Text)
-
-      oApp.qRisposte.Enqueue(DialogResult.No)
-      frm.tlbNuovo.PerformClick()                  ' No: the change is dropped, a new invoice starts
-      Assert.Equal("2", frm.edNumDoc.Text)
-      Assert.Equal(RIFERIM_SEED, Documento(DatabaseSalvato(oMenu), "D", 1)("tm_riferim"))
+      frm.edTm_riferim.NTSTextDB = "Ordine 77"
+      frm.tlbSalva.PerformClick()
+      Assert.Equal("Ordine 77", Documento(DatabaseSalvato(oMenu), "D", 1)("tm_riferim"))
+      frm.edTm_riferim.NTSTextDB = "Ordine 78"
+      frm.tlbNuovo.PerformClick()
+      Assert.Equal("Ordine 78", Documento(DatabaseSalvato(oMenu), "D", 1)("tm_riferim"))
+      Assert.Empty(oApp.lMessaggi)
 
       frm.edTm_conto.NTSTextDB = "1002"
-      frm.tlbEsci.PerformClick()                   ' Yes: saved, then the window closes
+      oApp.qRisposte.Enqueue(DialogResult.Cancel)
+      frm.Close()                                  ' the X asks: Cancel keeps the window open
+      Assert.False(frm.IsDisposed)
+      Assert.True(frm.tsFdin.Visible)
+      oApp.qRisposte.Enqueue(DialogResult.No)
+      frm.Close()                                  ' No: closed without saving
       Assert.True(frm.IsDisposed)
-      Assert.Equal(1002, CInt(Documento(DatabaseSalvato(oMenu), "D", 2)("tm_conto")))
-      Assert.Equal(3, oApp.lMessaggi.FindAll(Function(m) m = "D:Salvare le modifiche al documento?").Count)
-      Assert.Empty(oApp.Errori)
+      Assert.Null(Documento(DatabaseSalvato(oMenu), "D", 2))
+      Assert.Equal({"D:Salvare le modifiche al documento?", "D:Salvare le modifiche al documento?"}, oApp.lMessaggi)
     Finally
       frm.Dispose()
     End Try
@@ -98,7 +102,7 @@ Public Class FRMVEFDINTest
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")
     Try
       frm.tlbNuovo.PerformClick()
-      frm.tlbEsci.PerformClick()                   ' Yes, but there is no customer
+      frm.tlbEsci.PerformClick()                   ' saved without a question, but there is no customer
       Assert.Equal("E:Indicare il cliente/fornitore del documento", Assert.Single(CType(oMenu.App, APPTEST).Errori))
       Assert.False(frm.IsDisposed)
       Assert.True(frm.tsFdin.Visible)

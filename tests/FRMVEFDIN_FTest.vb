@@ -33,7 +33,7 @@ Public Class FRMVEFDIN_FTest
       Assert.Equal(2, CInt(ds.Tables("NUMERAZ").Select("nu_tipo = 'A' AND nu_anno = 2026")(0)("nu_numero")))
       Assert.True(frm.tsFdin.Visible And frm.tlbCancella.Enabled And Not frm.oCleFdin.bNew)
       Assert.Equal("Bianchi Forniture S.p.A.", frm.lbXx_conto.Text)
-      Assert.Equal({"D:Salvare le modifiche al documento?"}, CType(oMenu.App, APPTEST).lMessaggi)
+      Assert.Empty(CType(oMenu.App, APPTEST).lMessaggi)          ' Salva saves without a question
       frm.tlbNuovo.PerformClick()
       Assert.Equal("3", frm.edNumDoc.Text)
     Finally
@@ -140,6 +140,27 @@ Public Class FRMVEFDIN_FTest
       Assert.Contains("Chiave: APRI;D;2026; ;000000001;000001001;" & New Date(2026, 3, 31).ToShortDateString.PadLeft(10) & _
                       ";000000000;0000;0000; ;000000000;0000;4" & vbCrLf, UltimoOutput("CLS__FLDO"))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
+  ' Only the X asks whether to save: Cancel keeps the window open, No closes it without saving.
+  <Fact>
+  Public Sub LaXChiedeDiSalvareETieneLaRisposta()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim oApp As APPTEST = oMenu.App
+    Dim frm As FRMVEFDIN_F = Apri(oMenu)
+    Try
+      frm.edTm_riferim.NTSTextDB = "Ordine 77"
+      oApp.qRisposte.Enqueue(DialogResult.Cancel)
+      frm.Close()
+      Assert.False(frm.IsDisposed)
+      oApp.qRisposte.Enqueue(DialogResult.No)
+      frm.Close()
+      Assert.True(frm.IsDisposed)
+      Assert.NotEqual("Ordine 77", DatabaseSalvato(oMenu).Tables("TESTMAG").Select("tm_tipork = 'D'")(0)("tm_riferim"))
+      Assert.Equal({"D:Salvare le modifiche al documento?", "D:Salvare le modifiche al documento?"}, oApp.lMessaggi)
     Finally
       frm.Dispose()
     End Try

@@ -23,7 +23,7 @@ Public Class STAMPATest
       Assert.Contains("Report: BSVEFADV.RPT" & vbCrLf & "Destinazione: video" & vbCrLf, strJob)
       Assert.Contains("NUMCLIPVR = '011234569'", strJob)
       Assert.Equal(1, CInt(DatabaseSalvato(oMenu).Tables("TESTMAG").Select("tm_tipork = 'D'")(0)("tm_valuta")))
-      Assert.Equal({"D:Salvare le modifiche al documento?", "D:Salvare le modifiche al documento?"}, CType(oMenu.App, APPTEST).lMessaggi)
+      Assert.Empty(CType(oMenu.App, APPTEST).lMessaggi)          ' saved without a question
     Finally
       frm.Dispose()
       oMenu.SaveSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "", "", "")
