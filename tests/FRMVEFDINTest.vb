@@ -321,6 +321,21 @@ Public Class FRMVEFDINTest
     End Try
   End Sub
 
+  <Fact>
+  Public Sub LaFatturaRicevutaFiscaleDifferitaHaLaSuaNumerazione()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")
+    Try
+      frm.cbTipoDoc.SelectedValue = "P"
+      frm.tlbNuovo.PerformClick()
+      Assert.True(frm.tsFdin.Visible)
+      Assert.Equal("1", frm.edNumDoc.Text)
+      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
   ' Types strPVR in the PVR import's message window.
   Private Sub ImportaPVR(ByVal frm As FRMVEFDIN, ByVal strPVR As String)
     AlProssimo(Of FRM__MSG2)(Sub(f)
