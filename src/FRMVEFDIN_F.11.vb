@@ -745,7 +745,6 @@ Partial Public Class FRMVEFDIN_F
         End Try
     End Sub
 
-    ' Nelle note Invio va a capo invece di passare al campo successivo
     Public Overridable Sub edTm_alfpar_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_alfpar.Validated
 
         Dim cValue As String
@@ -781,17 +780,6 @@ Partial Public Class FRMVEFDIN_F
         Catch exc As Exception
             CLN__STD.GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' Nelle note Invio va a capo invece di passare al campo successivo
-    ''' </summary>
-    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
-        Me.KeyPreview = False
-    End Sub
-
-    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
-        Me.KeyPreview = True
     End Sub
 
 End Class

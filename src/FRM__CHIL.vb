@@ -55,7 +55,7 @@ Public Class FRM__CHIL
       oApp.MsgBoxInfo(oApp.Tr(Me, 0, "Guida: |" & Me.Text & "|"))
     ElseIf e.KeyCode = Keys.Enter AndAlso e.Modifiers = Keys.None Then
       Dim ctl As Control = NTSControlloAttivo()
-      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase)
+      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase OrElse TypeOf ctl Is NTSMemoBox)
     End If
   End Sub
 
@@ -127,11 +127,18 @@ Public Class FRM__CHIL
            TypeOf ctl Is NTSMemoBox OrElse TypeOf ctl Is NTSCheckBox
   End Function
 
-  ' Validates the focused field, so that its value reaches the bound row (not one disabled, e.g. in a
-  ' panel disabled while it had the focus: Mono leaves the focus there, .NET moves it on).
+  ' Validates the focused field (a text or a memo), so that its value reaches the bound row (not one
+  ' disabled, e.g. in a panel disabled while it had the focus: Mono leaves the focus there, .NET moves
+  ' it on).
   Public Overridable Sub ValidaLastControl()
     Dim ctl As NTSTextBox = NTSTextBoxAttivo()
     If ctl IsNot Nothing AndAlso ctl.Enabled Then ctl.NTSTextDB = ctl.Text
+    Dim edMemo As NTSMemoBox = TryCast(NTSControlloAttivo(), NTSMemoBox)
+    If edMemo IsNot Nothing AndAlso edMemo.Enabled Then
+      For Each oBind As Binding In edMemo.DataBindings
+        oBind.WriteValue()
+      Next
+    End If
   End Sub
 
   ' Closing a window validates the focused field only, as Windows does: Mono validates every field,

@@ -132,7 +132,16 @@ Public Class FRAMEWORKTest
       Assert.True(frm.edNumDoc.Focused)
       Premi(frm.edNumDoc, Keys.F1)
       Assert.Equal("I:Guida: " & frm.Text, Assert.Single(CType(oMenu.App, APPTEST).lMessaggi))
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
 
+  <Fact>
+  Public Sub NelleNoteInvioVaACapoEITastiFunzionano()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
+    Try
       frm.tsFdin.SelectedTabPageIndex = 3
       frm.edTm_note.Focus()
       frm.edTm_note.Text = "Consegna"
@@ -140,9 +149,25 @@ Public Class FRAMEWORKTest
       Premi(frm.edTm_note, Keys.Enter)
       Assert.True(frm.edTm_note.Focused)
       Assert.EndsWith("Consegna" & vbLf, frm.edTm_note.Text)  ' a new line
+      Premi(frm.edTm_note, Keys.F1)
+      Assert.Equal("I:Guida: " & frm.Text, Assert.Single(CType(oMenu.App, APPTEST).lMessaggi))
+      Premi(frm.edTm_note, Keys.F9)                           ' Salva
+      Assert.EndsWith("Consegna" & vbLf, NoteSalvate(oMenu))
     Finally
       frm.Dispose()
     End Try
+  End Sub
+
+  <Fact>
+  Public Sub LeNoteScritteSiSalvanoColCursoreAncoraNelleNote()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
+    frm.tsFdin.SelectedTabPageIndex = 3
+    frm.edTm_note.Focus()
+    frm.edTm_note.Text = "Consegna al piano"
+    frm.tlbEsci.PerformClick()
+    Assert.True(frm.IsDisposed)
+    Assert.Equal("Consegna al piano", NoteSalvate(oMenu))
   End Sub
 
   <Fact>
@@ -218,6 +243,11 @@ Public Class FRAMEWORKTest
     Assert.False(CLN__STD.NTSIstanziaDll("", "", "BNXX", "BEXX", oEntity, strErrore))
     Assert.Equal("Entity sconosciuta: BEXX", strErrore)
   End Sub
+
+  ' The notes of the seed's invoice as saved.
+  Private Function NoteSalvate(ByVal oMenu As CLE__MENU) As String
+    Return DatabaseSalvato(oMenu).Tables("TESTMAG").Select("tm_tipork = 'D'")(0)("tm_note").ToString
+  End Function
 
   ' Chooses type, year and series (as typed) and closes the window with Esci.
   Private Sub ChiudiCon(ByVal frm As FRMVEFDIN, ByVal strTipo As String, ByVal strAnno As String, ByVal strSerie As String)
