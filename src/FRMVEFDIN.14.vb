@@ -280,6 +280,8 @@ LblErr:
                 NTSFormClearDataBinding(Me)
                 For Each ctrl As Control In pnTestataClforn.Controls
                     If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                    ' Il campo svuotato non risulta modificato: lasciarlo non lo convalida
+                    If TypeOf ctrl Is NTSTextBox Then CType(ctrl, NTSTextBox).NTSOldValue = ""
                 Next
                 pnTestataClforn.Enabled = False
                 SetUnboundFiled(0)
@@ -368,7 +370,7 @@ LblErr:
     ' Azzera i campi non legati a colonne: i totali e il totale quantita'
     Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
         For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
-            edTot.Text = nValore.ToString
+            edTot.TextDec = nValore
         Next
     End Sub
 

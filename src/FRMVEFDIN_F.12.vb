@@ -639,6 +639,8 @@ Partial Public Class FRMVEFDIN_F
                 NTSFormClearDataBinding(Me)
                 For Each ctrl As Control In Me.pnTestataClforn.Controls
                     If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                    ' Il campo svuotato non risulta modificato: lasciarlo non lo convalida
+                    If TypeOf ctrl Is NTSTextBox Then CType(ctrl, NTSTextBox).NTSOldValue = ""
                 Next
                 Me.pnTestataClforn.Enabled = False
                 SetUnboundFiled(0)
@@ -733,7 +735,7 @@ Partial Public Class FRMVEFDIN_F
     ''' </summary>
     Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
         For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
-            edTot.Text = nValore.ToString
+            edTot.TextDec = nValore
         Next
     End Sub
 

@@ -322,6 +322,22 @@ Public Class FRMVEFDINTest
   End Sub
 
   <Fact>
+  Public Sub NuovaMostraITotaliRipristinaSvuotaSenzaControlli()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")
+    Try
+      frm.tlbNuovo.PerformClick()
+      Assert.Equal(Format(0D, oMenu.App.FormatImporti), frm.edTotale.Text)
+      Assert.True(frm.edTm_datdoc.Focused)
+      frm.tlbRipristina.PerformClick()
+      frm.edNumDoc.Focus()                         ' leaving the emptied date checks nothing
+      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
+  <Fact>
   Public Sub LaFatturaRicevutaFiscaleDifferitaHaLaSuaNumerazione()
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")

@@ -166,6 +166,25 @@ Public Class FRMVEFDIN_FTest
     End Try
   End Sub
 
+  ' A new invoice shows its totals in their format; Ripristina empties the fields, and leaving the
+  ' emptied date checks nothing.
+  <Fact>
+  Public Sub NuovaMostraITotaliRipristinaSvuotaSenzaControlli()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN_F = ApriFinestra(Of FRMVEFDIN_F)(oMenu, "FRMVEFDIN_F")
+    Try
+      frm.edAnnoDoc.Text = "2026"
+      frm.tlbNuovo.PerformClick()
+      Assert.Equal(Format(0D, oMenu.App.FormatImporti), frm.edTotale.Text)
+      Assert.True(frm.edTm_datdoc.Focused)
+      frm.tlbRipristina.PerformClick()
+      frm.edNumDoc.Focus()
+      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
   ' The window opened by its name, with the seed's invoice D 2026 " " 1 opened through Apri.
   Private Function Apri(ByVal oMenu As CLE__MENU) As FRMVEFDIN_F
     Dim frm As FRMVEFDIN_F = ApriFinestra(Of FRMVEFDIN_F)(oMenu, "FRMVEFDIN_F")
