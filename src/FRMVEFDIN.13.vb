@@ -387,6 +387,8 @@ Partial Public Class FRMVEFDIN
                 myZoomPar.strDescr = edTm_abi.Text
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, myZoomPar)
+                ' An empty result means the lookup was cancelled.
+                If NTSZOOM.strIn = "" Then Exit Sub
                 If NTSZOOM.strIn <> edTm_cab.Text Then edTm_cab.NTSTextDB = NTSZOOM.strIn
 
             Else ' richiamo lo zoom standard
@@ -550,8 +552,8 @@ Partial Public Class FRMVEFDIN
     End Sub
 
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        '' help attivato
-        SendKeys.Send("{F1}")
+        '' help attivato: il tasto F1 passa alla form (SendKeys non arriva a nessuna finestra sotto Mono senza window manager)
+        OnKeyDown(New KeyEventArgs(Keys.F1))
     End Sub
 
     Public Overridable Sub tlbEsci_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick

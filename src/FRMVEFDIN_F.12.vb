@@ -398,6 +398,9 @@ Partial Public Class FRMVEFDIN_F
 
                 NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, cleParam)
 
+                ' An empty result means the lookup was closed without a choice.
+                If NTSZOOM.strIn = "" Then Exit Sub
+
                 If NTSZOOM.strIn <> edTm_cab.Text Then
                     edTm_cab.NTSTextDB = NTSZOOM.strIn
                 End If
@@ -567,8 +570,9 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        ' Help is opened by simulating the F1 key.
-        SendKeys.Send("{F1}")
+        ' Help is opened by handing the F1 key to the form (SendKeys reaches no window under Mono
+        ' without a window manager).
+        OnKeyDown(New KeyEventArgs(Keys.F1))
 
     End Sub
 

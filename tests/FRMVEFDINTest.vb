@@ -338,6 +338,23 @@ Public Class FRMVEFDINTest
   End Sub
 
   <Fact>
+  Public Sub GuidaMostraLAiutoZoomCABAnnullatoLasciaIlCAB()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
+    Try
+      frm.tlbGuida.PerformClick()                  ' as F1
+      Assert.Equal("I:Guida: " & frm.Text, Assert.Single(CType(oMenu.App, APPTEST).lMessaggi))
+      frm.tsFdin.SelectedTabPageIndex = 0
+      frm.edTm_cab.Focus()
+      AlProssimo(Of NTSZOOM)(Sub(f) f.cmdAnnulla.PerformClick())
+      frm.tlbZoom.PerformClick()
+      Assert.Equal("1600", frm.edTm_cab.Text)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
+  <Fact>
   Public Sub LaFatturaRicevutaFiscaleDifferitaHaLaSuaNumerazione()
     Dim oMenu As CLE__MENU = NuovoMenu()
     Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN")

@@ -185,6 +185,23 @@ Public Class FRMVEFDIN_FTest
     End Try
   End Sub
 
+  ' Guida shows the help as F1 does; a CAB zoom closed without a choice leaves the CAB.
+  <Fact>
+  Public Sub GuidaMostraLAiutoZoomCABAnnullatoLasciaIlCAB()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN_F = Apri(oMenu)
+    Try
+      frm.tlbGuida.PerformClick()
+      Assert.Equal("I:Guida: " & frm.Text, Assert.Single(CType(oMenu.App, APPTEST).lMessaggi))
+      frm.edTm_cab.Focus()
+      AlProssimo(Of NTSZOOM)(Sub(f) f.cmdAnnulla.PerformClick())
+      frm.tlbZoom.PerformClick()
+      Assert.Equal("1600", frm.edTm_cab.Text)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
   ' The window opened by its name, with the seed's invoice D 2026 " " 1 opened through Apri.
   Private Function Apri(ByVal oMenu As CLE__MENU) As FRMVEFDIN_F
     Dim frm As FRMVEFDIN_F = ApriFinestra(Of FRMVEFDIN_F)(oMenu, "FRMVEFDIN_F")
