@@ -280,6 +280,8 @@ LblErr:
                 NTSFormClearDataBinding(Me)
                 For Each ctrl As Control In pnTestataClforn.Controls
                     If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                    ' Il campo svuotato non risulta modificato: lasciarlo non lo convalida
+                    If TypeOf ctrl Is NTSTextBox Then CType(ctrl, NTSTextBox).NTSOldValue = ""
                 Next
                 pnTestataClforn.Enabled = False
                 SetUnboundFiled(0)
@@ -305,7 +307,7 @@ LblErr:
     End Sub
 
     '---------------------------------------------------------------------------------------------
-    'Salvataggio: nChiedi diverso da 0 (-1) chiede conferma, bChiusura quando la form si chiude.
+    'Salvataggio: nChiedi -1 salva senza domanda, 0 chiede conferma; bChiusura quando la form si chiude.
     'Falso se l'utente annulla o il salvataggio non riesce.
     '---------------------------------------------------------------------------------------------
     Public Overridable Function Salva(ByVal nChiedi As Integer, ByVal bChiusura As Boolean) As Boolean
@@ -315,7 +317,7 @@ LblErr:
             ValidaLastControl()
             If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
 
-            If nChiedi <> 0 Then
+            If nChiedi = 0 Then
                 dlgRes = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
             End If
             Select Case dlgRes
@@ -368,7 +370,7 @@ LblErr:
     ' Azzera i campi non legati a colonne: i totali e il totale quantita'
     Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
         For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
-            edTot.Text = nValore.ToString
+            edTot.TextDec = nValore
         Next
     End Sub
 
@@ -519,15 +521,6 @@ LblErr:
         Catch ex As Exception
             Dim strErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
-    End Sub
-
-    ' Nelle note Invio va a capo invece di passare al campo successivo
-    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
-        Me.KeyPreview = False
-    End Sub
-
-    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
-        Me.KeyPreview = True
     End Sub
 
 

@@ -398,6 +398,9 @@ Partial Public Class FRMVEFDIN_F
 
                 NTSZOOM.ZoomStrIn("ZOOMABICAB", DittaCorrente, cleParam)
 
+                ' An empty result means the lookup was closed without a choice.
+                If NTSZOOM.strIn = "" Then Exit Sub
+
                 If NTSZOOM.strIn <> edTm_cab.Text Then
                     edTm_cab.NTSTextDB = NTSZOOM.strIn
                 End If
@@ -568,8 +571,9 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        ' Help is opened by simulating the F1 key.
-        SendKeys.Send("{F1}")
+        ' Help is opened by handing the F1 key to the form (SendKeys reaches no window under Mono
+        ' without a window manager).
+        OnKeyDown(New KeyEventArgs(Keys.F1))
 
     End Sub
 
@@ -640,6 +644,8 @@ Partial Public Class FRMVEFDIN_F
                 NTSFormClearDataBinding(Me)
                 For Each ctrl As Control In Me.pnTestataClforn.Controls
                     If TypeOf ctrl Is NTSTextBox Or ctrl.Name.StartsWith("lbXx_") Then ctrl.Text = ""
+                    ' Il campo svuotato non risulta modificato: lasciarlo non lo convalida
+                    If TypeOf ctrl Is NTSTextBox Then CType(ctrl, NTSTextBox).NTSOldValue = ""
                 Next
                 Me.pnTestataClforn.Enabled = False
                 SetUnboundFiled(0)
@@ -663,7 +669,7 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
     ''' <summary>
-    ''' Salvataggio del documento: nChiedi diverso da 0 chiede conferma, bChiusura quando la form si chiude.
+    ''' Salvataggio del documento: nChiedi -1 salva senza domanda, 0 chiede conferma; bChiusura quando la form si chiude.
     ''' Restituisce False se l'utente annulla o il salvataggio non riesce.
     ''' </summary>
     Public Overridable Function Salva(Optional ByVal nChiedi As Integer = -1, Optional ByVal bChiusura As Boolean = False) As Boolean
@@ -673,7 +679,7 @@ Partial Public Class FRMVEFDIN_F
             ValidaLastControl()
             If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
 
-            If nChiedi <> 0 Then
+            If nChiedi = 0 Then
                 Risposta = oApp.MsgBoxInfoYesNoCancel_DefYes(oApp.Tr(Me, 130415988402832302, "Salvare le modifiche al documento?"))
             End If
             Select Case Risposta
@@ -734,7 +740,7 @@ Partial Public Class FRMVEFDIN_F
     ''' </summary>
     Public Overridable Sub SetUnboundFiled(ByVal nValore As Integer)
         For Each edTot As NTSTextBoxNum In New NTSTextBoxNum() {edTotSpese, edTotSpesev, edTotImponib, edTotImponibv, edTotIva, edTotIvav, edTotale, edTotalev, edResiduo, edResiduov, edTotQuant}
-            edTot.Text = nValore.ToString
+            edTot.TextDec = nValore
         Next
     End Sub
 
