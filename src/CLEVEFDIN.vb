@@ -53,7 +53,8 @@ Public Class CLEVEFDIN
 
   ' Header columns whose change recomputes the totals.
   Private Shared ReadOnly arrImporti() As String = {"tm_speacc", "tm_speaccv", "tm_speimb", "tm_speimbv", "tm_speinc", "tm_speincv", _
-    "tm_bolli", "tm_bolliv", "tm_pagato", "tm_pagatov", "tm_abbuono", "tm_abbuonov", "tm_valuta", "tm_cambio", "tm_codese"}
+    "tm_bolli", "tm_bolliv", "tm_pagato", "tm_pagatov", "tm_abbuono", "tm_abbuonov", "tm_valuta", "tm_cambio", "tm_codese", _
+    "tm_scont1", "tm_scont2", "tm_scopag"}
 
   ' Account defaults: header column, ANAGRA column.
   Private Shared ReadOnly arrDefaultConto(,) As String = { _
@@ -304,7 +305,7 @@ Public Class CLEVEFDIN
   ' Totals of the document from the lines of its DDTs and the header's expenses: writes the header's
   ' totals and raises "AggTotali." (expenses, taxable, VAT, total, remaining, each followed by its
   ' value in currency, then the total quantity). The instalments are set again (one, of the whole
-  ' total) when bRicalcolaScadenze or when they don't add up to the total.
+  ' total) when bRicalcolaScadenze or when they don't add up to the total (0 included).
   Public Overridable Sub CalcolaTotali(ByVal bRicalcolaScadenze As Boolean)
     Dim dtr As DataRow
     Dim nValuta As Integer
@@ -344,7 +345,7 @@ Public Class CLEVEFDIN
       For k As Integer = 1 To 8
         dSommaRate += NTSCDec(dtr("tm_impsca_" & k.ToString))
       Next
-      If bRicalcolaScadenze OrElse (dTotale <> 0 AndAlso ArrDbl(dSommaRate, nDec) <> ArrDbl(dTotale, nDec)) Then
+      If bRicalcolaScadenze OrElse ArrDbl(dSommaRate, nDec) <> ArrDbl(dTotale, nDec) Then
         Dim nTipo As Integer = GetTipoPag(NTSCStr(dtr("tm_codpaga")))
         If nTipo = 0 Then nTipo = 3
         For k As Integer = 1 To 8
@@ -384,6 +385,13 @@ Public Class CLEVEFDIN
 
     For Each dtrRiga As DataRow In RigheDDT(dttDDT)
       AggiungiCastelletto(dttIva, NTSCInt(dtrRiga("mm_codiva")), NTSCDec(dtrRiga("mm_valore")), NTSCDec(dtrRiga("mm_valorev")))
+    Next
+    ' The header discounts reduce the goods' taxable of each rate, one after the other
+    For Each dtrIva As DataRow In dttIva.Rows
+      For Each strSconto As String In New String() {"tm_scont1", "tm_scont2", "tm_scopag"}
+        dtrIva("imponibile") = CDec(dtrIva("imponibile")) - ArrDbl(CDec(dtrIva("imponibile")) * NTSCDec(dtr(strSconto)) / 100, Decimali(0))
+        dtrIva("imponibilev") = CDec(dtrIva("imponibilev")) - ArrDbl(CDec(dtrIva("imponibilev")) * NTSCDec(dtr(strSconto)) / 100, Decimali(nValuta))
+      Next
     Next
     AggiungiCastelletto(dttIva, nCodivaSpese, _
       NTSCDec(dtr("tm_speacc")) + NTSCDec(dtr("tm_speimb")) + NTSCDec(dtr("tm_speinc")) + NTSCDec(dtr("tm_bolli")), _
@@ -518,10 +526,14 @@ Public Class CLEVEFDIN
         ImpostaConto(e.Row)
       Case "tm_valuta"
         e.Row("tm_cambio") = CambioValuta(NTSCInt(e.Row("tm_valuta")))
+      Case "tm_speaccv", "tm_speimbv", "tm_speincv", "tm_bolliv", "tm_pagatov", "tm_abbuonov"
+        ' In a foreign currency the amount in currency sets its domestic column at the document's rate
+        If NTSCInt(e.Row("tm_valuta")) <> 0 Then ImpostaInterno(e.Row, strCol.Substring(0, strCol.Length - 1), ConvImpValuta(NTSCDec(e.Row(strCol))))
       Case "tm_codpaga"
         ThrowRemoteEvent(New NTSEventArgs("edDtPrimoP:" & IIf(GetTipoPag(NTSCStr(e.Row("tm_codpaga"))) = 4, "S", "N").ToString))
       Case "tm_abi", "tm_cab"
         If TrovaDescr("TABABI", NTSCStr(e.Row("tm_abi")), strDescr) Then ImpostaInterno(e.Row, "tm_banc1", strDescr)
+        ImpostaInterno(e.Row, "tm_banc2", "")
         For Each dtrT As DataRow In dsDB.Tables("TABCAB").Rows
           If NTSCInt(dtrT("tb_codabi")) = NTSCInt(e.Row("tm_abi")) AndAlso NTSCInt(dtrT("tb_codcab")) = NTSCInt(e.Row("tm_cab")) Then
             ImpostaInterno(e.Row, "tm_banc2", NTSCStr(dtrT("tb_descab")))

@@ -11,4 +11,6 @@ Public Class CLE__PATB
   Public strDescr As String = ""
   Public strOut As String = ""
   Public strTipo As String = ""
+  ' The rows to list, when the caller knows them (ZOOMDDT).
+  Public dttElenco As DataTable
 End Class

@@ -705,10 +705,12 @@ Partial Public Class FRMVEFDIN_F
             ' Elenco dei DDT del conto non ancora fatturati
             myZoomPar.lContoCF = oCleFdin.lContoCF
             myZoomPar.strTipo = IIf(oCleFdin.IsDocumentoEmesso(cbTipoDoc.SelectedValue), "B", "M")
+            myZoomPar.dttElenco = oCleFdin.ElencoDDTDaFatturare
             NTSZOOM.strIn = ""
             NTSZOOM.ZoomStrIn("ZOOMDDT", DittaCorrente, myZoomPar)
             If NTSZOOM.strIn = "" Then Exit Sub
             If Not oCleFdin.CollegaDDT(myZoomPar.strTipo, myZoomPar.nAnno, myZoomPar.strAlfpar, myZoomPar.lNumpar) Then Exit Sub
+            dcFdin.CurrencyManager.Refresh()
             Me.edTotQuant.Text = "0"
             BloccaSbloccaControlli()
 
@@ -724,6 +726,7 @@ Partial Public Class FRMVEFDIN_F
             If dtrDDT Is Nothing Then Exit Sub
             If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832307, "Togliere dalla fattura il DDT |" & NTSCStr(dtrDDT("tm_numdoc")) & "|?")) = DialogResult.No Then Exit Sub
             If Not oCleFdin.ScollegaDDT(NTSCStr(dtrDDT("tm_tipork")), NTSCInt(dtrDDT("tm_anno")), NTSCStr(dtrDDT("tm_serie")), NTSCInt(dtrDDT("tm_numdoc"))) Then Exit Sub
+            dcFdin.CurrencyManager.Refresh()
             Me.edTotQuant.Text = "0"
             BloccaSbloccaControlli()
 

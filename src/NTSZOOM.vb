@@ -56,8 +56,8 @@ Public Class NTSZOOM
 
   ' Shows the list of the zoom strZoom: ZOOMANAGRA (customers or suppliers by oPar.strTipo),
   ' ZOOMDESTDIV (destinations of oPar.lContoCF), ZOOMDOCUMENTI (documents of type oPar.strTipo, year
-  ' oPar.nAnno, series oPar.strAlfpar: fills strAlfpar and lNumpar), ZOOMDDT (DDTs of type oPar.strTipo
-  ' of the account oPar.lContoCF not yet invoiced: fills nAnno, strAlfpar and lNumpar), ZOOMSERIE (series of the type
+  ' oPar.nAnno, series oPar.strAlfpar: fills strAlfpar and lNumpar), ZOOMDDT (the DDTs oPar.dttElenco
+  ' lists, of the account oPar.lContoCF: fills nAnno, strAlfpar and lNumpar), ZOOMSERIE (series of the type
   ' oPar.strDescr in the year oPar.lContoCF: fills strOut), ZOOMABICAB (branches of the bank ABI
   ' oPar.strDescr), else the table strZoom of CLN_DATA.ElencoCodici (the standard zoom).
   Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByRef oPar As CLE__PATB)
@@ -94,11 +94,9 @@ Public Class NTSZOOM
         Next
       Case "ZOOMDDT"
         strTitolo = "DDT da fatturare del conto " & oPar.lContoCF.ToString
-        For Each dtrT As DataRow In ds.Tables("TESTMAG").Rows
-          If NTSCStr(dtrT("tm_tipork")) = oPar.strTipo AndAlso NTSCInt(dtrT("tm_conto")) = oPar.lContoCF AndAlso NTSCInt(dtrT("tm_numfat")) = 0 Then
-            dtt.Rows.Add(NTSCStr(dtrT("tm_numdoc")), NTSCStr(dtrT("tm_anno")) & "  " & NTSCDate(dtrT("tm_datdoc")).ToShortDateString, _
-                         NTSCStr(dtrT("tm_serie")), NTSCInt(dtrT("tm_numdoc")), NTSCInt(dtrT("tm_anno")))
-          End If
+        For Each dtrT As DataRow In oPar.dttElenco.Rows
+          dtt.Rows.Add(NTSCStr(dtrT("tm_numdoc")), NTSCStr(dtrT("tm_anno")) & "  " & NTSCDate(dtrT("tm_datdoc")).ToShortDateString, _
+                       NTSCStr(dtrT("tm_serie")), NTSCInt(dtrT("tm_numdoc")), NTSCInt(dtrT("tm_anno")))
         Next
       Case "ZOOMSERIE"
         strTitolo = "Serie"

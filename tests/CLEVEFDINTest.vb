@@ -118,8 +118,23 @@ Public Class CLEVEFDINTest
       frm.edTm_codese.NTSTextDB = "1"
       Assert.Equal("Non imponibile art. 8 c.1 lett. a DPR 633/72", frm.lbXx_codese.Text)
       frm.edTm_pagato.NTSTextDB = "100"
-      Assert.Equal({1395D, 0D, 1395D, 1295D}, Importi(frm.edTotImponib, frm.edTotIva, frm.edTotale, frm.edResiduo))
+      Assert.Equal({1326D, 0D, 1326D, 1226D}, Importi(frm.edTotImponib, frm.edTotIva, frm.edTotale, frm.edResiduo))
       Assert.Equal({"E:Il codice 99 non esiste nella tabella TABPAGA"}, CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
+  ' The header discounts (the seed's invoice has 5%) reduce the goods of each VAT rate one after the
+  ' other, before the VAT; the expenses stay as they are.
+  <Fact>
+  Public Sub GliScontiDiTestataRiduconoLaMerceDiOgniAliquota()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "APRI;D;2026; ;1")
+    Try
+      frm.edTm_scopag.NTSTextDB = "10"
+      Assert.Equal({1179.9D, 15D, 1194.9D, 250.57D, 1445.47D}, Importi(frm.edTm_totmerce, frm.edTotSpese, frm.edTotImponib, frm.edTotIva, frm.edTotale))
+      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
     End Try
@@ -138,6 +153,9 @@ Public Class CLEVEFDINTest
       Assert.Equal(0.94D, CLN__STD.NTSCDec(frm.oCleFdin.dttET.Rows(0)("tm_cambio")))
       Assert.Equal({10D, 10D, 2.2D, 12.2D, 12.2D}, Importi(frm.edTotSpesev, frm.edTotImponibv, frm.edTotIvav, frm.edTotalev, frm.edResiduov))
       Assert.Equal(1.01D, frm.oCleFdin.ConvImpValuta(0.9447D))
+      frm.edTm_speaccv.NTSTextDB = "47"                                  ' the amounts in EUR follow at the rate
+      frm.edTm_pagatov.NTSTextDB = "9.4"
+      Assert.Equal({50D, 10D, 50D}, Importi(frm.edTm_speacc, frm.edTm_pagato, frm.edTotSpese))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()

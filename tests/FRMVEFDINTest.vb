@@ -10,7 +10,7 @@ Public Class FRMVEFDINTest
       Assert.Equal("1001", frm.edTm_conto.Text)
       Assert.Equal("Rossi Arredamenti S.r.l.", frm.lbXx_conto.Text)
       Assert.Equal(2, frm.dsFdin.Tables("ELENCODDT").Rows.Count)
-      Assert.Equal({15D, 1395D, 292.5D, 1687.5D, 1687.5D, 24D}, Array.ConvertAll({frm.edTotSpese, frm.edTotImponib, frm.edTotIva, frm.edTotale, _
+      Assert.Equal({15D, 1326D, 278.04D, 1604.04D, 1604.04D, 24D}, Array.ConvertAll({frm.edTotSpese, frm.edTotImponib, frm.edTotIva, frm.edTotale, _
                    frm.edResiduo, frm.edTotQuant}, Function(ed) CLN__STD.NTSCDec(ed.Text)))
       Assert.False(frm.oCleFdin.bHasChanges)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
@@ -184,10 +184,10 @@ Public Class FRMVEFDINTest
       Dim bAncoraAperta As Boolean
       AlProssimo(Of FRMVEDTS1)(Sub(f)
                                  f.edTm_impsca_1.NTSTextDB = 1000D.ToString
-                                 f.cmdOk.PerformClick()       ' 1000 of 1687.50: refused
+                                 f.cmdOk.PerformClick()       ' 1000 of 1604.04: refused
                                  bAncoraAperta = f.Visible
                                  f.cbTm_tippaga_2.SelectedValue = "3"
-                                 f.edTm_impsca_2.NTSTextDB = 687.5D.ToString
+                                 f.edTm_impsca_2.NTSTextDB = 604.04D.ToString
                                  f.cmdOk.PerformClick()
                                End Sub)
       frm.tsFdin.SelectedTabPageIndex = 2
@@ -198,7 +198,7 @@ Public Class FRMVEFDINTest
       frm.tlbSalva.PerformClick()
       Dim dtr As DataRow = Documento(DatabaseSalvato(oMenu), "D", 1)
       Assert.Equal(1000D, CDec(dtr("tm_impsca_1")))
-      Assert.Equal(687.5D, CDec(dtr("tm_impsca_2")))
+      Assert.Equal(604.04D, CDec(dtr("tm_impsca_2")))
       Assert.Equal(3, CInt(dtr("tm_tippaga_2")))
     Finally
       frm.Dispose()
@@ -217,12 +217,12 @@ Public Class FRMVEFDINTest
                                End Sub)
       frm.tsFdin.SelectedTabPageIndex = 2
       frm.cmdCastelletti.PerformClick()
-      ' DDT 1 and 2: 1300 at 22% and 80 at 4%; the 15 of expenses at 22%
+      ' DDT 1 and 2: 1300 at 22% and 80 at 4%, less the header's 5%; the 15 of expenses at 22%
       Assert.Equal(2, arrRighe.Length)
       Assert.Contains("IVA 22%", arrRighe(0))
-      Assert.Contains(Format(1315D, oMenu.App.FormatImporti), arrRighe(0))
-      Assert.Contains(Format(289.3D, oMenu.App.FormatImporti), arrRighe(0))
-      Assert.Contains(Format(3.2D, oMenu.App.FormatImporti), arrRighe(1))
+      Assert.Contains(Format(1250D, oMenu.App.FormatImporti), arrRighe(0))
+      Assert.Contains(Format(275D, oMenu.App.FormatImporti), arrRighe(0))
+      Assert.Contains(Format(3.04D, oMenu.App.FormatImporti), arrRighe(1))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
@@ -302,6 +302,38 @@ Public Class FRMVEFDINTest
       Assert.Equal("Banco BPM", dtr("tm_banc1"))
       Assert.Equal("Milano - Cordusio", dtr("tm_banc2"))
       Assert.Equal("Milano - Cordusio", frm.edTm_banc2.Text)
+      frm.edTm_cab.NTSTextDB = "9999"                                ' no such branch: no name
+      Assert.Equal("", frm.edTm_banc2.Text)
+      Assert.Empty(CType(oMenu.App, APPTEST).Errori)
+    Finally
+      frm.Dispose()
+    End Try
+  End Sub
+
+  ' Aggiungi DDT offers the DDTs the open invoice can still take; Netto and Documento follow the DDTs at
+  ' once, and a total fallen to 0 leaves no instalment.
+  <Fact>
+  Public Sub AggiungiETogliDDTAggiornanoElencoTotaliERate()
+    Dim oMenu As CLE__MENU = NuovoMenu()
+    AlProssimo(Of FRM__MSG2)(Sub(f) f.cmdOk.PerformClick())
+    Dim frm As FRMVEFDIN = ApriFinestra(Of FRMVEFDIN)(oMenu, "FRMVEFDIN", "NUOD;D;2026; ;1001")
+    Dim lstCodici As New List(Of String)
+    Try
+      frm.tsFdin.SelectedTabPageIndex = 1
+      Scegli("4")
+      frm.cmdDDTAdd.PerformClick()
+      Assert.Equal({380D, 463.6D}, {CLN__STD.NTSCDec(frm.edTm_totmerce.Text), CLN__STD.NTSCDec(frm.edTm_totdoc.Text)})
+      Scegli("", lstCodici)
+      frm.cmdDDTAdd.PerformClick()
+      Assert.Equal({"3"}, lstCodici)
+      frm.grDDT.CurrentCell = frm.grDDT.Rows(0).Cells(0)
+      frm.cmdDDTDel.PerformClick()
+      Assert.Equal(0D, CLN__STD.NTSCDec(frm.edTm_totdoc.Text))
+      Assert.Equal(0D, CDec(frm.oCleFdin.dttET.Rows(0)("tm_impsca_1")))
+      lstCodici.Clear()
+      Scegli("", lstCodici)
+      frm.cmdDDTAdd.PerformClick()
+      Assert.Equal({"3", "4"}, lstCodici)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()

@@ -10,7 +10,7 @@ Public Class FRMVEFDIN_FTest
       Assert.True(frm.tsFdin.Visible)
       Assert.Equal("Rossi Arredamenti S.r.l.", frm.lbXx_conto.Text)
       Assert.Equal(2, frm.dsFdin.Tables("ELENCODDT").Rows.Count)
-      Assert.Equal(1687.5D, CLN__STD.NTSCDec(frm.edTotale.Text))
+      Assert.Equal(1604.04D, CLN__STD.NTSCDec(frm.edTotale.Text))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
@@ -73,13 +73,13 @@ Public Class FRMVEFDIN_FTest
                                  strRata1 = f.edTm_impsca_1.Text
                                  f.edTm_impsca_1.NTSTextDB = "1000"
                                  f.cbTm_tippaga_2.SelectedValue = 2
-                                 f.edTm_impsca_2.NTSTextDB = "687.5"
+                                 f.edTm_impsca_2.NTSTextDB = "604.04"
                                  f.cmdOk.PerformClick()
                                End Sub)
       frm.cmdModifScad.PerformClick()
-      Assert.Equal(1687.5D, CLN__STD.NTSCDec(strRata1))
+      Assert.Equal(1604.04D, CLN__STD.NTSCDec(strRata1))
       Dim dtr As DataRow = frm.oCleFdin.dttET.Rows(0)
-      Assert.Equal({1000D, 687.5D}, {CDec(dtr("tm_impsca_1")), CDec(dtr("tm_impsca_2"))})
+      Assert.Equal({1000D, 604.04D}, {CDec(dtr("tm_impsca_1")), CDec(dtr("tm_impsca_2"))})
       Assert.Equal(2, CInt(dtr("tm_tippaga_2")))
       Assert.True(frm.oCleFdin.bHasChanges)
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
@@ -88,7 +88,8 @@ Public Class FRMVEFDIN_FTest
     End Try
   End Sub
 
-  ' The DDTs' zoom lists only the account's DDTs not yet invoiced; the one picked joins the invoice.
+  ' The DDTs' zoom lists only the account's DDTs the invoice can still take; the one picked joins the
+  ' invoice and its totals.
   <Fact>
   Public Sub AggiungiDDTElencaSoloQuelliDaFatturare()
     Dim oMenu As CLE__MENU = NuovoMenu()
@@ -106,7 +107,11 @@ Public Class FRMVEFDIN_FTest
       frm.cmdDDTAdd.PerformClick()
       Assert.Equal({"3", "4"}, lstCodici)
       Assert.Equal(3, frm.dsFdin.Tables("ELENCODDT").Rows.Count)
-      Assert.Equal(2141.34D, CLN__STD.NTSCDec(frm.edTotale.Text))
+      Assert.Equal({2035.19D, 2035.19D}, {CLN__STD.NTSCDec(frm.edTotale.Text), CLN__STD.NTSCDec(frm.edTm_totdoc.Text)})
+      lstCodici.Clear()
+      Scegli("", lstCodici)
+      frm.cmdDDTAdd.PerformClick()
+      Assert.Equal({"4"}, lstCodici)                                ' the DDT just added isn't offered again
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
