@@ -134,11 +134,7 @@ Public Class FRM__CHIL
     Dim ctl As NTSTextBox = NTSTextBoxAttivo()
     If ctl IsNot Nothing AndAlso ctl.Enabled Then ctl.NTSTextDB = ctl.Text
     Dim edMemo As NTSMemoBox = TryCast(NTSControlloAttivo(), NTSMemoBox)
-    If edMemo IsNot Nothing AndAlso edMemo.Enabled Then
-      For Each oBind As Binding In edMemo.DataBindings
-        oBind.WriteValue()
-      Next
-    End If
+    If edMemo IsNot Nothing AndAlso edMemo.Enabled Then edMemo.NTSConferma()
   End Sub
 
   ' Closing a window validates the focused field only, as Windows does: Mono validates every field,

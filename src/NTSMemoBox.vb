@@ -34,13 +34,17 @@ Public Class NTSMemoBox
     End Sub
 
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-        If Text <> strOldValue Then
-            For Each oBind As Binding In DataBindings
-                oBind.WriteValue()
-            Next
-            strOldValue = Text
-        End If
+        NTSConferma()
         MyBase.OnValidating(e)
+    End Sub
+
+    ' il testo cambiato va nella riga legata
+    Public Overridable Sub NTSConferma()
+        If Text = strOldValue Then Return
+        For Each oBind As Binding In DataBindings
+            oBind.WriteValue()
+        Next
+        strOldValue = Text
     End Sub
 
 End Class
