@@ -532,7 +532,8 @@ Public Class CLEVEFDIN
       Case "tm_codpaga"
         ThrowRemoteEvent(New NTSEventArgs("edDtPrimoP:" & IIf(GetTipoPag(NTSCStr(e.Row("tm_codpaga"))) = 4, "S", "N").ToString))
       Case "tm_abi", "tm_cab"
-        If TrovaDescr("TABABI", NTSCStr(e.Row("tm_abi")), strDescr) Then ImpostaInterno(e.Row, "tm_banc1", strDescr)
+        TrovaDescr("TABABI", NTSCStr(e.Row("tm_abi")), strDescr)
+        ImpostaInterno(e.Row, "tm_banc1", strDescr)
         ImpostaInterno(e.Row, "tm_banc2", "")
         For Each dtrT As DataRow In dsDB.Tables("TABCAB").Rows
           If NTSCInt(dtrT("tb_codabi")) = NTSCInt(e.Row("tm_abi")) AndAlso NTSCInt(dtrT("tb_codcab")) = NTSCInt(e.Row("tm_cab")) Then

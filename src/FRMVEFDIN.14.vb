@@ -526,5 +526,13 @@ LblErr:
         End Try
     End Sub
 
+    ' Nelle note Invio va a capo invece di passare al campo successivo
+    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
+        Me.KeyPreview = False
+    End Sub
+
+    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
+        Me.KeyPreview = True
+    End Sub
 
 End Class

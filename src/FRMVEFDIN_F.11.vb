@@ -785,4 +785,13 @@ Partial Public Class FRMVEFDIN_F
         End Try
     End Sub
 
+    ' Nelle note Invio va a capo invece di passare al campo successivo
+    Public Overridable Sub edTm_note_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Enter
+        Me.KeyPreview = False
+    End Sub
+
+    Public Overridable Sub edTm_note_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles edTm_note.Leave
+        Me.KeyPreview = True
+    End Sub
+
 End Class

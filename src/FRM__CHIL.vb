@@ -47,15 +47,15 @@ Public Class FRM__CHIL
   End Sub
 
   ' Enter moves to the next field like Tab, when the key is released: the field's own KeyDown has run
-  ' by then and may have cancelled it (NTSKeyDownEnterNotEmulateTabNow). Not in multi-line texts and
-  ' on buttons. F1 opens the help of the window.
+  ' by then and may have cancelled it (NTSKeyDownEnterNotEmulateTabNow). Not on buttons; the notes
+  ' switch KeyPreview off to keep their Enter. F1 opens the help of the window.
   Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
     MyBase.OnKeyDown(e)
     If e.KeyCode = Keys.F1 Then
       oApp.MsgBoxInfo(oApp.Tr(Me, 0, "Guida: |" & Me.Text & "|"))
     ElseIf e.KeyCode = Keys.Enter AndAlso e.Modifiers = Keys.None Then
       Dim ctl As Control = NTSControlloAttivo()
-      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase OrElse TypeOf ctl Is NTSMemoBox)
+      bEmulaTab = Not (ctl Is Nothing OrElse TypeOf ctl Is ButtonBase)
     End If
   End Sub
 

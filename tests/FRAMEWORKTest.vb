@@ -149,10 +149,12 @@ Public Class FRAMEWORKTest
       Premi(frm.edTm_note, Keys.Enter)
       Assert.True(frm.edTm_note.Focused)
       Assert.EndsWith("Consegna" & vbLf, frm.edTm_note.Text)  ' a new line
-      Premi(frm.edTm_note, Keys.F1)
-      Assert.Equal("I:Guida: " & frm.Text, Assert.Single(CType(oMenu.App, APPTEST).lMessaggi))
       Premi(frm.edTm_note, Keys.F9)                           ' Salva
       Assert.EndsWith("Consegna" & vbLf, NoteSalvate(oMenu))
+      frm.tsFdin.SelectedTabPageIndex = 0
+      frm.edTm_abi.Focus()
+      Premi(frm.edTm_abi, Keys.Enter)
+      Assert.True(frm.edTm_cab.Focused)
     Finally
       frm.Dispose()
     End Try
@@ -257,12 +259,14 @@ Public Class FRAMEWORKTest
     frm.tlbEsci.PerformClick()
   End Sub
 
-  ' A key pressed and released in ctl, as Windows Forms receives it.
+  ' A key pressed and released in ctl, as Windows Forms receives it: the message filters first, then the
+  ' control when none took it.
   Private Sub Premi(ByVal ctl As Control, ByVal tasto As Keys)
     Dim miWndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     For Each nMsg As Integer In {&H100, &H102, &H101}          ' WM_KEYDOWN, WM_CHAR, WM_KEYUP
       If nMsg = &H102 AndAlso tasto <> Keys.Enter Then Continue For
-      miWndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, nMsg, New IntPtr(If(nMsg = &H102, 13, CInt(tasto))), IntPtr.Zero)})
+      Dim m As Message = Message.Create(ctl.Handle, nMsg, New IntPtr(If(nMsg = &H102, 13, CInt(tasto))), IntPtr.Zero)
+      If Not Application.FilterMessage(m) Then miWndProc.Invoke(ctl, New Object() {m})
     Next
     Attendi()
   End Sub

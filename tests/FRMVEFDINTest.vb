@@ -304,6 +304,8 @@ Public Class FRMVEFDINTest
       Assert.Equal("Milano - Cordusio", frm.edTm_banc2.Text)
       frm.edTm_cab.NTSTextDB = "9999"                                ' no such branch: no name
       Assert.Equal("", frm.edTm_banc2.Text)
+      frm.edTm_abi.NTSTextDB = "9999"                                ' no such bank: no name
+      Assert.Equal("", dtr("tm_banc1"))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
