@@ -170,7 +170,7 @@ Partial Public Class FRMVEFDIN
 			edTm_resto.NTSSetParam(oMenu, oApp.Tr(Me, 129587626623144531, "Resto"), oApp.FormatImporti, 13, -9999999999D, 99999999999D)
 			edTm_totomagv.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241283521, "Omaggi in valuta"), oApp.FormatImpVal, 13, -9999999999D, 99999999999D)
 			edTm_totomag.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241439694, "Omaggi"), oApp.FormatImporti, 13, -9999999999D, 99999999999D)
-			edTm_totdocv.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241595867, "Totale documento in valuta"), oApp.FormatImporti, 13, -9999999999D, 99999999999D)
+			edTm_totdocv.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241595867, "Totale documento in valuta"), oApp.FormatImpVal, 13, -9999999999D, 99999999999D)
 			
 			edTm_totdoc.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241752040, "Totale documento"), oApp.FormatImporti, 13, -9999999999D, 99999999999D)
 			edTotIvav.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241908213, "Totale IVA in valuta"), oApp.FormatImpVal, 13, -9999999999D, 99999999999D)

@@ -112,7 +112,10 @@ Partial Public Class FRMVEFDIN
             ' point at discarded tables.
             NTSFormClearDataBinding(Me)
 
-            If NOT oCleFdin.NuovoDocumento(DittaCorrente, cbTipoDoc.SelectedValue.ToString, NTSCInt(Me.edAnnoDoc.Text), Me.edSerieDoc.Text, NTSCInt(Me.edNumDoc.Text)) Then Exit Sub
+            If NOT oCleFdin.NuovoDocumento(DittaCorrente, cbTipoDoc.SelectedValue.ToString, NTSCInt(Me.edAnnoDoc.Text), Me.edSerieDoc.Text, NTSCInt(Me.edNumDoc.Text)) Then
+                bInLoadDoc = False
+                Exit Sub
+            End If
 
             ' Freshly created rows are accepted so they do not count as unsaved changes.
             dsFdin.AcceptChanges()
@@ -191,7 +194,10 @@ Partial Public Class FRMVEFDIN
 
             NTSFormClearDataBinding(Me)
 
-            If Not oCleFdin.ApriDoc(DittaCorrente, False, cbTipoDoc.SelectedValue.ToString, NTSCInt(Me.edAnnoDoc.Text), Me.edSerieDoc.Text, NTSCInt(Me.edNumDoc.Text), dsFdin) Then Exit Sub
+            If Not oCleFdin.ApriDoc(DittaCorrente, False, cbTipoDoc.SelectedValue.ToString, NTSCInt(Me.edAnnoDoc.Text), Me.edSerieDoc.Text, NTSCInt(Me.edNumDoc.Text), dsFdin) Then
+                bInLoadDoc = False
+                Exit Sub
+            End If
 
             dsFdin.AcceptChanges()
 

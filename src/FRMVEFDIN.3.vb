@@ -135,9 +135,10 @@ Partial Public Class FRMVEFDIN
 
             For i = 0 To arrMessEvent.Length - 1
 
-                ' The first ten characters name the message, character 10 is skipped and the
-                ' payload starts at index 11.
-                Select Case arrMessEvent(i).Substring(0, 10)
+                ' The first ten characters name the message (a shorter segment, such as the empty one
+                ' before a leading "|", matches none), character 10 is skipped and the payload starts
+                ' at index 11.
+                Select Case arrMessEvent(i).PadRight(10).Substring(0, 10)
 
                     Case "VNoteConto"
 

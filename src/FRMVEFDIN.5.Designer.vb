@@ -478,7 +478,7 @@ Partial Class FRMVEFDIN
         '
         'ckTm_flcont
         '
-        Me.ckTm_flcont.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.ckTm_flcont.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckTm_flcont.Enabled = False
         Me.ckTm_flcont.Location = New System.Drawing.Point(0, 0)
         Me.ckTm_flcont.Name = "ckTm_flcont"

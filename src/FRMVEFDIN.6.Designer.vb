@@ -293,7 +293,7 @@ Partial Class FRMVEFDIN
         '
         'edTm_totmerce
         '
-        edTm_totmerce.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        edTm_totmerce.Cursor = System.Windows.Forms.Cursors.Default
         edTm_totmerce.Enabled = False
         edTm_totmerce.Location = New System.Drawing.Point(159, 120)
         edTm_totmerce.Name = "edTm_totmerce"
@@ -466,7 +466,7 @@ Partial Class FRMVEFDIN
         '
         'edTm_speimb
         '
-        edTm_speimb.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        edTm_speimb.Cursor = System.Windows.Forms.Cursors.Default
         edTm_speimb.Enabled = False
         edTm_speimb.Location = New System.Drawing.Point(159, 52)
         edTm_speimb.Name = "edTm_speimb"

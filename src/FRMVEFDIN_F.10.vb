@@ -219,7 +219,7 @@ Partial Public Class FRMVEFDIN_F
             '-----Tm_totomag
             edTm_totomag.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241439694, "Omaggi"), oApp.FormatImporti, 13, -9999999999, 99999999999)
             '-----Tm_totdocv
-            edTm_totdocv.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241595867, "Totale documento in valuta"), oApp.FormatImporti, 13, -9999999999, 99999999999)
+            edTm_totdocv.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241595867, "Totale documento in valuta"), oApp.FormatImpVal, 13, -9999999999, 99999999999)
             '-----Tm_totdoc
             edTm_totdoc.NTSSetParam(oMenu, oApp.Tr(Me, 128230023241752040, "Totale documento"), oApp.FormatImporti, 13, -9999999999, 99999999999)
             '-----TotIvav

@@ -93,6 +93,7 @@ Partial Public Class FRMVEFDIN_F
 
             If Not oCleFdin.NuovoDocumento(DittaCorrente, cbTipoDoc.SelectedValue.ToString, _
                                  NTSCInt(edAnnoDoc.Text), edSerieDoc.Text, NTSCInt(edNumDoc.Text)) Then
+                bInLoadDoc = False
                 Exit Sub
             End If
 
@@ -183,6 +184,7 @@ Partial Public Class FRMVEFDIN_F
 
             If Not oCleFdin.ApriDoc(DittaCorrente, False, cbTipoDoc.SelectedValue.ToString, _
                                     NTSCInt(edAnnoDoc.Text), edSerieDoc.Text, NTSCInt(edNumDoc.Text), dsFdin) Then
+                bInLoadDoc = False
                 Exit Sub
             End If
 
@@ -366,7 +368,7 @@ Partial Public Class FRMVEFDIN_F
                     End If
                 End If
 
-            ElseIf edNumDoc.Focused Or edSerieDoc.Focused Or edSerieDoc.Focused Or cbTipoDoc.Focused Then
+            ElseIf edNumDoc.Focused Or edSerieDoc.Focused Or edAnnoDoc.Focused Or cbTipoDoc.Focused Then
                 ' With the tabs visible a document is already open, and the document lookup is not
                 ' offered.
                 If tsFdin.Visible Then Exit Sub

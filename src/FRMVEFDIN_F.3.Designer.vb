@@ -301,7 +301,7 @@ Partial Class FRMVEFDIN_F
         Me.edTm_numregef.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_numregef.Size = New System.Drawing.Size(115, 20)
         Me.edTm_numregef.TabIndex = 99
-        Me.ckTm_flcont.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.ckTm_flcont.Cursor = System.Windows.Forms.Cursors.Default
         Me.ckTm_flcont.Enabled = False
         Me.ckTm_flcont.Location = New System.Drawing.Point(0, 0)
         Me.ckTm_flcont.Name = "ckTm_flcont"

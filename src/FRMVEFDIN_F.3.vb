@@ -69,14 +69,14 @@ Partial Public Class FRMVEFDIN_F
             ' skipped while a document is loading.
             If Me.bInLoadDoc = True Then Exit Sub
 
-            ' This only checks the whole string. Each part split on "|" still needs at least 10
-            ' characters, or Substring throws and the Catch below logs it.
+            ' This only checks the whole string. A part split on "|" shorter than 10 characters (the
+            ' empty one before a leading "|") is padded and matches no message.
             If e.TipoEvento.Trim.Length < 10 Then Exit Sub
             Dim events() As String = e.TipoEvento.Split("|"c)
             For Evento = 0 To events.Length - 1
                 ' Each part is a 10-character code, one separator character, then the payload from
                 ' index 11. A part of exactly 10 characters makes Substring(11) throw.
-                Select Case events(Evento).Substring(0, 10)
+                Select Case events(Evento).PadRight(10).Substring(0, 10)
                     Case "VNoteConto"
                         Messaggio = NTSNewFormModal("FRM__MSG2")
                         Messaggio.Init(oMenu, Nothing, DittaCorrente, Nothing)

@@ -466,7 +466,7 @@ Partial Class FRMVEFDIN_F
         lbIncasso.Text = "Incasso"
         lbIncasso.Tooltip = ""
         lbIncasso.UseMnemonic = False
-        edTm_speimb.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        edTm_speimb.Cursor = System.Windows.Forms.Cursors.Default
         edTm_speimb.Enabled = False
         edTm_speimb.Location = New System.Drawing.Point(159, 52)
         edTm_speimb.Name = "edTm_speimb"

@@ -498,7 +498,7 @@ Partial Public Class FRMVEFDIN_F
         '
         'edTm_annpar
         '
-        Me.edTm_annpar.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTm_annpar.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTm_annpar.EditValue = ""
         Me.edTm_annpar.Location = New System.Drawing.Point(67, 26)
         Me.edTm_annpar.Name = "edTm_annpar"

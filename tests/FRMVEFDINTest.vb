@@ -336,6 +336,8 @@ Public Class FRMVEFDINTest
       Scegli("", lstCodici)
       frm.cmdDDTAdd.PerformClick()
       Assert.Equal({"3", "4"}, lstCodici)
+      frm.GestisciEventiEntity(frm.oCleFdin, New NTSEventArgs("|AggTotali.:1§2§3§4§5§6§7§8§9§10"))   ' the "|Nome|..." form
+      Assert.Equal(7D, CLN__STD.NTSCDec(frm.edTotale.Text))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()

@@ -112,6 +112,8 @@ Public Class FRMVEFDIN_FTest
       Scegli("", lstCodici)
       frm.cmdDDTAdd.PerformClick()
       Assert.Equal({"4"}, lstCodici)                                ' the DDT just added isn't offered again
+      frm.GestisciEventiEntity(frm.oCleFdin, New NTSEventArgs("|AggTotali.:1§2§3§4§5§6§7§8§9§10"))   ' the "|Nome|..." form
+      Assert.Equal(7D, CLN__STD.NTSCDec(frm.edTotale.Text))
       Assert.Empty(CType(oMenu.App, APPTEST).Errori)
     Finally
       frm.Dispose()
