@@ -10,9 +10,7 @@ Partial Public Class FRMVEFDIN
             'tipo doc diff
 
             Dim oTabDoc As New DataTable
-            Dim oTabTipoDef As New DataTable
-            Dim oTabTipoEstero As New DataTable
-            Dim oTabAgenzia As New DataTable
+            Dim oTabAcuradi As New DataTable
 
             oTabDoc.Columns.Add("cod", GetType(String))
             oTabDoc.Columns.Add("val", GetType(String))
@@ -29,17 +27,15 @@ Partial Public Class FRMVEFDIN
             cbTipoDoc.ValueMember = "cod"
             cbTipoDoc.DisplayMember = "val"
 
-            oTabTipoEstero.Columns.Add("cod", GetType(String))
-            oTabTipoEstero.Columns.Add("val", GetType(String))
+            oTabAcuradi.Columns.Add("cod", GetType(String))
+            oTabAcuradi.Columns.Add("val", GetType(String))
             ' A single space is the code for "no one handles transport".
-            oTabTipoEstero.Rows.Add(New Object() {" ", "(Nessuno)"})
-            oTabTipoEstero.Rows.Add(New Object() {"D", "Destinatario"})
-            oTabTipoEstero.Rows.Add(New Object() {"M", "Mittente"})
-            oTabTipoEstero.Rows.Add(New Object() {"V", "Vettore"})
+            oTabAcuradi.Rows.Add(New Object() {" ", "(Nessuno)"})
+            oTabAcuradi.Rows.Add(New Object() {"D", "Destinatario"})
+            oTabAcuradi.Rows.Add(New Object() {"M", "Mittente"})
+            oTabAcuradi.Rows.Add(New Object() {"V", "Vettore"})
 
-            ' The value and display columns use the same "cod"/"val" names as the document type
-            ' list.
-            cbTm_acuradi.DataSource = oTabTipoEstero
+            cbTm_acuradi.DataSource = oTabAcuradi
             cbTm_acuradi.ValueMember = "cod"
             cbTm_acuradi.DisplayMember = "val"
 

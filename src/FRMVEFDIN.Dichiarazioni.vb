@@ -13,8 +13,6 @@ Partial Public Class FRMVEFDIN
 #Region " Dichiarazioni "
 
   Public Sub New()
-    ' MyBase.New must stay the first statement. The module settings below run after it, so they
-    ' replace any value the base constructor gave them.
     MyBase.New()
 
     ' Moduli del modulo.
@@ -25,22 +23,14 @@ Partial Public Class FRMVEFDIN
     ModuliPtn_P = 0
     ModuliPtnExt_P = 0
 
-    ' Both binding sources are created in the constructor, so they exist before any document is
-    ' loaded or bound.
     dcFdin = New BindingSource
     dcFdinDDT = New BindingSource
     bInLoadDoc = False
   End Sub
 
-  ''' <summary>
-  ''' Managed components are released only when disposing is True. On the finalizer path they are
-  ''' left alone, and the base class is always called so its own cleanup runs.
-  ''' </summary>
   Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
     ' If user has called Dispose, dispose the components
     If disposing Then
-      ' components stays Nothing when the designer added no component that needs disposing, so
-      ' this check avoids a null reference.
       If Not (Me.components Is Nothing) Then
         Me.components.Dispose()
       End If
@@ -54,9 +44,6 @@ Partial Public Class FRMVEFDIN
 
 #Region " Controls "
 
-  ''' <summary>
-  ''' WithEvents lets handlers attach to these controls through Handles clauses.
-  ''' </summary>
   Public WithEvents pnTestataTop As SytaVan.NTSPanel
   Public WithEvents cbTipoDoc As SytaVan.NTSComboBox
   Public WithEvents lbXx_conto As SytaVan.NTSLabel

@@ -23,7 +23,6 @@ Partial Public Class FRMVEFDIN
         Dim rc As Integer = 0
         Dim nRetPE As Object
         Dim nNumTab As Integer
-        Dim cFuncPE As String = ""
         Dim cCaption As String = "Reports1"
         Dim cProgrammaRpt As String = "BSVEFATD.rpt"
         Dim cSelezioneRp As String = ""
@@ -64,8 +63,8 @@ Partial Public Class FRMVEFDIN
                     Return
             End Select
 
-            Dim cValNumDoc As String
-            cValNumDoc = ""
+            Dim strNumCliPvr As String
+            strNumCliPvr = ""
 
             ' Only type "D" gets a payment-slip reference, and only when PVR handling is on. The
             ' number is the 6-digit customer number, led by a 2-digit currency code and followed
@@ -73,26 +72,26 @@ Partial Public Class FRMVEFDIN
             If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
                 If oCleFdin.bGestPVR Then
 
-                    cValNumDoc = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
+                    strNumCliPvr = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
 
                     ' Left-pads with zeros to 6 digits, e.g. "1234" becomes "001234". Longer
                     ' values are left as they are, because the loop does not run.
-                    For i As Integer = 1 To 6 - Len(cValNumDoc)
-                        cValNumDoc = "0" & cValNumDoc
+                    For i As Integer = 1 To 6 - Len(strNumCliPvr)
+                        strNumCliPvr = "0" & strNumCliPvr
                     Next
 
                     ' A zero tm_valuta gives "03" when the program currency is EUR and "01"
                     ' otherwise. A non-zero tm_valuta swaps them. For example, "001234" with zero
                     ' tm_valuta under EUR becomes "03001234".
                     If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) = 0 Then
-                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "03", "01").ToString & cValNumDoc
+                        strNumCliPvr = IIf(oApp.ValutaCorrente = "EUR", "03", "01").ToString & strNumCliPvr
                     Else
-                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "01", "03").ToString & cValNumDoc
+                        strNumCliPvr = IIf(oApp.ValutaCorrente = "EUR", "01", "03").ToString & strNumCliPvr
                     End If
 
                     ' The check digit is computed over the full 8-character prefix, so it must be
                     ' appended after the currency code.
-                    cValNumDoc = cValNumDoc & calcolaPVRCheck(cValNumDoc)
+                    strNumCliPvr = strNumCliPvr & calcolaPVRCheck(strNumCliPvr)
 
                 End If
             End If
@@ -106,7 +105,7 @@ Partial Public Class FRMVEFDIN
                            "{testmag.tm_tipork} = '" & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString & "' AND " & _
                            "{movmag.mm_stasino} <> 'N' AND {movmag.mm_stasino} <> 'B'"
 
-            ' This adds the magazine match between KEYMAG and MOVMAG only when bUsaKeyMag is set.
+            ' The warehouse join between KEYMAG and MOVMAG is added only when bUsaKeyMag is set.
             If oCleFdin.bUsaKeyMag Then cSelezioneRp = cSelezioneRp & " AND {KEYMAG.km_magaz} = {MOVMAG.mm_magaz}"
 
             nRetPE = oMenu.ReportPEInit(oApp.Ditta, Me, "BSVEFDIN", cCaption, dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString, 0, nDestin, cProgrammaRpt, False, "Stampa Fattura differita", False)
@@ -122,7 +121,7 @@ Partial Public Class FRMVEFDIN
                 If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
                     ' For "D" the formula is always set, and it holds an empty string when PVR
                     ' handling is off.
-                    rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), "NUMCLIPVR", "'" & cValNumDoc & "'")
+                    rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), "NUMCLIPVR", "'" & strNumCliPvr & "'")
                 End If
 
                 rc = oMenu.PESetSelectionFormula(NTSCInt(nRetPE(0, i)), CrpeResolveFormula(Me, nRetPE(2, i), cSelezioneRp))
@@ -149,10 +148,7 @@ LblErr:
     '---------------------------------------------------------------------------------------------
     Public Overrides Function ResolveField(ByVal strIn As String) As String
 
-        ' An empty strIn raises an exception here, before any check.
-        Dim strvar As String = strIn.Substring(0, 1)
-
-        If strvar = "#" Then
+        If strIn.Substring(0, 1) = "#" Then
             ' Field names after "#" are case-insensitive. Unknown names return a placeholder text
             ' instead of failing.
             Select Case UCase(Mid(strIn, 2))
@@ -179,7 +175,7 @@ LblErr:
             '---------------------------------------------------------------------------------------
             'Se richiesta nuova rg non effetto nessun controllo
             '---------------------------------------------------------------------------------------
-            If nStatoForm = 0 Then
+            If nStatoForm = STATO_DATA.NonEditabile Then
                 Return True
             End If
 
@@ -208,7 +204,7 @@ LblErr:
                 tsFdin.Enabled = True
             End If
 
-            ' Importing PVR is offered only for type "K" with a customer code set.
+            ' Importing PVR is offered only for type "K" with an account code set.
             If oCleFdin.bGestPVR And cbTipoDoc.SelectedValue = "K" And NTSCInt(edTm_conto.Text) <> 0 Then
                 GctlSetVisEnab(tlbImportaPVR, False)
             Else
@@ -219,7 +215,6 @@ LblErr:
             Return True
 LblErr:
         Catch exc As Exception
-            ' On error the function returns False.
             cErrMsg = GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Function
@@ -269,13 +264,13 @@ LblErr:
         Try
             nStatoForm = nStato
 
-            cbTipoDoc.Enabled = (nStato = 0)
-            edAnnoDoc.Enabled = (nStato = 0)
-            edSerieDoc.Enabled = (nStato = 0)
-            edNumDoc.Enabled = (nStato = 0)
-            tsFdin.Visible = (nStato <> 0)
+            cbTipoDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            edAnnoDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            edSerieDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            edNumDoc.Enabled = (nStato = STATO_DATA.NonEditabile)
+            tsFdin.Visible = (nStato <> STATO_DATA.NonEditabile)
 
-            If nStato = 0 Then
+            If nStato = STATO_DATA.NonEditabile Then
                 ' Nessun documento: la testata non mostra piu' niente
                 NTSFormClearDataBinding(Me)
                 For Each ctrl As Control In pnTestataClforn.Controls
@@ -313,7 +308,7 @@ LblErr:
     Public Overridable Function Salva(ByVal nChiedi As Integer, ByVal bChiusura As Boolean) As Boolean
         Dim dlgRes As DialogResult = DialogResult.Yes
         Try
-            If nStatoForm = 0 Then Return True
+            If nStatoForm = STATO_DATA.NonEditabile Then Return True
             ValidaLastControl()
             If Not oCleFdin.bHasChanges And Not oCleFdin.bNew Then Return True
 
@@ -327,7 +322,7 @@ LblErr:
                     ' Le modifiche vengono abbandonate
                     oCleFdin.bHasChanges = False
                     oCleFdin.bNew = False
-                    If Not bChiusura Then SetStato(0, False)
+                    If Not bChiusura Then SetStato(STATO_DATA.NonEditabile, False)
                     Return True
             End Select
 
@@ -351,14 +346,14 @@ LblErr:
     '---------------------------------------------------------------------------------------------
     Public Overridable Function RipristinaDocumento() As Boolean
         Try
-            If nStatoForm = 0 Then Return True
+            If nStatoForm = STATO_DATA.NonEditabile Then Return True
             ValidaLastControl()
             If oCleFdin.bHasChanges Or oCleFdin.bNew Then
                 If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 130415988402832303, "Abbandonare le modifiche al documento?")) = DialogResult.No Then Return False
             End If
             oCleFdin.bHasChanges = False
             oCleFdin.bNew = False
-            SetStato(0, False)
+            SetStato(STATO_DATA.NonEditabile, False)
             Return True
 
         Catch ex As Exception
@@ -407,7 +402,7 @@ LblErr:
 
     ' Apre nella form il documento indicato
     Public Overridable Sub ApriDoc(ByVal strTipork As String, ByVal nAnno As Integer, ByVal strSerie As String, ByVal lNumdoc As Integer)
-        SetStato(0, False)
+        SetStato(STATO_DATA.NonEditabile, False)
         cbTipoDoc.SelectedValue = strTipork
         edAnnoDoc.Text = nAnno.ToString
         edSerieDoc.Text = strSerie

@@ -29,84 +29,84 @@ Partial Public Class FRMVEFDIN
 
             'Bindaggio tabella TESTMAG
             NTSFormClearDataBinding(Me)
-            CType(ckTm_flevas.NTSText, NTSTextBox).NTSDbField = "testmag.tm_flevas"
-            CType(ckTm_flbolli.NTSText, NTSTextBox).NTSDbField = "testmag.Tm_flbolli"
-            CType(ckTm_flspinc.NTSText, NTSTextBox).NTSDbField = "testmag.tm_flspinc"
-            CType(ckTm_scorpo.NTSText, NTSTextBox).NTSDbField = "testmag.tm_scorpo"
-            CType(edTm_cambio, NTSTextBox).NTSDbField = "testmag.tm_cambio"
-            CType(edTm_valuta, NTSTextBox).NTSDbField = "testmag.tm_valuta"
-            CType(edTm_scont2, NTSTextBox).NTSDbField = "testmag.tm_scont2"
-            CType(edTm_scont1, NTSTextBox).NTSDbField = "testmag.tm_scont1"
-            CType(edTm_scopag, NTSTextBox).NTSDbField = "testmag.tm_scopag"
-            CType(edTm_codpaga, NTSTextBox).NTSDbField = "testmag.tm_codpaga"
-            CType(edTm_codpaga2, NTSTextBox).NTSDbField = "testmag.tm_codpaga2"
-            CType(edTm_datapag, NTSTextBox).NTSDbField = "testmag.tm_datapag"
-            CType(edTm_listino, NTSTextBox).NTSDbField = "testmag.tm_listino"
-            CType(edTm_subcommeca, NTSTextBox).NTSDbField = "testmag.tm_subcommeca"
-            CType(edTm_codcfam, NTSTextBox).NTSDbField = "testmag.tm_codcfam"
-            CType(edTm_codcena, NTSTextBox).NTSDbField = "testmag.tm_codcena"
-            CType(edTm_commeca, NTSTextBox).NTSDbField = "testmag.tm_commeca"
-            CType(edTm_codbanc, NTSTextBox).NTSDbField = "testmag.tm_codbanc"
-            CType(edTm_banc2, NTSTextBox).NTSDbField = "testmag.tm_banc2"
-            CType(edTm_banc1, NTSTextBox).NTSDbField = "testmag.tm_banc1"
-            CType(edTm_cab, NTSTextBox).NTSDbField = "testmag.tm_cab"
-            CType(edTm_abi, NTSTextBox).NTSDbField = "testmag.tm_abi"
-            CType(edTm_vettor, NTSTextBox).NTSDbField = "testmag.tm_vettor"
-            CType(edTm_magimp, NTSTextBox).NTSDbField = "testmag.tm_magimp"
-            CType(edTm_magaz2, NTSTextBox).NTSDbField = "testmag.tm_magaz2"
-            CType(edTm_riferim, NTSTextBox).NTSDbField = "testmag.tm_riferim"
-            CType(edTm_codese, NTSTextBox).NTSDbField = "testmag.tm_codese"
-            CType(edTm_magaz, NTSTextBox).NTSDbField = "testmag.tm_magaz"
-            CType(edtm_codagen, NTSTextBox).NTSDbField = "testmag.tm_codagen"
-            CType(edTm_tipobf, NTSTextBox).NTSDbField = "testmag.tm_tipobf"
-            CType(edTm_annotco, NTSTextBox).NTSDbField = "testmag.tm_annotco"
-            CType(edTm_codstag, NTSTextBox).NTSDbField = "testmag.tm_codstag"
-            CType(edtm_codagen2, NTSTextBox).NTSDbField = "testmag.tm_codagen2"
-            CType(edTm_totprov2, NTSTextBox).NTSDbField = "testmag.tm_totprov2"
-            CType(edTm_totprov, NTSTextBox).NTSDbField = "testmag.tm_totprov"
-            CType(edTm_impprov, NTSTextBox).NTSDbField = "testmag.tm_impprov"
-            CType(edTm_datpar, NTSTextBox).NTSDbField = "testmag.tm_datpar"
-            CType(edTm_numpar, NTSTextBox).NTSDbField = "testmag.tm_numpar"
-            CType(edTm_alfpar, NTSTextBox).NTSDbField = "testmag.tm_alfpar"
-            CType(edTm_annpar, NTSTextBox).NTSDbField = "testmag.tm_annpar"
-            CType(edTm_pesonetto, NTSTextBox).NTSDbField = "testmag.tm_pesonetto"
-            CType(edTm_peso, NTSTextBox).NTSDbField = "testmag.tm_peso"
-            CType(edTm_totcoll, NTSTextBox).NTSDbField = "testmag.tm_totcoll"
-            CType(edTm_porto, NTSTextBox).NTSDbField = "testmag.tm_porto"
+            ckTm_flevas.NTSText.NTSDbField = "testmag.tm_flevas"
+            ckTm_flbolli.NTSText.NTSDbField = "testmag.Tm_flbolli"
+            ckTm_flspinc.NTSText.NTSDbField = "testmag.tm_flspinc"
+            ckTm_scorpo.NTSText.NTSDbField = "testmag.tm_scorpo"
+            edTm_cambio.NTSDbField = "testmag.tm_cambio"
+            edTm_valuta.NTSDbField = "testmag.tm_valuta"
+            edTm_scont2.NTSDbField = "testmag.tm_scont2"
+            edTm_scont1.NTSDbField = "testmag.tm_scont1"
+            edTm_scopag.NTSDbField = "testmag.tm_scopag"
+            edTm_codpaga.NTSDbField = "testmag.tm_codpaga"
+            edTm_codpaga2.NTSDbField = "testmag.tm_codpaga2"
+            edTm_datapag.NTSDbField = "testmag.tm_datapag"
+            edTm_listino.NTSDbField = "testmag.tm_listino"
+            edTm_subcommeca.NTSDbField = "testmag.tm_subcommeca"
+            edTm_codcfam.NTSDbField = "testmag.tm_codcfam"
+            edTm_codcena.NTSDbField = "testmag.tm_codcena"
+            edTm_commeca.NTSDbField = "testmag.tm_commeca"
+            edTm_codbanc.NTSDbField = "testmag.tm_codbanc"
+            edTm_banc2.NTSDbField = "testmag.tm_banc2"
+            edTm_banc1.NTSDbField = "testmag.tm_banc1"
+            edTm_cab.NTSDbField = "testmag.tm_cab"
+            edTm_abi.NTSDbField = "testmag.tm_abi"
+            edTm_vettor.NTSDbField = "testmag.tm_vettor"
+            edTm_magimp.NTSDbField = "testmag.tm_magimp"
+            edTm_magaz2.NTSDbField = "testmag.tm_magaz2"
+            edTm_riferim.NTSDbField = "testmag.tm_riferim"
+            edTm_codese.NTSDbField = "testmag.tm_codese"
+            edTm_magaz.NTSDbField = "testmag.tm_magaz"
+            edtm_codagen.NTSDbField = "testmag.tm_codagen"
+            edTm_tipobf.NTSDbField = "testmag.tm_tipobf"
+            edTm_annotco.NTSDbField = "testmag.tm_annotco"
+            edTm_codstag.NTSDbField = "testmag.tm_codstag"
+            edtm_codagen2.NTSDbField = "testmag.tm_codagen2"
+            edTm_totprov2.NTSDbField = "testmag.tm_totprov2"
+            edTm_totprov.NTSDbField = "testmag.tm_totprov"
+            edTm_impprov.NTSDbField = "testmag.tm_impprov"
+            edTm_datpar.NTSDbField = "testmag.tm_datpar"
+            edTm_numpar.NTSDbField = "testmag.tm_numpar"
+            edTm_alfpar.NTSDbField = "testmag.tm_alfpar"
+            edTm_annpar.NTSDbField = "testmag.tm_annpar"
+            edTm_pesonetto.NTSDbField = "testmag.tm_pesonetto"
+            edTm_peso.NTSDbField = "testmag.tm_peso"
+            edTm_totcoll.NTSDbField = "testmag.tm_totcoll"
+            edTm_porto.NTSDbField = "testmag.tm_porto"
             cbTm_acuradi.NTSDbField = "testmag.tm_acuradi"
-            CType(edTm_vettor2, NTSTextBox).NTSDbField = "testmag.tm_vettor2"
-            CType(edTm_coddest2, NTSTextBox).NTSDbField = "testmag.tm_coddest2"
-            CType(edTm_codaspe, NTSTextBox).NTSDbField = "testmag.tm_codaspe"
-            CType(edTm_aspetto, NTSTextBox).NTSDbField = "testmag.tm_aspetto"
-            CType(edTm_caustra, NTSTextBox).NTSDbField = "testmag.tm_caustra"
-            CType(edTm_abbuonov, NTSTextBox).NTSDbField = "testmag.tm_abbuonov"
-            CType(edTm_abbuono, NTSTextBox).NTSDbField = "testmag.tm_abbuono"
-            CType(edTm_pagatov, NTSTextBox).NTSDbField = "testmag.tm_pagatov"
-            CType(edTm_pagato, NTSTextBox).NTSDbField = "testmag.tm_pagato"
-            CType(edTm_pagato2, NTSTextBox).NTSDbField = "testmag.tm_pagato2"
-            CType(edTm_resto, NTSTextBox).NTSDbField = "testmag.tm_resto"
-            CType(edTm_totomagv, NTSTextBox).NTSDbField = "testmag.tm_totomagv"
-            CType(edTm_totomag, NTSTextBox).NTSDbField = "testmag.tm_totomag"
-            CType(edTm_totdocv, NTSTextBox).NTSDbField = "testmag.tm_totdocv"
-            CType(edTm_totdoc, NTSTextBox).NTSDbField = "testmag.tm_totdoc"
-            CType(edTm_totmercev, NTSTextBox).NTSDbField = "testmag.tm_totmercev"
-            CType(edTm_totmerce, NTSTextBox).NTSDbField = "testmag.tm_totmerce"
-            CType(edTm_bolliv, NTSTextBox).NTSDbField = "testmag.tm_bolliv"
-            CType(edTm_bolli, NTSTextBox).NTSDbField = "testmag.tm_bolli"
-            CType(edTm_speincv, NTSTextBox).NTSDbField = "testmag.tm_speincv"
-            CType(edTm_speinc, NTSTextBox).NTSDbField = "testmag.tm_speinc"
-            CType(edTm_speimbv, NTSTextBox).NTSDbField = "testmag.tm_speimbv"
-            CType(edTm_speimb, NTSTextBox).NTSDbField = "testmag.tm_speimb"
-            CType(edTm_speaccv, NTSTextBox).NTSDbField = "testmag.tm_speaccv"
-            CType(edTm_speacc, NTSTextBox).NTSDbField = "testmag.tm_speacc"
+            edTm_vettor2.NTSDbField = "testmag.tm_vettor2"
+            edTm_coddest2.NTSDbField = "testmag.tm_coddest2"
+            edTm_codaspe.NTSDbField = "testmag.tm_codaspe"
+            edTm_aspetto.NTSDbField = "testmag.tm_aspetto"
+            edTm_caustra.NTSDbField = "testmag.tm_caustra"
+            edTm_abbuonov.NTSDbField = "testmag.tm_abbuonov"
+            edTm_abbuono.NTSDbField = "testmag.tm_abbuono"
+            edTm_pagatov.NTSDbField = "testmag.tm_pagatov"
+            edTm_pagato.NTSDbField = "testmag.tm_pagato"
+            edTm_pagato2.NTSDbField = "testmag.tm_pagato2"
+            edTm_resto.NTSDbField = "testmag.tm_resto"
+            edTm_totomagv.NTSDbField = "testmag.tm_totomagv"
+            edTm_totomag.NTSDbField = "testmag.tm_totomag"
+            edTm_totdocv.NTSDbField = "testmag.tm_totdocv"
+            edTm_totdoc.NTSDbField = "testmag.tm_totdoc"
+            edTm_totmercev.NTSDbField = "testmag.tm_totmercev"
+            edTm_totmerce.NTSDbField = "testmag.tm_totmerce"
+            edTm_bolliv.NTSDbField = "testmag.tm_bolliv"
+            edTm_bolli.NTSDbField = "testmag.tm_bolli"
+            edTm_speincv.NTSDbField = "testmag.tm_speincv"
+            edTm_speinc.NTSDbField = "testmag.tm_speinc"
+            edTm_speimbv.NTSDbField = "testmag.tm_speimbv"
+            edTm_speimb.NTSDbField = "testmag.tm_speimb"
+            edTm_speaccv.NTSDbField = "testmag.tm_speaccv"
+            edTm_speacc.NTSDbField = "testmag.tm_speacc"
             edTm_note.NTSDbField = "testmag.tm_note"
-            CType(edTm_coddest, NTSTextBox).NTSDbField = "testmag.tm_coddest"
-            CType(edTm_conto, NTSTextBox).NTSDbField = "testmag.tm_conto"
-            CType(edTm_datdoc, NTSTextBox).NTSDbField = "testmag.tm_datdoc"
-            CType(edTm_controp, NTSTextBox).NTSDbField = "testmag.tm_controp"
-            CType(ckTm_vistato.NTSText, NTSTextBox).NTSDbField = "testmag.tm_vistato"
+            edTm_coddest.NTSDbField = "testmag.tm_coddest"
+            edTm_conto.NTSDbField = "testmag.tm_conto"
+            edTm_datdoc.NTSDbField = "testmag.tm_datdoc"
+            edTm_controp.NTSDbField = "testmag.tm_controp"
+            ckTm_vistato.NTSText.NTSDbField = "testmag.tm_vistato"
             lbXx_contfatt.NTSDbField = "testmag.xx_contfatt"
-            CType(edTm_contfatt, NTSTextBox).NTSDbField = "testmag.tm_contfatt"
+            edTm_contfatt.NTSDbField = "testmag.tm_contfatt"
             lbXx_controp.NTSDbField = "testmag.xx_controp"
             lbXx_codstag.NTSDbField = "testmag.xx_codstag"
             lbXx_tipobf.NTSDbField = "testmag.xx_tipobf"
@@ -130,36 +130,36 @@ Partial Public Class FRMVEFDIN
             lbXx_caustra.NTSDbField = "testmag.xx_caustra"
             lbXx_coddest.NTSDbField = "testmag.xx_coddest"
             lbXx_conto.NTSDbField = "testmag.xx_conto"
-            CType(ckTm_autpag.NTSText, NTSTextBox).NTSDbField = "testmag.tm_autpag"
+            ckTm_autpag.NTSText.NTSDbField = "testmag.tm_autpag"
 
             ' Tabella CAUSCAP
             lbXx_causcap.NTSDbField = "testmag.xx_causcap"
-            CType(edTm_causcap, NTSTextBox).NTSDbField = "testmag.tm_causcap"
+            edTm_causcap.NTSDbField = "testmag.tm_causcap"
 
             ' Tabella CAUSA
             lbXx_causale.NTSDbField = "testmag.xx_causale"
-            CType(edTm_causale, NTSTextBox).NTSDbField = "testmag.tm_causale"
+            edTm_causale.NTSDbField = "testmag.tm_causale"
 
             'Bindaggi di controlli personalizzati per il visualizzatore
-            CType(ckTm_flbolli.NTSText, NTSTextBox).NTSDbField = "testmag.Tm_flbolli"
-            CType(ckTm_flprov.NTSText, NTSTextBox).NTSDbField = "testmag.tm_flprov"
-            CType(ckTm_flscdb.NTSText, NTSTextBox).NTSDbField = "testmag.tm_flscdb"
-            CType(edTm_numprot, NTSTextBox).NTSDbField = "testmag.tm_numprot"
-            CType(edTm_alfpro, NTSTextBox).NTSDbField = "testmag.tm_alfpro"
-            CType(edTm_nregiva, NTSTextBox).NTSDbField = "testmag.tm_nregiva"
-            CType(edTm_datregef, NTSTextBox).NTSDbField = "testmag.tm_datregef"
-            CType(edTm_numregef, NTSTextBox).NTSDbField = "testmag.tm_numregef"
-            CType(ckTm_flcont.NTSText, NTSTextBox).NTSDbField = "testmag.tm_flcont"
+            ckTm_flbolli.NTSText.NTSDbField = "testmag.Tm_flbolli"
+            ckTm_flprov.NTSText.NTSDbField = "testmag.tm_flprov"
+            ckTm_flscdb.NTSText.NTSDbField = "testmag.tm_flscdb"
+            edTm_numprot.NTSDbField = "testmag.tm_numprot"
+            edTm_alfpro.NTSDbField = "testmag.tm_alfpro"
+            edTm_nregiva.NTSDbField = "testmag.tm_nregiva"
+            edTm_datregef.NTSDbField = "testmag.tm_datregef"
+            edTm_numregef.NTSDbField = "testmag.tm_numregef"
+            ckTm_flcont.NTSText.NTSDbField = "testmag.tm_flcont"
             lbXx_codrsta.NTSDbField = "testmag.xx_codrsta"
-            CType(edTm_codrsta, NTSTextBox).NTSDbField = "testmag.tm_codrsta"
+            edTm_codrsta.NTSDbField = "testmag.tm_codrsta"
             lbXx_codport.NTSDbField = "testmag.xx_codport"
-            CType(edTm_codport, NTSTextBox).NTSDbField = "testmag.tm_codport"
+            edTm_codport.NTSDbField = "testmag.tm_codport"
             lbXx_codntra.NTSDbField = "testmag.xx_codntra"
-            CType(edTm_codntra, NTSTextBox).NTSDbField = "testmag.tm_codntra"
+            edTm_codntra.NTSDbField = "testmag.tm_codntra"
 
             ' These two controls read the xx_dianno and xx_dinumero columns, not tm_ columns.
-            CType(edTm_dianno, NTSTextBox).NTSDbField = "testmag.xx_dianno"
-            CType(edTm_dinumero, NTSTextBox).NTSDbField = "testmag.xx_dinumero"
+            edTm_dianno.NTSDbField = "testmag.xx_dianno"
+            edTm_dinumero.NTSDbField = "testmag.xx_dinumero"
 
             ' Must stay after all NTSDbField assignments, because a field assigned after this call
             ' is not bound until the next Bindcontrols.
@@ -214,7 +214,7 @@ Partial Public Class FRMVEFDIN
             dsFdin.AcceptChanges()
 
             ' Inizializzazione gestione evento
-            SetStato(0, False) ' Devo chiamare setstato per inizializzare la classe
+            SetStato(STATO_DATA.NonEditabile, False) ' Devo chiamare setstato per inizializzare la classe
             GctlTipoDoc = "" ' necessario per forzare l'assegnazione delle label
 
             GctlSetRoules()
@@ -359,7 +359,7 @@ Partial Public Class FRMVEFDIN
     ''' use ANAGRA_FOR, all others use ANAGRA_CLI. Other fields pass strTabName through unchanged.
     ''' </summary>
     Public Overrides Function NTSGetDataAutocompletamento(ByVal strTabName As String, ByVal strDescr As String, ByVal IsCrmUser As Boolean, ByRef dsOut As DataSet) As Boolean
-        Dim bContenutoEditFocus As Boolean
+        Dim bRisultato As Boolean
 
         Try
             If edTm_conto.ContainsFocus() Then
@@ -370,13 +370,13 @@ Partial Public Class FRMVEFDIN
                         strTabName = "ANAGRA_CLI"
                 End Select
             End If
-            bContenutoEditFocus = MyBase.NTSGetDataAutocompletamento(strTabName, strDescr, IsCrmUser, dsOut)
+            bRisultato = MyBase.NTSGetDataAutocompletamento(strTabName, strDescr, IsCrmUser, dsOut)
 
         Catch ex As Exception
             CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
-        Return bContenutoEditFocus
+        Return bRisultato
     End Function
 
     ''' <summary>

@@ -87,7 +87,7 @@ Partial Public Class FRMVEFDIN
             bRemoting = Menu.Remoting("BNVEFDIN", strRemoteServer, strRemotePort)
             ' The handler is attached before oCleFdin.Init, so notifications raised during Init
             ' already reach GestisciEventiEntity.
-            AddHandler CType(oCleFdin, SytaVan.CLE__BASN).RemoteEvent, AddressOf GestisciEventiEntity
+            AddHandler oCleFdin.RemoteEvent, AddressOf GestisciEventiEntity
 
             If oCleFdin.Init(oApp, oScript, oMenu.oCleComm, "", bRemoting, strRemoteServer, strRemotePort) = False Then
                 Return False
@@ -96,7 +96,6 @@ Partial Public Class FRMVEFDIN
             Return True
 
         Catch ex As Exception
-            ' On an exception no Return runs, so the function yields False.
             strErrore = SytaVan.CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
@@ -105,7 +104,6 @@ Partial Public Class FRMVEFDIN
     Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
 
         Dim i As Integer = 0
-        Dim Ind As Integer = 0
         Dim strErrore As String
         Dim FrmMsg As FRM__MSG2
 

@@ -6,7 +6,7 @@ Partial Public Class FRMVEFDIN
 
     Private Sub InitializeComponentPart4()
         Me.edTm_totprov.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_totprov.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_totprov.Properties.MaxLength = 65536
         Me.edTm_totprov.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_totprov.Size = New System.Drawing.Size(77, 20)
         Me.edTm_totprov.TabIndex = 55
@@ -44,7 +44,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_impprov.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_impprov.Properties.AutoHeight = False
         Me.edTm_impprov.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_impprov.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_impprov.Properties.MaxLength = 65536
         Me.edTm_impprov.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_impprov.Size = New System.Drawing.Size(81, 20)
         Me.edTm_impprov.TabIndex = 53
@@ -110,7 +110,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_datpar.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_datpar.Properties.AutoHeight = False
         Me.edTm_datpar.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_datpar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_datpar.Properties.MaxLength = 65536
         Me.edTm_datpar.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_datpar.Size = New System.Drawing.Size(90, 20)
         Me.edTm_datpar.TabIndex = 73
@@ -134,7 +134,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_numpar.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_numpar.Properties.AutoHeight = False
         Me.edTm_numpar.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_numpar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_numpar.Properties.MaxLength = 65536
         Me.edTm_numpar.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_numpar.Size = New System.Drawing.Size(90, 20)
         Me.edTm_numpar.TabIndex = 72
@@ -168,7 +168,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_alfpar.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_alfpar.Properties.AutoHeight = False
         Me.edTm_alfpar.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_alfpar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_alfpar.Properties.MaxLength = 65536
         Me.edTm_alfpar.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_alfpar.Size = New System.Drawing.Size(45, 20)
         Me.edTm_alfpar.TabIndex = 70
@@ -205,7 +205,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_annpar.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_annpar.Properties.AutoHeight = False
         Me.edTm_annpar.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_annpar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_annpar.Properties.MaxLength = 65536
         Me.edTm_annpar.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_annpar.Size = New System.Drawing.Size(42, 20)
         Me.edTm_annpar.TabIndex = 43
@@ -265,7 +265,7 @@ Partial Public Class FRMVEFDIN
         Me.edTotQuant.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTotQuant.Properties.AutoHeight = False
         Me.edTotQuant.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTotQuant.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTotQuant.Properties.MaxLength = 65536
         Me.edTotQuant.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTotQuant.Size = New System.Drawing.Size(72, 20)
         Me.edTotQuant.TabIndex = 75
@@ -299,7 +299,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_aspetto.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_aspetto.Properties.AutoHeight = False
         Me.edTm_aspetto.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_aspetto.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_aspetto.Properties.MaxLength = 65536
         Me.edTm_aspetto.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_aspetto.Size = New System.Drawing.Size(252, 20)
         Me.edTm_aspetto.TabIndex = 72
@@ -323,7 +323,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_pesonetto.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_pesonetto.Properties.AutoHeight = False
         Me.edTm_pesonetto.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_pesonetto.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_pesonetto.Properties.MaxLength = 65536
         Me.edTm_pesonetto.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_pesonetto.Size = New System.Drawing.Size(60, 20)
         Me.edTm_pesonetto.TabIndex = 71
@@ -361,7 +361,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_peso.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_peso.Properties.AutoHeight = False
         Me.edTm_peso.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_peso.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_peso.Properties.MaxLength = 65536
         Me.edTm_peso.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_peso.Size = New System.Drawing.Size(60, 20)
         Me.edTm_peso.TabIndex = 69
@@ -386,7 +386,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_totcoll.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_totcoll.Properties.AutoHeight = False
         Me.edTm_totcoll.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_totcoll.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_totcoll.Properties.MaxLength = 65536
         Me.edTm_totcoll.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_totcoll.Size = New System.Drawing.Size(52, 20)
         Me.edTm_totcoll.TabIndex = 68
@@ -432,7 +432,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_porto.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_porto.Properties.AutoHeight = False
         Me.edTm_porto.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_porto.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_porto.Properties.MaxLength = 65536
         Me.edTm_porto.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_porto.Size = New System.Drawing.Size(52, 20)
         Me.edTm_porto.TabIndex = 65
@@ -499,7 +499,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_vettor2.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_vettor2.Properties.AutoHeight = False
         Me.edTm_vettor2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_vettor2.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_vettor2.Properties.MaxLength = 65536
         Me.edTm_vettor2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_vettor2.Size = New System.Drawing.Size(52, 20)
         Me.edTm_vettor2.TabIndex = 60
@@ -548,7 +548,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_coddest2.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_coddest2.Properties.AutoHeight = False
         Me.edTm_coddest2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_coddest2.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_coddest2.Properties.MaxLength = 65536
         Me.edTm_coddest2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_coddest2.Size = New System.Drawing.Size(52, 20)
         Me.edTm_coddest2.TabIndex = 57
@@ -585,7 +585,7 @@ Partial Public Class FRMVEFDIN
         Me.edTm_codaspe.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edTm_codaspe.Properties.AutoHeight = False
         Me.edTm_codaspe.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        CType(Me.edTm_codaspe.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 65536
+        Me.edTm_codaspe.Properties.MaxLength = 65536
         Me.edTm_codaspe.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.edTm_codaspe.Size = New System.Drawing.Size(52, 20)
         Me.edTm_codaspe.TabIndex = 54

@@ -18,7 +18,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class FRMVEFDIN
     Inherits SytaVan.FRM__CHIL
 
-#Region "Inizializzazione Variabili Griglie"
+#Region " Codice generato dalla Progettazione Windows Form "
 
     Private Sub InitializeComponentPart7()
 

@@ -51,14 +51,14 @@ Partial Public Class FRMVEFDIN
         Dim strTipoRegistro As String = ""
 
         Try
-            ' The number of the document being left was not typed for the new one.
-            Dim bDocAperto As Boolean = (nStatoForm <> 0)
+            ' A document was open: its number is not kept for the new one.
+            Dim bDocAperto As Boolean = (nStatoForm <> STATO_DATA.NonEditabile)
             ' Pending changes are saved first; if saving is refused or fails, the new document is
             ' not created.
             If Not Salva(-1, False) Then Exit Sub
             If bDocAperto Then edNumDoc.Text = "0"
 
-            SetStato(0, False)
+            SetStato(STATO_DATA.NonEditabile, False)
             edSerieDoc.Text = edSerieDoc.Text.ToUpper
             ValidaLastControl()
 
@@ -131,7 +131,7 @@ Partial Public Class FRMVEFDIN
             SetUnboundFiled(0)
 
             '' imposta lo stato dell'interfaccia grafica
-            SetStato(1, False)
+            SetStato(STATO_DATA.Editabile, False)
 
             SettaCampiValuta()
 
@@ -156,16 +156,12 @@ Partial Public Class FRMVEFDIN
     Public Overridable Sub tlbApri_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbApri.ItemClick
 
         Dim strSoloSerie As String = ""
-        Dim strDoc() As String = Nothing
-        Dim nNumdoc As Integer = 0
-        Dim strTipoRegistro As String = ""
-        Dim dttRek As New DataTable
 
         Try
             'Salvato documento se necessario
             If Not Salva(-1, False) Then Exit Sub
 
-            SetStato(0, False) ' (vede che non e' in modifica e quindi non fa niente)
+            SetStato(STATO_DATA.NonEditabile, False) ' (vede che non e' in modifica e quindi non fa niente)
 
             edSerieDoc.Text = edSerieDoc.Text.ToUpper
             ValidaLastControl()
@@ -218,7 +214,7 @@ Partial Public Class FRMVEFDIN
             SetUnboundFiled(0)
 
             '' imposta lo stato dell'interfaccia grafica
-            SetStato(1, False)
+            SetStato(STATO_DATA.Editabile, False)
 
             SettaCampiValuta()
 
@@ -290,7 +286,7 @@ Partial Public Class FRMVEFDIN
                     Me.Cursor = Cursors.WaitCursor
                     If Not oCleFdin.SalvaDocumento("D") Then Exit Sub
                     oCleFdin.bInUnload = False
-                    SetStato(0, False)
+                    SetStato(STATO_DATA.NonEditabile, False)
                     ' The number is reset to 0 so the next New proposes a fresh number.
                     Me.edNumDoc.Text = "0"
                     Me.edNumDoc.SelectAll()
@@ -574,7 +570,7 @@ Partial Public Class FRMVEFDIN
                 If Not RipristinaDocumento() Then Exit Sub
             End If
 
-            SetStato(0, False)
+            SetStato(STATO_DATA.NonEditabile, False)
 
             '' esco dalla pagina
             Me.Close()

@@ -10,34 +10,32 @@ Partial Public Class FRMVEFDIN_F
 
     Public Overridable Sub CaricaCombo()
         Try
-            Dim dataT As New DataTable
-            Dim dataT1 As New DataTable
-            Dim dataTAcuradi As New DataTable
-            Dim dataT4 As New DataTable
+            Dim dttTipoDoc As New DataTable
+            Dim dttAcuradi As New DataTable
 
-            dataT.Columns.Add("cod", GetType(String))
-            dataT.Columns.Add("val", GetType(String))
+            dttTipoDoc.Columns.Add("cod", GetType(String))
+            dttTipoDoc.Columns.Add("val", GetType(String))
             ' Each type is keyed by a one-character code, symbols such as "£" and "("
             ' included; the code, not the label, is the selected value.
-            dataT.Rows.Add("D", "Fattura diff. emessa")
-            dataT.Rows.Add("K", "Fattura diff. ricevuta")
-            dataT.Rows.Add("P", "Fatt.Ric.Fisc.Differita")
-            dataT.Rows.Add("£", "Nota accred. diff. emessa")
-            dataT.Rows.Add("(", "Nota accred. diff. ricevuta")
-            cbTipoDoc.DataSource = dataT
+            dttTipoDoc.Rows.Add("D", "Fattura diff. emessa")
+            dttTipoDoc.Rows.Add("K", "Fattura diff. ricevuta")
+            dttTipoDoc.Rows.Add("P", "Fatt.Ric.Fisc.Differita")
+            dttTipoDoc.Rows.Add("£", "Nota accred. diff. emessa")
+            dttTipoDoc.Rows.Add("(", "Nota accred. diff. ricevuta")
+            cbTipoDoc.DataSource = dttTipoDoc
             cbTipoDoc.ValueMember = "cod"
             cbTipoDoc.DisplayMember = "val"
 
-            dataT1.Columns.Add("cod", GetType(String))
-            dataT1.Columns.Add("val", GetType(String))
+            dttAcuradi.Columns.Add("cod", GetType(String))
+            dttAcuradi.Columns.Add("val", GetType(String))
             ' The "none" choice stores a single space, not an empty string, so code reading
             ' this value must compare against " ".
-            dataT1.Rows.Add(" ", "(Nessuno)")
-            dataT1.Rows.Add("D", "Destinatario")
-            dataT1.Rows.Add("M", "Mittente")
-            dataT1.Rows.Add("V", "Vettore")
+            dttAcuradi.Rows.Add(" ", "(Nessuno)")
+            dttAcuradi.Rows.Add("D", "Destinatario")
+            dttAcuradi.Rows.Add("M", "Mittente")
+            dttAcuradi.Rows.Add("V", "Vettore")
 
-            cbTm_acuradi.DataSource = dataT1
+            cbTm_acuradi.DataSource = dttAcuradi
             cbTm_acuradi.ValueMember = "cod"
             cbTm_acuradi.DisplayMember = "val"
 

@@ -13,8 +13,6 @@ Partial Public Class FRMVEFDIN_F
         ModuliSupExt_P = 0
         ModuliPtn_P = 0
         ModuliPtnExt_P = 0
-        ' Both binding sources are created here, so neither is Nothing once the form exists, even
-        ' before any document is loaded.
         dcFdin = New BindingSource
         dcFdinDDT = New BindingSource
         ' The form starts outside document loading.
@@ -24,20 +22,12 @@ Partial Public Class FRMVEFDIN_F
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' components stays Nothing when the designer created no components, so the check avoids a
-        ' null reference on disposal.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base Dispose runs in every case, including when disposing is False and only
-        ' unmanaged cleanup applies.
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses attach to these controls; assigning a new instance to a
-    ''' field moves its handlers to the new object.
-    ''' </summary>
     Public WithEvents pnTestataTop As SytaVan.NTSPanel
     Public WithEvents cbTipoDoc As SytaVan.NTSComboBox
     Public WithEvents lbXx_conto As SytaVan.NTSLabel

@@ -153,7 +153,7 @@ Partial Public Class FRMVEFDIN_F
 
         Catch ex As Exception
             Dim strEx As String = ""
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             oCleFdin.bNonValidare = False
         End Try
@@ -204,7 +204,7 @@ Partial Public Class FRMVEFDIN_F
                 ' does not count as pending edits.
                 dsFdin.AcceptChanges()
 
-                SetStato(0, False)
+                SetStato(STATO_DATA.NonEditabile, False)
                 ' Clearing the remembered type makes cbTipoDoc_SelectedIndexChanged reapply the
                 ' rules the next time a type is chosen, because it only does so when the type
                 ' differs from this value.
@@ -233,7 +233,7 @@ Partial Public Class FRMVEFDIN_F
 
         Catch ex As Exception
             Dim strEx As String = ""
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -305,7 +305,7 @@ Partial Public Class FRMVEFDIN_F
             End If
 
         Catch ex As Exception
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -351,7 +351,7 @@ Partial Public Class FRMVEFDIN_F
 
         Catch ex As Exception
             Dim strEx As String = ""
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -425,7 +425,7 @@ Partial Public Class FRMVEFDIN_F
             End If
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -440,7 +440,7 @@ Partial Public Class FRMVEFDIN_F
             Me.edNumDoc.Text = "0"
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -459,7 +459,7 @@ Partial Public Class FRMVEFDIN_F
             If Me.edSerieDoc.Text = "" Then Me.edSerieDoc.Text = " "
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -489,7 +489,7 @@ Partial Public Class FRMVEFDIN_F
             Me.edNumDoc.Text = "0"
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -511,7 +511,7 @@ Partial Public Class FRMVEFDIN_F
 
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -538,7 +538,7 @@ Partial Public Class FRMVEFDIN_F
             End If
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -565,7 +565,7 @@ Partial Public Class FRMVEFDIN_F
             End If
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -601,7 +601,7 @@ Partial Public Class FRMVEFDIN_F
             End If
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -631,7 +631,7 @@ Partial Public Class FRMVEFDIN_F
 
         Catch ex As Exception
             Dim strEx As String
-            strEx = GestError(CType(ex, Exception), Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            strEx = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = Cursors.Default
         End Try

@@ -53,9 +53,7 @@ Partial Public Class FRMVEFDIN_F
     Public WithEvents edTm_alfpro As NTSTextBoxStr
 
     Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
-        Dim Evento As Integer = 0
-        Dim NumPar As Integer = 0
-        Dim NomeTabella As String = ""
+        Dim i As Integer = 0
         Dim Messaggio As FRM__MSG2
         Messaggio = Nothing
         ' Nothing runs, not even the base handler, unless IsMyThrowRemoteEvent returns True.
@@ -73,22 +71,22 @@ Partial Public Class FRMVEFDIN_F
             ' empty one before a leading "|") is padded and matches no message.
             If e.TipoEvento.Trim.Length < 10 Then Exit Sub
             Dim events() As String = e.TipoEvento.Split("|"c)
-            For Evento = 0 To events.Length - 1
+            For i = 0 To events.Length - 1
                 ' Each part is a 10-character code, one separator character, then the payload from
                 ' index 11. A part of exactly 10 characters makes Substring(11) throw.
-                Select Case events(Evento).PadRight(10).Substring(0, 10)
+                Select Case events(i).PadRight(10).Substring(0, 10)
                     Case "VNoteConto"
                         Messaggio = NTSNewFormModal("FRM__MSG2")
                         Messaggio.Init(oMenu, Nothing, DittaCorrente, Nothing)
                         Messaggio.cmdZoom.Visible = False
                         Messaggio.cmdAnnulla.Visible = False
-                        Messaggio.edMess.Text = events(Evento).Substring(11)
+                        Messaggio.edMess.Text = events(i).Substring(11)
                         Messaggio.Text = "NOTE RELATIVE AL CONTO " & oCleFdin.lContoCF.ToString
                         Messaggio.ShowDialog()
                     Case "edDtPrimoP"
                         ' Index 11 is the first payload character. Only "N" disables the field
                         ' directly; any other value goes through GctlSetVisEnab.
-                        If events(Evento).Substring(11, 1) = "N" Then
+                        If events(i).Substring(11, 1) = "N" Then
                             Me.edTm_datapag.Enabled = False
                         Else
                             Me.GctlSetVisEnab(Me.edTm_datapag, False)
@@ -97,7 +95,7 @@ Partial Public Class FRMVEFDIN_F
                         ' Payload fields are separated by "§". The first ten fields fill the
                         ' totals in this fixed order. Fewer than ten throws partway through, so
                         ' the fields already assigned keep their new values.
-                        Dim sValues() As String = events(Evento).Substring(11).Split("§"c)
+                        Dim sValues() As String = events(i).Substring(11).Split("§"c)
                         Me.edTotSpese.NTSTextDB = sValues(0)
                         Me.edTotSpesev.NTSTextDB = sValues(1)
                         Me.edTotImponib.NTSTextDB = sValues(2)
@@ -112,7 +110,7 @@ Partial Public Class FRMVEFDIN_F
                         ' ten fields still work.
                         If sValues.Length > 10 Then Me.edTotQuant.NTSTextDB = sValues(10)
                     Case "ApriDocum."
-                        Dim sValues() As String = events(Evento).Substring(11).Split("§"c)
+                        Dim sValues() As String = events(i).Substring(11).Split("§"c)
                         ' Four fields are expected. The second and fourth are converted with
                         ' NTSCInt before calling ApriDoc.
                         Me.ApriDoc(sValues(0), NTSCInt(sValues(1)), sValues(2), NTSCInt(sValues(3)))
@@ -183,10 +181,6 @@ Partial Public Class FRMVEFDIN_F
 
     End Function
 
-    ''' <summary>
-    ''' Shadows hides the base member. Callers holding a FRM__CHIL reference get the base version,
-    ''' not these.
-    ''' </summary>
     Public Shadows ReadOnly Property Moduli() As Integer
         Get
             Return Moduli_P

@@ -264,9 +264,8 @@ Partial Public Class FRMVEFDIN_F
             ' is the length in force, whatever the previous call set.
             edTm_conto.nMaxLen = 11
             ' The DevExpress editor limit is set to the same 11 so that typing and the control's
-            ' own length check agree. If Properties is not a RepositoryItemTextEdit, the cast
-            ' throws and the rest of the setup is skipped through the Catch.
-            CType(edTm_conto.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).MaxLength = 11
+            ' own length check agree.
+            edTm_conto.Properties.MaxLength = 11
             '-----edAnnoDoc
             edAnnoDoc.NTSSetParam(oMenu, oApp.Tr(Me, 128230023244875500, "Anno documento"), "0", 4, 1900, 2099)
             '-----edSerieDoc

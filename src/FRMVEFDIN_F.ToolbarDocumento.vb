@@ -22,7 +22,7 @@ Partial Public Class FRMVEFDIN_F
         Dim strTipork As String = ""
         Try
 
-            ' The number of the document being left was not typed for the new one.
+            ' A document was open: its number is not kept for the new one.
             Dim bDocAperto As Boolean = Me.tsFdin.Visible
             ' Any pending changes are saved first. If Salva returns False, nothing else happens.
             If Not Salva() Then Exit Sub
@@ -89,7 +89,7 @@ Partial Public Class FRMVEFDIN_F
 
             ' The old bindings are removed before the dataset is refilled, so controls never point
             ' at the tables being replaced.
-            NTSFormClearDataBinding(DirectCast(Me, System.Windows.Forms.Control))
+            NTSFormClearDataBinding(Me)
 
             If Not oCleFdin.NuovoDocumento(DittaCorrente, cbTipoDoc.SelectedValue.ToString, _
                                  NTSCInt(edAnnoDoc.Text), edSerieDoc.Text, NTSCInt(edNumDoc.Text)) Then
@@ -143,13 +143,6 @@ Partial Public Class FRMVEFDIN_F
     ''' <remarks></remarks>
     Public Overridable Sub tlbApri_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbApri.ItemClick
         Dim strSoloSerie As String = ""
-        Dim arrTmp() As String = Nothing
-
-
-        Dim nNumDoc As Integer = 0
-
-        Dim strPVR As String = ""
-        Dim dtTemp As New DataTable
 
         Try
 
@@ -180,7 +173,7 @@ Partial Public Class FRMVEFDIN_F
             bInLoadDoc = True
             oCleFdin.strLastTiporkRegistroDoc = cbTipoDoc.SelectedValue.ToString
 
-            NTSFormClearDataBinding(DirectCast(Me, System.Windows.Forms.Control))
+            NTSFormClearDataBinding(Me)
 
             If Not oCleFdin.ApriDoc(DittaCorrente, False, cbTipoDoc.SelectedValue.ToString, _
                                     NTSCInt(edAnnoDoc.Text), edSerieDoc.Text, NTSCInt(edNumDoc.Text), dsFdin) Then
@@ -318,7 +311,7 @@ Partial Public Class FRMVEFDIN_F
     End Sub
 
     Public Overridable Sub tlbZoom_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbZoom.ItemClick
-        Dim cltTmp As System.Windows.Forms.Control = Nothing
+        Dim ctrCurrent As System.Windows.Forms.Control = Nothing
         Dim cleParam As New CLE__PATB
         Try
 
@@ -409,9 +402,9 @@ Partial Public Class FRMVEFDIN_F
 
             Else
 
-                cltTmp = NTSFindControlForZoom()
+                ctrCurrent = NTSFindControlForZoom()
 
-                If cltTmp Is Nothing Then Exit Sub
+                If ctrCurrent Is Nothing Then Exit Sub
 
                 NTSCallStandardZoom()
             End If
@@ -470,7 +463,7 @@ Partial Public Class FRMVEFDIN_F
         Dim strRecSel1 As String = ""
         Dim strRecSel3 As String = ""
         Dim dtbRit As New DataTable
-        Dim nTotMovimenti As Integer = 0
+        Dim nStep As Integer = 0
         Dim strPVR As String = ""
 
         Try
@@ -512,7 +505,7 @@ Partial Public Class FRMVEFDIN_F
                     strPVR = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
 
                     ' Prendo quanti zeri aggiungere per arrivare a 6
-                    For nTotMovimenti = 1 To (6 - Len(strPVR))
+                    For nStep = 1 To (6 - Len(strPVR))
                         strPVR = "0" & strPVR
                     Next
 
@@ -801,7 +794,6 @@ Partial Public Class FRMVEFDIN_F
         Dim rc As Integer = 0
         Dim nRetPE As Object
         Dim nNumTab As Integer
-        Dim cFuncPE As String = ""
         Dim cCaption As String = "Reports1"
         Dim cProgrammaRpt As String = "BSVEFATD.rpt"
         Dim cSelezioneRp As String = ""
@@ -842,8 +834,8 @@ Partial Public Class FRMVEFDIN_F
                     Return
             End Select
 
-            Dim cValNumDoc As String
-            cValNumDoc = ""
+            Dim strNumCliPvr As String
+            strNumCliPvr = ""
 
             ' Only type "D" gets a payment-slip reference, and only when PVR handling is on. The
             ' number is the 6-digit customer number, led by a 2-digit currency code and followed
@@ -851,26 +843,26 @@ Partial Public Class FRMVEFDIN_F
             If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
                 If oCleFdin.bGestPVR Then
 
-                    cValNumDoc = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
+                    strNumCliPvr = oMenu.GetSettingBus("OPZIONI", ".", ".", "NsNumCliPVR", "", " ", "")
 
                     ' Left-pads with zeros to 6 digits, e.g. "1234" becomes "001234". Longer
                     ' values are left as they are, because the loop does not run.
-                    For i As Integer = 1 To 6 - Len(cValNumDoc)
-                        cValNumDoc = "0" & cValNumDoc
+                    For i As Integer = 1 To 6 - Len(strNumCliPvr)
+                        strNumCliPvr = "0" & strNumCliPvr
                     Next
 
                     ' A zero tm_valuta gives "03" when the program currency is EUR and "01"
                     ' otherwise. A non-zero tm_valuta swaps them. For example, "001234" with zero
                     ' tm_valuta under EUR becomes "03001234".
                     If NTSCInt(dsFdin.Tables("TESTMAG").Rows(0).Item("tm_valuta")) = 0 Then
-                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "03", "01").ToString & cValNumDoc
+                        strNumCliPvr = IIf(oApp.ValutaCorrente = "EUR", "03", "01").ToString & strNumCliPvr
                     Else
-                        cValNumDoc = IIf(oApp.ValutaCorrente = "EUR", "01", "03").ToString & cValNumDoc
+                        strNumCliPvr = IIf(oApp.ValutaCorrente = "EUR", "01", "03").ToString & strNumCliPvr
                     End If
 
                     ' The check digit is computed over the full 8-character prefix, so it must be
                     ' appended after the currency code.
-                    cValNumDoc = cValNumDoc & calcolaPVRCheck(cValNumDoc)
+                    strNumCliPvr = strNumCliPvr & calcolaPVRCheck(strNumCliPvr)
 
                 End If
             End If
@@ -884,7 +876,7 @@ Partial Public Class FRMVEFDIN_F
                            "{testmag.tm_tipork} = '" & dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString & "' AND " & _
                            "{movmag.mm_stasino} <> 'N' AND {movmag.mm_stasino} <> 'B'"
 
-            ' This adds the magazine match between KEYMAG and MOVMAG only when bUsaKeyMag is set.
+            ' The warehouse join between KEYMAG and MOVMAG is added only when bUsaKeyMag is set.
             If oCleFdin.bUsaKeyMag Then cSelezioneRp = cSelezioneRp & " AND {KEYMAG.km_magaz} = {MOVMAG.mm_magaz}"
 
             nRetPE = oMenu.ReportPEInit(oApp.Ditta, Me, "BSVEFDIN", cCaption, dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString, 0, nDestin, cProgrammaRpt, False, "Stampa Fattura differita", False)
@@ -900,7 +892,7 @@ Partial Public Class FRMVEFDIN_F
                 If dsFdin.Tables("TESTMAG").Rows(0).Item("tm_tipork").ToString = "D" Then
                     ' For "D" the formula is always set, and it holds an empty string when PVR
                     ' handling is off.
-                    rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), "NUMCLIPVR", "'" & cValNumDoc & "'")
+                    rc = oMenu.PESetFormula(NTSCInt(nRetPE(0, i)), "NUMCLIPVR", "'" & strNumCliPvr & "'")
                 End If
 
                 rc = oMenu.PESetSelectionFormula(NTSCInt(nRetPE(0, i)), CrpeResolveFormula(Me, nRetPE(2, i), cSelezioneRp))
@@ -923,10 +915,7 @@ Partial Public Class FRMVEFDIN_F
 
     Public Overrides Function ResolveField(ByVal strIn As String) As String
 
-        ' An empty strIn raises an exception here, before any check.
-        Dim strvar As String = strIn.Substring(0, 1)
-
-        If strvar = "#" Then
+        If strIn.Substring(0, 1) = "#" Then
             ' Field names after "#" are case-insensitive. Unknown names return a placeholder text
             ' instead of failing.
             Select Case UCase(Mid(strIn, 2))
@@ -981,7 +970,6 @@ Partial Public Class FRMVEFDIN_F
 
             Return True
         Catch exc As Exception
-            ' On error the function returns False.
             CLN__STD.GestError(exc, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Function

@@ -16,7 +16,7 @@ Public Class CLEVEFDINTest
       Else
         CLN_DATA.ApriDatabase(oMenu.App.Ditta).Tables(strGuasto).Rows.Clear()
       End If
-      oMenu.RunChild("SytaVan", IIf(strGuasto = "REGIVA", "FRMVEFDIN_F", "FRMVEFDIN").ToString, "", oMenu.App.Ditta, "", "", Nothing, "", False, True)
+      oMenu.RunChild("SytaVan", If(strGuasto = "REGIVA", "FRMVEFDIN_F", "FRMVEFDIN"), "", oMenu.App.Ditta, "", "", Nothing, "", False, True)
       Attendi()
       lstErrori.AddRange(CType(oMenu.App, APPTEST).Errori.ConvertAll(Function(s) s.Replace(oMenu.App.Ditta, "#").Split(CChar(vbCr))(0)))
     Next

@@ -37,8 +37,8 @@ Public Class MOTORE_REPORT
   Public Function Esegui(ByVal nJob As Integer) As String
     Dim oJob As STAMPA_JOB = Jobs(nJob)
     Dim strTesto As String = "Report: " & oJob.strReport & vbCrLf & _
-                             "Destinazione: " & IIf(oJob.nDestin = 0, "video", "stampante").ToString & vbCrLf & _
-                             "Stampante: " & IIf(oJob.strStampante = "", "(predefinita)", oJob.strStampante).ToString & vbCrLf & _
+                             "Destinazione: " & If(oJob.nDestin = 0, "video", "stampante") & vbCrLf & _
+                             "Stampante: " & If(oJob.strStampante = "", "(predefinita)", oJob.strStampante) & vbCrLf & _
                              "Programma: " & oJob.strProg & vbCrLf & _
                              "Caption: " & oJob.strCaption & vbCrLf & _
                              "Titolo: " & oJob.strTitolo & vbCrLf & _
