@@ -60,7 +60,7 @@ Public Class CLE__MENU
     Dim strChiave As String = strProg & "|" & strSezione & "|" & strSottoSez & "|" & strNome & "|" & strOpz
     Dim dtrT As DataRow = TrovaSetting(strChiave)
     If dtrT Is Nothing Then
-      dtrT = Settings().Rows.Add(Environment.UserName, strChiave, strValore)
+      Settings().Rows.Add(Environment.UserName, strChiave, strValore)
     Else
       dtrT("valore") = strValore
     End If

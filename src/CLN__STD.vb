@@ -40,14 +40,14 @@ Public Module CLN__STD
 
   ' Writes the error to the log and, unless bMostra is False, shows it (through the window's
   ' application when there is one). Returns the message text.
-  Public Function GestError(ByVal ex As Exception, ByVal oForm As Object, ByVal strX As String, ByVal strInfo As String, _
+  Public Function GestError(ByVal ex As Exception, ByVal oForm As Object, ByVal strDettaglio As String, ByVal strInfo As String, _
                             ByVal strLog As String, Optional ByVal bMostra As Boolean = True) As String
     Dim strMsg As String = ex.Message
     Dim strForm As String = ""
 
     If TypeOf oForm Is Control Then strForm = CType(oForm, Control).Name
     If strLog <> "" Then
-      System.IO.File.AppendAllText(strLog, Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & strInfo & " " & strForm & " " & strX & vbCrLf & ex.ToString & vbCrLf)
+      System.IO.File.AppendAllText(strLog, Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & strInfo & " " & strForm & " " & strDettaglio & vbCrLf & ex.ToString & vbCrLf)
     End If
     If bMostra Then
       If TypeOf oForm Is FRM__CHIL AndAlso CType(oForm, FRM__CHIL).oApp IsNot Nothing Then

@@ -139,8 +139,7 @@ Partial Public Class FRMVEDTS1
          ' This runs last, after bindings and parameters are set.
          NTSScriptExec("InitControls", Me, Nothing)
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
 
       ' This closes the InitControlsBeginEndInit(Me, False) call at the start, and runs even after
@@ -196,8 +195,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
 
 
@@ -206,7 +204,7 @@ Partial Public Class FRMVEDTS1
    Overridable Sub cmdOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOk.Click
 
       Dim k As Integer = 0
-      Dim bstato As Boolean = False
+      Dim bRataVuota As Boolean = False
       Dim dtotalein As Decimal = 0
 
       Try
@@ -216,10 +214,10 @@ Partial Public Class FRMVEDTS1
          ' 2) Se una rate è specificata la corrispondente data scadenza deve essere inserita obbligatoriamente 
 
          For k = 1 To 8
-            ' The check runs before bstato is updated for row k, so the first row with type 0
+            ' The check runs before bRataVuota is updated for row k, so the first row with type 0
             ' passes and only a later row with a type set is rejected. Example: types 3,4,0,0
             ' pass; 3,0,4,0 fail at row 3.
-            If bstato = True And CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) > 0 Then
+            If bRataVuota = True And CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) > 0 Then
                oApp.MsgBoxErr(oApp.Tr(Me, 128686266267337500, "L'inserimento delle rate deve essere consecutivo."))
                Exit Sub
             End If
@@ -227,12 +225,12 @@ Partial Public Class FRMVEDTS1
             ' Code 0 is the "(Nessuno)" entry in InitControls. Any value that NTSCInt turns into 0
             ' counts as no instalment.
             If CLN__STD.NTSCInt(CType(pnSpese.Controls("cbTm_tippaga_" + k.ToString), NTSComboBox).SelectedValue) = 0 Then
-               bstato = True
+               bRataVuota = True
             End If
 
-            ' This is checked after bstato may have been set for row 1, so an empty first row is
+            ' This is checked after bRataVuota may have been set for row 1, so an empty first row is
             ' rejected here rather than by the consecutive rule.
-            If (bstato = True) And (k = 1) Then
+            If (bRataVuota = True) And (k = 1) Then
                oApp.MsgBoxErr(oApp.Tr(Me, 128686266535775000, "Almeno la prima rata deve essere specificata."))
                Exit Sub
             End If
@@ -259,7 +257,6 @@ Partial Public Class FRMVEDTS1
 
          ' The reference total is the sum read at load, so instalments can be redistributed but
          ' not changed in total. Example: 600+400 loaded gives 1000, and 500+300+200 is accepted.
-         ' Both sides go through ArrDbl with the same TrovaNdec(0) argument.
          If CLN__STD.ArrDbl(dTotaleRate, oMenu.TrovaNdec(0)) <> CLN__STD.ArrDbl(dtotalein, oMenu.TrovaNdec(0)) Then
             oApp.MsgBoxErr(oApp.Tr(Me, 128686269257181250, "Il totale delle rate deve essere |" + dTotaleRate.ToString(oApp.FormatImporti) + "| e non |" + dtotalein.ToString(oApp.FormatImporti) + "|; differenza = |" + (dTotaleRate - dtotalein).ToString(oApp.FormatImporti) + "|."))
             Exit Sub
@@ -273,8 +270,6 @@ Partial Public Class FRMVEDTS1
                dtotalein = dtotalein + CLN__STD.NTSCDec(CType(pnSpese.Controls("edTm_impscav_" + k.ToString), NTSTextBoxNum).Text)
             Next
 
-            ' This uses the same TrovaNdec(0) argument as the domestic check, and the message
-            ' formats with FormatImporti, not FormatImpVal.
             If CLN__STD.ArrDbl(dTotaleRatev, oMenu.TrovaNdec(0)) <> CLN__STD.ArrDbl(dtotalein, oMenu.TrovaNdec(0)) Then
                oApp.MsgBoxErr(oApp.Tr(Me, 128686271094525000, "Il totale delle rate in valuta deve essere |" + dTotaleRatev.ToString(oApp.FormatImporti) + "| e non |" + dtotalein.ToString(oApp.FormatImporti) + "|; differenza = |" + (dTotaleRatev - dtotalein).ToString(oApp.FormatImporti) + "|."))
                Exit Sub
@@ -288,8 +283,7 @@ Partial Public Class FRMVEDTS1
          Me.Close()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
 
    End Sub
@@ -302,8 +296,7 @@ Partial Public Class FRMVEDTS1
          Me.Close()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -350,8 +343,7 @@ Partial Public Class FRMVEDTS1
          ' On an exception the error is logged and the function returns False by default.
          Return True
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
 
    End Function
@@ -365,8 +357,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -376,8 +367,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -387,8 +377,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -398,8 +387,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -409,8 +397,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -420,8 +407,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -431,8 +417,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -442,8 +427,7 @@ Partial Public Class FRMVEDTS1
          setStato()
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -459,8 +443,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_1.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_1.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -473,8 +456,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_2.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_2.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -487,8 +469,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_3.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_3.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -501,8 +482,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_4.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_4.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -515,8 +495,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_5.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_5.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -529,8 +508,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_6.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_6.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -542,8 +520,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_7.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_7.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
@@ -556,8 +533,7 @@ Partial Public Class FRMVEDTS1
          edTm_impsca_8.Text = oCleFdin.ConvImpValuta(CLN__STD.NTSCDec(edTm_impscav_8.Text)).ToString
 
       Catch ex As System.Exception
-         Dim strNomeType As String = ""
-         strNomeType = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
    End Sub
 
